@@ -1,0 +1,58 @@
+Imports VB = Microsoft.VisualBasic
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region "Text size setting -> Options Form"
+
+    Private Sub SizeBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SizeBox4.SelectedIndexChanged
+        Dim varSizeBoxTxt As String = SizeBox4.SelectedItem.ToString
+        ' Any text other than these three cases leaves the layout unchanged.
+        Select Case varSizeBoxTxt
+            Case "Normal"
+                ' Normal puts the selector row 26 px above the chart (360 to 386) and the chart
+                ' fills 602 to 946 across, then shows the other three panes again.
+                View4.Left = 602 : View4.Top = 360 : SizeBox4.Left = 800 : SizeBox4.Top = 360
+                PictureBox4.Width = 344 : PictureBox4.Height = 288 : PictureBox4.Left = 602 : PictureBox4.Top = 386
+                SizeBox1.Visible = True : View1.Visible = True : PictureBox1.Visible = True
+                SizeBox2.Visible = True : View2.Visible = True : PictureBox2a.Visible = True
+                SizeBox3.Visible = True : View3.Visible = True : PictureBox3.Visible = True
+            Case "Wide"
+                ' Wide stretches the chart to 232 to 952 on the same row. Pane 3 is not touched
+                ' here, so it keeps whatever visibility it had.
+                View4.Left = 232 : View4.Top = 360 : SizeBox4.Left = 424 : SizeBox4.Top = 360
+                PictureBox4.Left = 232 : PictureBox4.Top = 386 : PictureBox4.Width = 720 : PictureBox4.Height = 288
+                SizeBox2.Visible = False : View2.Visible = False : PictureBox2a.Visible = False
+                SizeBox1.Visible = True : View1.Visible = True : PictureBox1.Visible = True
+            Case "Full Screen"
+                ' Full Screen moves the chart up to 104 and makes it 617 high, ending at 721, so
+                ' every other pane is hidden.
+                View4.Left = 232 : View4.Top = 72 : SizeBox4.Left = 424 : SizeBox4.Top = 72
+                PictureBox4.Left = 232 : PictureBox4.Top = 104 : PictureBox4.Width = 720 : PictureBox4.Height = 617
+                SizeBox3.Visible = False : View3.Visible = False : PictureBox3.Visible = False
+                SizeBox1.Visible = False : View1.Visible = False : PictureBox1.Visible = False
+                SizeBox2.Visible = False : View2.Visible = False : PictureBox2a.Visible = False
+        End Select
+    End Sub
+
+    Private Sub selChip_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles selChip.SelectedIndexChanged
+        selVoltage.Items.Clear()
+        selTemp.Items.Clear()
+        selTolerance.Items.Clear()
+        selCap.Items.Clear()
+
+
+        ' Clearing Items does not reset what an editable combo box displays, so the shown text is
+        ' blanked separately.
+        selVoltage.Text = ""
+        selTemp.Text = ""
+        selTolerance.Text = ""
+        selCap.Text = ""
+
+    End Sub
+
+
+#End Region
+
+
+End Class

@@ -164,7 +164,7 @@ err_handler:
     End Function
 
 
-    Private Sub CursorTool1_Change(ByVal sender As Object, ByVal e As Steema.TeeChart.Tools.CursorChangeEventArgs)
+    Private Sub CursorTool1_Change(ByVal sender As Object, ByVal e As Steema.TeeChart.Tools.CursorChangeEventArgs) Handles CursorTool1.Change
         'This routine maps the changes made to the plot by the mouse to the selfreq.text item
         'it also maps some text to some of the cursortools. See also FreqUp.Click
         On Error GoTo err_handler

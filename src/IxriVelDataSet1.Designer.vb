@@ -590,3 +590,35 @@ Public Class IxriVelDataSet1
         End Property
     End Class
 End Class
+
+Namespace IxriVelDataSet1TableAdapters
+    
+    '''<summary>
+    '''Fills the FENVINIX_Caps table from the start-up database named by My.Settings.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class FENVINIX_CapsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean = true
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As IxriVelDataSet1.FENVINIX_CapsDataTable) As Integer
+            Dim connection As New Global.System.Data.OleDb.OleDbConnection(Global.IxriVel.My.MySettings.Default.IxriVelConnectionString)
+            Dim adapter As New Global.System.Data.OleDb.OleDbDataAdapter(New Global.System.Data.OleDb.OleDbCommand("SELECT [Part Number], SRFold, SRF, C1MHz FROM FENVINIX_Caps", connection))
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return adapter.Fill(dataTable)
+        End Function
+    End Class
+End Namespace

@@ -123,12 +123,12 @@ Namespace Steema.TeeChart
             If mPlot.Width < 2 OrElse mPlot.Height < 2 Then Return
 
             Using pen As New Pen(ForeColor), text As New SolidBrush(ForeColor),
-                  nearRight As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center},
+                  rightAligned As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center},
                   centred As New StringFormat With {.Alignment = StringAlignment.Center}
                 If Axes.Left.Visible Then
                     g.DrawLine(pen, mPlot.Left, mPlot.Top, mPlot.Left, mPlot.Bottom)
-                    g.DrawString(leftLabels(0), Font, text, mPlot.Left - 2, mPlot.Bottom, nearRight)
-                    g.DrawString(leftLabels(1), Font, text, mPlot.Left - 2, mPlot.Top, nearRight)
+                    g.DrawString(leftLabels(0), Font, text, mPlot.Left - 2, mPlot.Bottom, rightAligned)
+                    g.DrawString(leftLabels(1), Font, text, mPlot.Left - 2, mPlot.Top, rightAligned)
                     If Axes.Left.Title.Visible Then
                         Dim state As GraphicsState = g.Save()
                         g.TranslateTransform(2, (mPlot.Top + mPlot.Bottom) \ 2)

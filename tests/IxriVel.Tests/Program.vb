@@ -11,7 +11,7 @@ Public Module Program
 
     Public Function App() As IxriVel.Form1
         If main IsNot Nothing Then Return main
-        Dim bin As String = Path.GetDirectoryName(GetType(IxriVel.Form1).Assembly.Location)
+        Dim bin As String = Path.GetDirectoryName(GetType(Program).Assembly.Location)
         Dim root As String = Path.Combine(Path.GetTempPath(), "IxriVelTests-" & Guid.NewGuid().ToString("N"))
         DataFolder = Path.Combine(root, "Datafiles") : Outbox = Path.Combine(root, "Outbox")
         Directory.CreateDirectory(DataFolder)
@@ -23,6 +23,10 @@ Public Module Program
         Dim starter As New Thread(Sub() IxriVel.My.MyProject.Application.Run(New String() {}))
         starter.SetApartmentState(ApartmentState.STA) : starter.IsBackground = True : starter.Start()
         main = CType(WaitFor(Function(f) TypeOf f Is IxriVel.Form1), IxriVel.Form1)
+        ' Form1_Load has run once it has opened its connection.
+        Do Until Ui(Function() main.ObjConnection IsNot Nothing)
+            Thread.Sleep(100)
+        Loop
         Return main
     End Function
 

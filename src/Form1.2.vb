@@ -25,23 +25,9 @@ Partial Public Class Form1
 
         CplStartFreq.Visible = False
         GroupBox2.Visible = False : GroupBox4.Visible = True
-        selChip.Text = chip
-        Me.Text = title
-        CurDBval = dbFile
-        ObjConnection.Close()
-        strConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & dbFile & ";"
-        ObjConnection = New OleDb.OleDbConnection(strConnectionString)
-        ObjConnection.Open()
-
-        Dim mReader As OleDb.OleDbDataReader
-        Dim objCommand As New OleDb.OleDbCommand("SELECT qry_SizeSelect.[Size] as Sval FROM(qry_SizeSelect) ", ObjConnection)
-        mReader = objCommand.ExecuteReader()
-
-        selSize.Items.Clear() : selVoltage.Items.Clear() : selTemp.Items.Clear() : selTolerance.Items.Clear()
+        OpenFamily(chip, title, dbFile)
+        selVoltage.Items.Clear() : selTemp.Items.Clear() : selTolerance.Items.Clear()
         selSize.Text = "" : selVoltage.Text = "" : selTemp.Text = "" : selTolerance.Text = ""
-        Do While mReader.Read()
-            selSize.Items.Add(mReader("Sval").ToString)
-        Loop
 
         ' The base tolerance texts P to M, all hidden, and the base row positions.
         ProductSelectionToolStripMenuItem_Click(sender, e)
@@ -162,6 +148,14 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SelectCouplerFamily(ByVal chip As String, ByVal title As String, ByVal dbFile As String, ByVal sender As System.Object, ByVal e As System.EventArgs)
         DBToolStripMenuItem_Click(sender, e)
+        OpenFamily(chip, title, dbFile)
+    End Sub
+
+    ''' <summary>
+    ''' Makes the family current: its chip type, title and database, reconnected, and the sizes
+    ''' from its saved query qry_SizeSelect.
+    ''' </summary>
+    Private Sub OpenFamily(ByVal chip As String, ByVal title As String, ByVal dbFile As String)
         selChip.Text = chip
         Me.Text = title
         CurDBval = dbFile
@@ -170,11 +164,13 @@ Partial Public Class Form1
         ObjConnection = New OleDb.OleDbConnection(strConnectionString)
         ObjConnection.Open()
 
-        Dim odr As OleDb.OleDbDataReader = New OleDb.OleDbCommand("SELECT qry_SizeSelect.[Size] as Sval FROM(qry_SizeSelect) ", ObjConnection).ExecuteReader()
+        Dim mReader As OleDb.OleDbDataReader
+        Dim objCommand As New OleDb.OleDbCommand("SELECT qry_SizeSelect.[Size] as Sval FROM(qry_SizeSelect) ", ObjConnection)
+        mReader = objCommand.ExecuteReader()
         selSize.Items.Clear()
-        While odr.Read
-            selSize.Items.Add(odr.Item("Sval").ToString)
-        End While
+        Do While mReader.Read()
+            selSize.Items.Add(mReader("Sval").ToString)
+        Loop
     End Sub
 
 End Class

@@ -436,22 +436,22 @@ L4:
                 ' The interpolated linear magnitude is rounded to seven decimals and parsed back
                 ' before 20*log10. Example: 0.5 gives -6.02 dB. A value that rounds to 0 gives
                 ' negative infinity.
-                txtCpl.Text = Format(20 * Math.Log(Format(((CDbl(DY22B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1))), "0.0000000")), 10), "0.00")
-                txtIL.Text = Format(20 * Math.Log(Format(((CDbl(DY11B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(2, I - 1))), "0.0000000")), 10), "0.00")
+                txtCpl.Text = Format(20 * Math.Log(Format((CDbl(DY22B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1))), "0.0000000"), 10), "0.00")
+                txtIL.Text = Format(20 * Math.Log(Format((CDbl(DY11B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(2, I - 1))), "0.0000000"), 10), "0.00")
                 ' A 0 dB result is displayed as dashes.
                 If txtIL.Text = "0.00" Then txtIL.Text = "---"
-                txtRL.Text = Format(20 * Math.Log(Format(((CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1))), "0.0000000")), 10), "0.00")
-                txtIs.Text = Format(20 * Math.Log(Format(((CDbl(DY22) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(4, I - 1))), "0.0000000")), 10), "0.00")
+                txtRL.Text = Format(20 * Math.Log(Format((CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1))), "0.0000000"), 10), "0.00")
+                txtIs.Text = Format(20 * Math.Log(Format((CDbl(DY22) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(4, I - 1))), "0.0000000"), 10), "0.00")
                 ' Directivity is isolation minus coupling, both in dB.
                 txtDir.Text = Format(CDbl(txtIs.Text) - CDbl(txtCpl.Text), "0.00")
             Else
                 ' The 3dB coupler form maps the table columns to different boxes than the other
                 ' forms.
-                txtIs.Text = Format(20 * Math.Log(Format(((CDbl(DY22B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1))), "0.0000000")), 10), "0.00")
-                txtRL.Text = Format(20 * Math.Log(Format(((CDbl(DY11B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(2, I - 1))), "0.0000000")), 10), "0.00")
+                txtIs.Text = Format(20 * Math.Log(Format((CDbl(DY22B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1))), "0.0000000"), 10), "0.00")
+                txtRL.Text = Format(20 * Math.Log(Format((CDbl(DY11B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(2, I - 1))), "0.0000000"), 10), "0.00")
                 If txtRL.Text = "0.00" Then txtRL.Text = "---"
-                txtIL.Text = Format(20 * Math.Log(Format(((CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1))), "0.0000000")), 10), "0.00")
-                txtCpl.Text = Format(20 * Math.Log(Format(((CDbl(DY22) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(4, I - 1))), "0.0000000")), 10), "0.00")
+                txtIL.Text = Format(20 * Math.Log(Format((CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1))), "0.0000000"), 10), "0.00")
+                txtCpl.Text = Format(20 * Math.Log(Format((CDbl(DY22) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(4, I - 1))), "0.0000000"), 10), "0.00")
             End If
 
         End If

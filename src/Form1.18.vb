@@ -77,7 +77,7 @@ Partial Public Class Form1
 
         FreqBar2.Maximum = CInt(SParray(0, I - 1))
         FreqBar2.Minimum = CInt(SParray(0, 0))
-        CplStartFreq.Text = CInt(Mid(selSize.Text, 8, 4))
+        CplStartFreq.Text = Mid(selSize.Text, 8, 4)
         ' The centre frequency may equal the text already shown, which raises no TextChanged.
         selFreq2_TextChanged(sender, e)
     End Sub

@@ -7,6 +7,8 @@
 Public Module Program
     Public DataFolder As String
     Public Outbox As String
+    ''' <summary>The title and part number the main form showed once it had loaded.</summary>
+    Public StartTitle, StartPart As String
     Private main As IxriVel.Form1
 
     Public Function App() As IxriVel.Form1
@@ -27,6 +29,7 @@ Public Module Program
         Do Until Ui(Function() main.ObjConnection IsNot Nothing)
             Thread.Sleep(100)
         Loop
+        StartTitle = Ui(Function() main.Text) : StartPart = Ui(Function() main.FENVINIXPartNumber.Text)
         Return main
     End Function
 

@@ -1,0 +1,112 @@
+''' <summary>
+''' Couplers and Low Pass Filters: a part's curves in pane 1 and its readouts at a frequency.
+''' Expected values come from the shipped scripts (linear magnitudes, shown as 20*log10).
+''' </summary>
+Public Class CouplerTests
+
+    Private Shared Function Db(ByVal linear As Double) As Double
+        Return 20 * Math.Log10(linear)
+    End Function
+
+    <Fact>
+    Public Sub ThreeDBCouplerPartDrawsItsCurvesAndReadsAtItsCentre()
+        Dim f As IxriVel.Form1 = App()
+        Ui(Sub() f.DBToolStripMenuItem.PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = "CH0603A1900B")
+        ' IxriVeldb.sql at 1900 MHz: S11 0.03, S12 0.69914, S21 0.67171, S22 0.04 (row 10 of 21).
+        Assert.Equal("1900", Ui(Function() f.selFreq2.Text))
+        Assert.Equal(950, Ui(Function() f.FreqBar2.Minimum))
+        Assert.Equal(2850, Ui(Function() f.FreqBar2.Maximum))
+        Dim expected() As Double = {Db(0.69914), Db(0.67171), Db(0.03), Db(0.04)}
+        For s As Integer = 3 To 6
+            Dim i As Integer = s
+            Assert.True(Ui(Function() f.PictureBox1.Series(i).Visible))
+            Assert.Equal(950.0, Ui(Function() f.PictureBox1.Series(i).XValues.Minimum))
+            Assert.Equal(2850.0, Ui(Function() f.PictureBox1.Series(i).XValues.Maximum))
+            Assert.Equal(1900.0, Ui(Function() f.PictureBox1.Series(i).XValues.Value(10)))
+            Assert.Equal(expected(s - 3), Ui(Function() f.PictureBox1.Series(i).YValues.Value(10)), 6)
+        Next
+        ' The 3dB form: return loss S22, isolation S11, insertion losses S12 and S21.
+        Assert.Equal("-27.96", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("-30.46", Ui(Function() f.txtIL.Text))
+        Assert.Equal("-3.11", Ui(Function() f.txtRL.Text))
+        Assert.Equal("-3.46", Ui(Function() f.txtIs.Text))
+    End Sub
+
+    <Fact>
+    Public Sub HighDirectivityStepsMoveTheFrequencyAndTheOrderCode()
+        Dim f As IxriVel.Form1 = App()
+        Ui(Sub() f.HighDirectivityToolStripMenuItem.PerformClick())
+        Assert.Equal("FENVINIX Component Simulator: Couplers", Ui(Function() f.Text))
+        Ui(Sub() f.selSize.SelectedItem = "CP0603A2400B")
+        ' IxriVelCpl.sql at 2400 MHz: S11 0.05, S12 0.97294, S21 0.1778, S22 0.008.
+        Assert.Equal(Db(0.97294), Ui(Function() f.PictureBox1.Series(3).YValues.Value(10)), 6)
+        Assert.Equal(Db(0.1778), Ui(Function() f.PictureBox1.Series(4).YValues.Value(10)), 6)
+        Assert.Equal(Db(0.008), Ui(Function() f.PictureBox1.Series(5).YValues.Value(10)), 6)
+        Assert.Equal(Db(0.05), Ui(Function() f.PictureBox1.Series(6).YValues.Value(10)), 6)
+        Assert.Equal("-15.00", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("-0.24", Ui(Function() f.txtIL.Text))
+        Assert.Equal("-26.02", Ui(Function() f.txtRL.Text))
+        Assert.Equal("-41.94", Ui(Function() f.txtIs.Text))
+        Assert.Equal("-26.94", Ui(Function() f.txtDir.Text))
+        Assert.Equal("CP0603A2400B", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+        Ui(Sub() f.radTerm1.Checked = True)
+        Assert.Equal("CP0603A2400BLTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+
+        ' >> < << > step +10, -1, -10, +1; isolation at 2410 interpolates 0.00804 at 2520.
+        Ui(Sub() f.Button6.PerformClick())
+        Assert.Equal("2410", Ui(Function() f.selFreq2.Text))
+        Assert.Equal(2410.0, Ui(Function() f.CursorTool1.XValue))
+        Assert.Equal("-41.93", Ui(Function() f.txtIs.Text))
+        Assert.Equal("-26.93", Ui(Function() f.txtDir.Text))
+        Assert.Equal("CP0603A2410BLTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+        Ui(Sub() f.Button7.PerformClick())
+        Assert.Equal("2409", Ui(Function() f.selFreq2.Text))
+        Ui(Sub() f.Button5.PerformClick())
+        Assert.Equal("2399", Ui(Function() f.selFreq2.Text))
+        Ui(Sub() f.Button8.PerformClick())
+        Assert.Equal("2400", Ui(Function() f.selFreq2.Text))
+        Ui(Sub() f.radTerm2.Checked = True)
+        Assert.Equal("CP0603A2400BNTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+    End Sub
+
+    <Fact>
+    Public Sub LowPassFilterReadsItsAttenuationAtTwiceAndThriceTheFrequency()
+        Dim f As IxriVel.Form1 = App()
+        Ui(Sub() f.FiltersToolStripMenuItem.PerformClick())
+        Assert.Equal("FENVINIX Component Simulator: Low Pass Filter", Ui(Function() f.Text))
+        Ui(Sub() f.selSize.SelectedItem = "LP0805A0900B")
+        ' IxriVelLPF.sql: 60 points, 50 to 3000 MHz; S11 0.08182 and S21 0.96802 at 900 (row 17).
+        Assert.Equal(3000, Ui(Function() f.FreqBar2.Maximum))
+        Assert.Equal(Db(0.08182), Ui(Function() f.PictureBox1.Series(3).YValues.Value(17)), 6)
+        Assert.Equal(Db(0.96802), Ui(Function() f.PictureBox1.Series(5).YValues.Value(17)), 6)
+        Assert.False(Ui(Function() f.PictureBox1.Series(4).Visible))
+        Assert.False(Ui(Function() f.PictureBox1.Series(6).Visible))
+        ' 2f = 1800: S21 at 1800 and 1850 (0.03423, 0.02937); 3f = 2700: 2700 and 2750 (0.01941).
+        Assert.Equal("0.03", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("0.02", Ui(Function() f.txtIL.Text))
+        ' < to 899: 2f = 1798 takes 1750 and 1800 (0.04119, 0.03423).
+        Ui(Sub() f.Button7.PerformClick())
+        Assert.Equal("899", Ui(Function() f.selFreq2.Text))
+        Assert.Equal("0.04", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("0.02", Ui(Function() f.txtIL.Text))
+    End Sub
+
+    <Fact>
+    Public Sub FrequencyPastTheSliderLeavesTheReadouts()
+        Dim f As IxriVel.Form1 = App()
+        Ui(Sub() f.HighDirectivityToolStripMenuItem.PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = "CP0805A0900B")
+        ' 1345 lies between 1305 and 1350 (S21 0.07604 to 0.07071, S22 0.01124 to 0.012).
+        Ui(Sub() f.selFreq2.Text = "1345")
+        Dim before() As String = Ui(Function() New String() {f.txtCpl.Text, f.txtIL.Text, f.txtRL.Text, f.txtIs.Text, f.FENVINIXPartNumberFINAL.Text})
+        Assert.Equal(New String() {"-22.94", "-0.13", "-22.56", "-38.48", "CP0805A1345B"}, before)
+        ' >> would pass the slider's end at 1350; a typed 5000 lies outside it.
+        Ui(Sub() f.Button6.PerformClick())
+        Assert.Equal("1345", Ui(Function() f.selFreq2.Text))
+        Ui(Sub() f.selFreq2.Text = "5000")
+        Assert.Equal(1345, Ui(Function() f.FreqBar2.Value))
+        Assert.Equal(before, Ui(Function() New String() {f.txtCpl.Text, f.txtIL.Text, f.txtRL.Text, f.txtIs.Text, f.FENVINIXPartNumberFINAL.Text}))
+    End Sub
+
+End Class

@@ -25,7 +25,7 @@ Partial Public Class Form1
     ''' Public fields like this one can be written from anywhere in the program with no range check.
     ''' Every reader must cope with whatever value was stored last.
     ''' </summary>
-    Public graph1Power As Double
+    Public graph1Power As Double = 1
     ''' <summary>
     ''' The OleDbCommand fields here are Nothing until created. Each needs its Connection set to an
     ''' open OleDbConnection before any Execute call, or the call throws InvalidOperationException.

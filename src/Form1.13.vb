@@ -61,7 +61,7 @@ Partial Public Class Form1
 
         ' The form caption selects the product family. These are exact string matches, so any
         ' change to the caption text sends every family to the default format.
-        If Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - LGA" Then
+        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Then
             handled = True
             Dim chipValue As String
             ' There is no Case Else. For any other size chipValue stays Nothing, which & joins as
@@ -83,7 +83,7 @@ Partial Public Class Form1
             Me.radTerm1.Checked = True
             Me.radTerm1.Enabled = True
         End If
-        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
+        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" And Me.radTol1.Checked Then
             handled = True
             Dim chipValue As String
             Select Case Me.selSize.Text
@@ -93,14 +93,13 @@ Partial Public Class Form1
                     chipValue = "W3L1"
             End Select
 
-            ' In the IDC and LICC families this checks radTol1 again even when the handler runs
-            ' because radTol1 was cleared.
+            ' IDC has this one tolerance, so checking it also checks termination 1.
             Me.radTol1.Checked = True
             Me.radTerm1.Checked = True
             Me.FENVINIXPartNumber.Text = chipValue & Mid(Me.selVoltage.Text, 1, 1) & Mid(Me.selTemp.Text, 1, 1) & Mid(Me.selCap.Text, 1, 3)
             Me.FENVINIXPartNumberFINAL.Text = chipValue & Mid(Me.selVoltage.Text, 1, 1) & Mid(Me.selTemp.Text, 1, 1) & Mid(Me.selCap.Text, 1, 3) + "MAT"
         End If
-        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" Then
+        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" And Me.radTol1.Checked Then
             handled = True
             Dim chipSize As String
             chipSize = Me.selSize.Text

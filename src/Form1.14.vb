@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub radTerm1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radTerm1.CheckedChanged
         'FENVINIX Part Number Generator
-        If Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - LGA" Or Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - IDC" Then Exit Sub
+        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Or Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - IDC" Then Exit Sub
 
 
         curTerm = radTerm1.Text
@@ -105,6 +105,8 @@ Partial Public Class Form1
         If radPack1.Checked = True Then xTerm = xTerm & "TR"
 
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
+            ' A clear, by another choice or another family's command, stays a clear.
+            If radTerm1.Checked = False Then Exit Sub
             Dim curlicc1 As String
             ' Sizes other than 0508 and 0612 leave curlicc1 as Nothing, so the number starts
             ' directly with the voltage character.
@@ -115,9 +117,7 @@ Partial Public Class Form1
                     curlicc1 = "W3L1"
             End Select
 
-            ' Assigning True to an already checked radTerm1 raises no CheckedChanged. If this
-            ' handler ran because radTerm1 was being unchecked, this line re-checks it and the
-            ' handler runs again.
+            ' Assigning True to an already checked radTerm1 raises no CheckedChanged.
             radTol1.Checked = True
             radTerm1.Checked = True
             FENVINIXPartNumber.Text = curlicc1 & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)

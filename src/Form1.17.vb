@@ -483,8 +483,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Switches to the LICC family. Unlike the LGA and IDC commands, it does not set the tolerance,
-    ''' termination or packaging texts, so those keep whatever an earlier command left.
+    ''' Switches to the LICC family, with its K and M tolerances, T termination and packaging texts.
     ''' </summary>
     Private Sub LICCRoHSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LICCRoHSToolStripMenuItem.Click
         ResetVals()
@@ -531,6 +530,17 @@ Partial Public Class Form1
             selSize.Items.Insert(i, odr.Item("Sval").ToString)
             i = i + 1
         End While
+
+        ' Tolerances K and M (the K/M letter of its order codes), termination T and two reels.
+        ProductSelectionToolStripMenuItem_Click(sender, e)
+        radTol1.Text = "K = +-10%" : radTol2.Text = "M = +-20%"
+        radTol1.Visible = True : radTol2.Visible = True
+        radTol1.Enabled = True : radTol2.Enabled = True
+        GroupBox7.Visible = True : Label10.Visible = True
+        Label25.Text = "Termination" : Label26.Text = "Packaging / Thickness"
+        radTerm1.Text = "T = Plated Ni and Sn" : radTerm1.Visible = True : radTerm1.Enabled = True
+        radPack1.Text = "2 = 7"" Reel / S=0.55mm max" : radPack2.Text = "4 = 13"" Reel / S=0.55mm max"
+        radPack2.Visible = True : radPack3.Visible = False : radPack4.Visible = False
 
         radTol1.Checked = False
         radTol2.Checked = False

@@ -111,6 +111,9 @@ Partial Public Class Form1
 
         Label11.Text = "Inductance (nH)"
         selTemp.Visible = False : selVoltage.Visible = False : Label18.Visible = False : Label8.Visible = False
+        ' The value's size and band (selCap) show the tolerances that apply.
+        radTol4.Visible = False : radTol5.Visible = False : radTol6.Visible = False
+        radTol8.Visible = False : radTol9.Visible = False
         radTol3.Text = "A = +-0.05 nH" : radTol4.Text = "B = +-0.1 nH"
         radTol5.Text = "C = +-0.2 nH" : radTol6.Text = "D = +-0.5 nH"
         radTerm2.Text = "S = Nickel / Lead Free Solder Coat"

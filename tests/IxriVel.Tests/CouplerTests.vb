@@ -2,6 +2,7 @@
 ''' Couplers and Low Pass Filters: a part's curves in pane 1 and its readouts at a frequency.
 ''' Expected values come from the shipped scripts (linear magnitudes, shown as 20*log10).
 ''' </summary>
+<Collection("Program")>
 Public Class CouplerTests
 
     Private Shared Function Db(ByVal linear As Double) As Double

@@ -9,6 +9,7 @@ Imports System.Runtime.Remoting.Proxies
 ''' closing the window. The part is the Accu-P 0603 10pF (06035A100 in IxriVel.sql), with its ESR
 ''' drawn on pane 1.
 ''' </summary>
+<Collection("Program")>
 Public Class OutputTests
 
     Private Shared Function ChoosePart() As IxriVel.Form1
@@ -17,6 +18,8 @@ Public Class OutputTests
         Ui(Sub() f.selSize.SelectedItem = "0603")
         Ui(Sub() f.selCap.SelectedItem = "100 = 10pF")
         Ui(Sub() f.selTemp.SelectedIndex = 0)
+        ' A family's command leaves the last item selected, so another item comes first.
+        Ui(Sub() f.View1.SelectedItem = "Q vs FREQ (x,y)")
         Ui(Sub() f.View1.SelectedItem = "ESR vs FREQ (x,y)")
         Return f
     End Function
@@ -169,6 +172,9 @@ Public Class OutputTests
     Public Sub DraggingTheCursorOnPane1ReadsThePartAtThatFrequency()
         Dim f As IxriVel.Form1 = ChoosePart()
         Dim chart As Steema.TeeChart.TChart = f.PictureBox1
+        ' Pane 3's ESR view sets the slider to the part's frequencies; pane 1's leaves it.
+        Ui(Sub() f.View3.SelectedItem = "Q vs FREQ (x,y)")
+        Ui(Sub() f.View3.SelectedItem = "ESR vs FREQ (x,y)")
         ' The chart lays out its plot area when it paints; the frequency box starts from 0 so that
         ' only the drag can show 50.
         Ui(Sub() chart.Refresh())

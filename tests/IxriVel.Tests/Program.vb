@@ -10,6 +10,7 @@ Public Module Program
     ''' <summary>The title and part number the main form showed once it had loaded.</summary>
     Public StartTitle, StartPart As String
     Private main As IxriVel.Form1
+    Private starter As Thread
 
     Public Function App() As IxriVel.Form1
         If main IsNot Nothing Then Return main
@@ -22,7 +23,7 @@ Public Module Program
         Next
         Environment.SetEnvironmentVariable("FENVINIX_DATAFILES", DataFolder)
         Environment.SetEnvironmentVariable("OUTLOOK_OUTBOX", Outbox)
-        Dim starter As New Thread(Sub() IxriVel.My.MyProject.Application.Run(New String() {}))
+        starter = New Thread(Sub() IxriVel.My.MyProject.Application.Run(New String() {}))
         starter.SetApartmentState(ApartmentState.STA) : starter.IsBackground = True : starter.Start()
         main = CType(WaitFor(Function(f) TypeOf f Is IxriVel.Form1), IxriVel.Form1)
         ' Form1_Load has run once it has opened its connection.
@@ -58,4 +59,27 @@ Public Module Program
     Public Function Start(ByVal act As Action) As IAsyncResult
         Return App().BeginInvoke(act)
     End Function
+    ''' <summary>Closes the main form, which ends the program, as File > Close Application does.</summary>
+    Public Sub Quit()
+        If main Is Nothing Then Return
+        Ui(Sub() main.Close())
+        starter.Join(TimeSpan.FromSeconds(30))
+    End Sub
 End Module
+
+''' <summary>
+''' Every test class shares the one running program; it is closed after the last of them, so the
+''' run does not end with the program's thread still in its message loop.
+''' </summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramEnd)
+End Class
+
+Public Class ProgramEnd
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Quit()
+    End Sub
+End Class

@@ -4,6 +4,7 @@ Imports System.Data.Common
 ''' Request Sample: the shipping form opens on the saved record (ShipData.sql) and the chosen part,
 ''' and Submit replaces the record and mails the request.
 ''' </summary>
+<Collection("Program")>
 Public Class RequestSampleTests
 
     Private Shared Function Fields(ByVal r As IxriVel.RequestAddress) As String()

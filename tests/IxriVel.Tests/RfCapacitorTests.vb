@@ -4,6 +4,7 @@
 ''' values come from src/Datafiles/IxriVel.sql, IxriVelSQ.sql and IxriVelU.sql with the program's
 ''' own ESR, Q, |Z| and current formulas (selTemp_SelectedIndexChanged, GetESR, GetSP).
 ''' </summary>
+<Collection("Program")>
 Public Class RfCapacitorTests
 
     ''' <summary>Clicks the family's menu item, then picks size, value and dielectric; the first voltage follows.</summary>

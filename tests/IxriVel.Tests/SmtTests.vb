@@ -3,6 +3,7 @@
 ''' termination, the ESR chart from the part's per-frequency rows and the readouts in nF.
 ''' Expected values come from src/Datafiles/IxriVelSMT.sql (tblSweep, tblSParam, FENVINIX_Caps).
 ''' </summary>
+<Collection("Program")>
 Public Class SmtTests
 
     ''' <summary>Clicks Capacitor > SMT, then picks size, value and dielectric; the first voltage follows.</summary>

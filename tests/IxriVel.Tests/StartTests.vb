@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The program started as its users start it: the main form loads and opens its database.
 ''' </summary>
+<Collection("Program")>
 Public Class StartTests
 
     <Fact>

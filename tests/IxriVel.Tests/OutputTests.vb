@@ -13,11 +13,7 @@ Imports System.Runtime.Remoting.Proxies
 Public Class OutputTests
 
     Private Shared Function ChoosePart() As IxriVel.Form1
-        Dim f As IxriVel.Form1 = App()
-        Ui(Sub() f.AccuPToolStripMenuItem1.PerformClick())
-        Ui(Sub() f.selSize.SelectedItem = "0603")
-        Ui(Sub() f.selCap.SelectedItem = "100 = 10pF")
-        Ui(Sub() f.selTemp.SelectedIndex = 0)
+        Dim f As IxriVel.Form1 = Pick(Function(x) x.AccuPToolStripMenuItem1, "0603", "100 = 10pF", "A = NP0")
         ' A family's command leaves the last item selected, so another item comes first.
         Ui(Sub() f.View1.SelectedItem = "Q vs FREQ (x,y)")
         Ui(Sub() f.View1.SelectedItem = "ESR vs FREQ (x,y)")

@@ -34,6 +34,16 @@ Public Module Program
         Return main
     End Function
 
+    ''' <summary>Clicks a family's menu item, then picks size, value and dielectric; the first voltage follows.</summary>
+    Public Function Pick(ByVal menu As Func(Of IxriVel.Form1, ToolStripMenuItem), ByVal size As String, ByVal cap As String, ByVal temp As String) As IxriVel.Form1
+        Dim f As IxriVel.Form1 = App()
+        Ui(Sub() menu(f).PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = size)
+        Ui(Sub() f.selCap.SelectedItem = cap)
+        Ui(Sub() f.selTemp.SelectedItem = temp)
+        Return f
+    End Function
+
     ''' <summary>Runs a step on the program's thread, as a user's click would.</summary>
     Public Sub Ui(ByVal act As Action)
         App().Invoke(act)

@@ -7,16 +7,6 @@
 <Collection("Program")>
 Public Class RfCapacitorTests
 
-    ''' <summary>Clicks the family's menu item, then picks size, value and dielectric; the first voltage follows.</summary>
-    Private Shared Function Pick(ByVal menu As Func(Of IxriVel.Form1, ToolStripMenuItem), ByVal size As String, ByVal cap As String, ByVal temp As String) As IxriVel.Form1
-        Dim f As IxriVel.Form1 = App()
-        Ui(Sub() menu(f).PerformClick())
-        Ui(Sub() f.selSize.SelectedItem = size)
-        Ui(Sub() f.selCap.SelectedItem = cap)
-        Ui(Sub() f.selTemp.SelectedItem = temp)
-        Return f
-    End Function
-
     <Fact>
     Public Sub AccuPChainGivesPartSrfAndOrderCodeWithB()
         Dim f = Pick(Function(x) x.AccuPToolStripMenuItem1, "0603", "100 = 10pF", "A = NP0")

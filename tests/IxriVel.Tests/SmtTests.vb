@@ -6,19 +6,9 @@
 <Collection("Program")>
 Public Class SmtTests
 
-    ''' <summary>Clicks Capacitor > SMT, then picks size, value and dielectric; the first voltage follows.</summary>
-    Private Shared Function Pick(ByVal size As String, ByVal cap As String, ByVal temp As String) As IxriVel.Form1
-        Dim f As IxriVel.Form1 = App()
-        Ui(Sub() f.SMTToolStripMenuItem.PerformClick())
-        Ui(Sub() f.selSize.SelectedItem = size)
-        Ui(Sub() f.selCap.SelectedItem = cap)
-        Ui(Sub() f.selTemp.SelectedItem = temp)
-        Return f
-    End Function
-
     <Fact>
     Public Sub ChainGivesKPartAndOrderCodeWithTol12AndTerm5()
-        Dim f = Pick("0805", "102 = 1000pF", "C = X7R")
+        Dim f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "102 = 1000pF", "C = X7R")
         Assert.Equal("FENVINIX Component Simulator: Surface Mount Series Capacitors", Ui(Function() f.Text))
         Assert.Equal("5 = 50V", Ui(Function() f.selVoltage.Text))
         Assert.Equal("08055C102K", Ui(Function() f.FENVINIXPartNumber.Text))
@@ -39,7 +29,7 @@ Public Class SmtTests
 
     <Fact>
     Public Sub EsrOutputIsDrawnFromThePerFrequencyRows()
-        Dim f = Pick("0805", "102 = 1000pF", "D = X5R")
+        Dim f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "102 = 1000pF", "D = X5R")
         Assert.Equal("08055D102K", Ui(Function() f.FENVINIXPartNumber.Text))
         ' An S-parameter part, but this family has no current column.
         Assert.Contains("S11/S22 vs FREQ (smith)", Ui(Function() f.View2.Items.Cast(Of Object)().ToArray()))
@@ -62,7 +52,7 @@ Public Class SmtTests
 
     <Fact>
     Public Sub ReadoutsAtAFrequencyShowTheCapacitanceInNf()
-        Dim f = Pick("0805", "102 = 1000pF", "D = X5R")
+        Dim f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "102 = 1000pF", "D = X5R")
         Ui(Sub() f.View3.SelectedItem = "Q vs FREQ (x,y)")
         Ui(Sub() f.selFREQ.Text = "42")
 

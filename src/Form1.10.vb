@@ -185,21 +185,6 @@ Partial Public Class Form1
             End If
         End If
 
-        ' Each view with an output chosen is redrawn by calling its handler directly. This runs
-        ' before ESRarray is reloaded below.
-        If View1.Text <> "Select Output" Then
-            View1_SelectedIndexChanged(View1, e)
-        End If
-        If View2.Text <> "Select Output" Then
-            View2_SelectedIndexChanged(View2, e)
-        End If
-        If View3.Text <> "Select Output" Then
-            View3_SelectedIndexChanged(View3, e)
-        End If
-        If View4.Text <> "Select Output" Then
-            View4_SelectedIndexChanged(View4, e)
-        End If
-
         If Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Then
 
             ESRdata = New OleDb.OleDbCommand("SELECT " & _
@@ -405,6 +390,36 @@ Partial Public Class Form1
                 View3.Items.Add("Impedance vs FREQ (x,y)")
             End If
 
+            'Power Rating ------------>>>>>>>>>>>>>>>>>>>>>>>>>>>
+
+            'This table is subject to changes in future versions of this script
+            Select Case selSize.Text
+                ' A size not listed keeps vWatt from the previous selection.
+                Case "SQCA"
+                    vWatt = 1.55
+                Case "SQCB"
+                    vWatt = 3
+                Case "1210"
+                    vWatt = 3
+                Case "SQCS"
+                    vWatt = 1.5
+                Case "0603"
+                    vWatt = 1.5
+                Case "SQCF"
+                    vWatt = 2.2
+                Case "0805"
+                    vWatt = 2.2
+                Case "0402"
+                    vWatt = 0.75
+                Case "0201"
+                    vWatt = 0.4
+            End Select
+
+            ' This takes the characters from position 5 up to but not including the last one,
+            ' times 5, so "abcd20V" gives 100. Text shorter than 6 characters throws, either
+            ' in Mid or when converting an empty string.
+            wVolt = Mid(selVoltage.Text, 5, Len(selVoltage.Text) - 5) * 5
+
             If Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Then
                 While dbrT.Read()
                     ' Rows with a blank Mhz are skipped without advancing i, so the stored points
@@ -415,6 +430,11 @@ Partial Public Class Form1
                         ESRarray(2, i) = ind
                         ESRarray(3, i) = IIf(dbrT("Qval").ToString & "" > "", dbrT("Qval").ToString, 0)
                         ESRarray(5, i) = IIf(dbrT("Impval").ToString & "" > "", dbrT("Impval").ToString, 0)
+                        If (0.707 * wVolt / ESRarray(5, i)) > Math.Sqrt(vWatt / ESRarray(1, i)) Then
+                            ESRarray(4, i) = Math.Sqrt(vWatt / ESRarray(1, i))
+                        Else
+                            ESRarray(4, i) = (0.707 * wVolt / ESRarray(5, i))
+                        End If
                         i = i + 1
                     End If
                 End While
@@ -438,36 +458,6 @@ Partial Public Class Form1
 
                 ' Q = 1/(2π·c·ctemp·ESR·1e-6).
                 ESRarray(3, i) = 1 / (6.2832 * c * ctemp * ESRarray(1, i) * (10 ^ -6))
-                'Power Rating ------------>>>>>>>>>>>>>>>>>>>>>>>>>>>
-
-                'This table is subject to changes in future versions of this script
-                Select Case selSize.Text
-                    ' A size not listed keeps vWatt from the previous selection.
-                    Case "SQCA"
-                        vWatt = 1.55
-                    Case "SQCB"
-                        vWatt = 3
-                    Case "1210"
-                        vWatt = 3
-                    Case "SQCS"
-                        vWatt = 1.5
-                    Case "0603"
-                        vWatt = 1.5
-                    Case "SQCF"
-                        vWatt = 2.2
-                    Case "0805"
-                        vWatt = 2.2
-                    Case "0402"
-                        vWatt = 0.75
-                    Case "0201"
-                        vWatt = 0.4
-                End Select
-
-                ' This takes the characters from position 5 up to but not including the last one,
-                ' times 5, so "abcd20V" gives 100. Text shorter than 6 characters throws, either
-                ' in Mid or when converting an empty string.
-                wVolt = Mid(selVoltage.Text, 5, Len(selVoltage.Text) - 5) * 5
-
                 cfreq = c
                 ' cCap is fixed at the first point's adjusted capacitance. The loop's reactance
                 ' reuses it, while Q uses ctemp recomputed at each frequency.
@@ -562,6 +552,21 @@ Partial Public Class Form1
         End While
 
         SPdata.Dispose()
+
+        ' Each view with an output chosen is redrawn for the new part: the lists above were
+        ' rebuilt, so its output is chosen again, which runs its handler.
+        If View1.Text <> "Select Output" Then
+            View1.SelectedItem = View1.Text
+        End If
+        If View2.Text <> "Select Output" Then
+            View2.SelectedItem = View2.Text
+        End If
+        If View3.Text <> "Select Output" Then
+            View3.SelectedItem = View3.Text
+        End If
+        If View4.Text <> "Select Output" Then
+            View4_SelectedIndexChanged(View4, e)
+        End If
 
         'Hyper Links
         HPdata = New OleDb.OleDbCommand("SELECT " & _

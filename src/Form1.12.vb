@@ -295,9 +295,9 @@ Partial Public Class Form1
         I = 0
 
         Do Until I > 5000
-            ' Finds the first table frequency strictly above curFreq. An exact match therefore
-            ' becomes the lower point I-1 and returns its own value.
-            If ESRarray(0, I) > curFreq Then GoTo L2
+            ' Finds the first table frequency above curFreq, or equal to it past the first point, so
+            ' an exact match returns its own value, the last point's too.
+            If ESRarray(0, I) > curFreq Or (I > 0 And ESRarray(0, I) = curFreq) Then GoTo L2
             I = I + 1
         Loop
         I = I + 1
@@ -396,7 +396,7 @@ L4:
         I = 0
 
         Do Until I > 499
-            If SParray(0, I) > curFreq Then GoTo L2
+            If SParray(0, I) > curFreq Or (I > 0 And SParray(0, I) = curFreq) Then GoTo L2
             I = I + 1
         Loop
         I = I + 1
@@ -415,7 +415,7 @@ L2:
             Dim Do2 As Integer
             Do2 = 0
             Do Until Do2 > 5000
-                If ESRarray(0, Do2) > curFreq Then GoTo L4
+                If ESRarray(0, Do2) > curFreq Or (Do2 > 0 And ESRarray(0, Do2) = curFreq) Then GoTo L4
 
                 Do2 = Do2 + 1
             Loop

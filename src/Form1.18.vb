@@ -116,8 +116,12 @@ err_handler:
 EndChanged:
     End Sub
 
+    ''' <summary>
+    ''' A chosen part's centre frequency moves the readouts there; the set-up's default before a part
+    ''' is chosen reads nothing.
+    ''' </summary>
     Private Sub CplStartFreq_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CplStartFreq.TextChanged
-        selFreq2.Text = CplStartFreq.Text
+        If selSize.Text & "" > "" Then selFreq2.Text = CplStartFreq.Text
     End Sub
 
     ''' <summary>

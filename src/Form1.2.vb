@@ -2,14 +2,16 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Blanks the readouts a previous part left in the Simulated Data and coupler result boxes.
-    ''' The selections, the part number and its SRF lookup stay, so running it twice in a row
-    ''' changes nothing more.
+    ''' Blanks the readouts a previous part left in the Simulated Data and coupler result boxes, and
+    ''' the frequency they were read at, so the next view's frequency reads the new part. The
+    ''' selections, the part number and its SRF lookup stay, so running it twice in a row changes
+    ''' nothing more.
     ''' </summary>
     Private Sub ResetVals()
         EffCapval.Text = "" : TextBox5.Text = "" : TextBox6.Text = "" : TextBox7.Text = ""
         CurS11.Text = "" : CurS12.Text = "" : CurS21.Text = "" : CurS22.Text = "" : CurQ.Text = "" : CurESR.Text = ""
         txtCpl.Text = "" : txtIL.Text = "" : txtRL.Text = "" : txtIs.Text = "" : txtDir.Text = ""
+        selFREQ.Text = ""
     End Sub
 
     ''' <summary>
@@ -119,6 +121,11 @@ Partial Public Class Form1
         radTerm2.Text = "S = Nickel / Lead Free Solder Coat"
         radTerm3.Visible = False
         CurQ.Visible = True : Label24.Visible = True : Label5.Text = "L" : Label29.Text = "nH"
+        ' Only Q, L, S11 and S12 are read for an inductor: the capacitor readouts are hidden.
+        Label2.Visible = False : EffCapval.Visible = False : Label14.Visible = False
+        Label3.Visible = False : TextBox5.Visible = False : Label19.Visible = False
+        Label4.Visible = False : TextBox6.Visible = False : Label15.Visible = False
+        Label21.Visible = False : CurS21.Visible = False : ImaxUnits.Visible = False
 
         Dim views() As String = {"L vs FREQ (x,y)", "Q vs FREQ (x,y)", "S11/S22 vs FREQ (smith)", "S12/21 vs FREQ (smith)", "S11/S22 vs FREQ (x,y)", "S12/S21 vs FREQ (x,y)"}
         View1.Items.Clear() : View2.Items.Clear() : View3.Items.Clear()

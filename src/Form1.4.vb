@@ -565,6 +565,16 @@ begin_here:
 ' uses 100000, and below 0.001 stays 1.
 Scale_Slider:
         'THE CODE FOR SCALING THE SLIDE BOXES IN
+        ' As in pane 1, a Smith view leaves series 2 empty, so it is refilled from SParray rows 0
+        ' and 1 for the slider range below.
+        If PictureBox3.Series(0).Visible = True Then
+            Dim g As Integer = 0
+            PictureBox3.Series(2).Clear()
+            Do While SParray(0, g) <> Nothing
+                PictureBox3.Series(2).Add(SParray(0, g), SParray(1, g))
+                g = g + 1
+            Loop
+        End If
         Dim MaxFreqValue As Double = PictureBox3.Series(2).XValues.Maximum
         graph1Power = 1
         If MaxFreqValue < 1 Then

@@ -403,8 +403,7 @@ AllX:   Me.CursorTool1.Active = True
         End If
 
 
-' The AllX path falls through to here and exits, so the axis scaling and slider setup after FM11
-' run only for views 0, 1, 4, 5 and 6, and for any frequency maximum below 0.001.
+' The AllX path shows Series 2 here and goes on to the axis scaling and slider setup after FM11.
 FM7:
 
         Me.PictureBox1.Series(0).Visible = False
@@ -414,7 +413,6 @@ FM7:
         Me.PictureBox1.Series(2).Visible = True
         Me.PictureBox1.Axes.Left.Visible = True
 
-        Exit Sub
 
 ' The S-parameter views bind Series 1 to the ESR query, and the axes are then sized from Series 2.
 FM11:
@@ -525,6 +523,18 @@ FM11:
         Me.PictureBox1.Axes.Bottom.Minimum = Me.PictureBox1.Series(2).XValues.Minimum - 10
         Me.PictureBox1.Axes.Bottom.Maximum = Me.PictureBox1.Series(2).XValues.Maximum + 1000
 
+        ' Series 0 is visible only for vGID 0 and 1. Series 2 is hidden then but is refilled from
+        ' SParray rows 0 and 1 so the slider range below has frequencies.
+        If Me.PictureBox1.Series(0).Visible = True Then
+            Dim i3 As Integer = 0
+            Me.PictureBox1.Series(2).Clear()
+            Do While Me.SParray(0, i3) <> Nothing
+
+                Me.PictureBox1.Series(2).Add(Me.SParray(0, i3), Me.SParray(1, i3))
+                i3 = i3 + 1
+
+            Loop
+        End If
         ' The TrackBar holds integers only, so frequencies are scaled by graph1Power: a maximum of
         ' 1 or more gives 1, [0.1, 1) gives 1000, [0.01, 0.1) gives 10000, and [0.001, 0.01) gives
         ' 100000. For example, a maximum of 0.05 becomes 500 slider steps.
@@ -535,7 +545,7 @@ FM11:
             If findGraphMax < 0.1 Then
                 If findGraphMax < 0.01 Then
                     If findGraphMax < 0.001 Then
-                        GoTo FM7
+                        Exit Sub
                     Else
                         Me.graph1Power = 100000
                     End If
@@ -545,18 +555,6 @@ FM11:
             Else
                 Me.graph1Power = 1000
             End If
-        End If
-        ' Series 0 is visible only for vGID 0 and 1. Series 2 is hidden then but is refilled from
-        ' ESRarray rows 0 and 1 so the slider range below has frequencies.
-        If Me.PictureBox1.Series(0).Visible = True Then
-            Dim i3 As Integer = 0
-            Me.PictureBox1.Series(2).Clear()
-            Do While Me.ESRarray(0, i3) <> Nothing
-
-                Me.PictureBox1.Series(2).Add(Me.ESRarray(0, i3), Me.ESRarray(1, i3))
-                i3 = i3 + 1
-
-            Loop
         End If
         ' Maximum is set before Minimum. The TrackBar rejects a Value outside [Minimum, Maximum],
         ' so both limits must be in place before Value is assigned.

@@ -423,6 +423,16 @@ MeNow:
             PictureBox2a.Axes.Bottom.Maximum = PictureBox2a.Series(2).XValues.Maximum + 1000
         End If
 51234:
+        ' As in pane 1, a Smith view leaves series 2 empty, so it is refilled from SParray rows 0
+        ' and 1 for the slider range below.
+        If PictureBox2a.Series(0).Visible = True Then
+            Dim i3 As Integer = 0
+            PictureBox2a.Series(2).Clear()
+            Do While SParray(0, i3) <> 0.0
+                PictureBox2a.Series(2).Add(SParray(0, i3), SParray(1, i3))
+                i3 += 1
+            Loop
+        End If
         ' The trackbar holds only integers, so frequencies are scaled by graph1Power. With
         ' graph1Power 10 and data from 10 to 3000, the bar spans 100 to 30000, starts at 15050 and
         ' shows 1505.

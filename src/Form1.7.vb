@@ -49,6 +49,22 @@ Partial Public Class Form1
         selTolerance.Text = ""
         selCap.Text = ""
 
+        ' No part is chosen yet: none of the previous one's number, choices, links, curves or data
+        ' stay, and tolerances D to M wait until the new family's value enables them.
+        FENVINIXPartNumber.Text = "None Selected"
+        FENVINIXPartNumberFINAL.Text = "None Selected"
+        SRFval.Text = ""
+        curTol = Nothing : curTerm = Nothing : curPack = Nothing
+        SpecHyperlink = Nothing : PadHyperlink = Nothing : S2PHyperlink = Nothing
+        PictureBox2a.Series(0).Clear() : PictureBox2a.Series(1).Clear() : PictureBox2a.Series(2).Clear()
+        radTol6.Enabled = False : radTol7.Enabled = False : radTol8.Enabled = False
+        radTol9.Enabled = False : RadTol10.Enabled = False : RadTol11.Enabled = False
+        Dim i As Integer
+        For i = 0 To 5000
+            ESRarray(0, i) = 0
+            SParray(0, i) = 0
+        Next i
+
     End Sub
 
 

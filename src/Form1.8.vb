@@ -150,8 +150,8 @@ Partial Public Class Form1
                 If ESRresultdataL.Item("FreqVal").ToString & "" > "" Then
                     SParray(0, LocChar) = IIf(ESRresultdataL.Item("FreqVal").ToString & "" > "", ESRresultdataL.Item("FreqVal").ToString, 0)
                     SParray(1, LocChar) = IIf(ESRresultdataL.Item("S11dBval").ToString & "" > "", ESRresultdataL.Item("S11dBval").ToString, 0)
-                    SParray(2, LocChar) = IIf(ESRresultdataL.Item("S11Phaseval").ToString & "" > "", ESRresultdataL.Item("S11Phaseval").ToString, 0)
-                    SParray(3, LocChar) = IIf(ESRresultdataL.Item("S12dBval").ToString & "" > "", ESRresultdataL.Item("S12dBval").ToString, 0)
+                    SParray(2, LocChar) = IIf(ESRresultdataL.Item("S12dBval").ToString & "" > "", ESRresultdataL.Item("S12dBval").ToString, 0)
+                    SParray(3, LocChar) = IIf(ESRresultdataL.Item("S11Phaseval").ToString & "" > "", ESRresultdataL.Item("S11Phaseval").ToString, 0)
                     SParray(4, LocChar) = IIf(ESRresultdataL.Item("S12Phaseval").ToString & "" > "", ESRresultdataL.Item("S12Phaseval").ToString, 0)
                     LocChar += 1
                 End If

@@ -198,8 +198,8 @@ Namespace Steema.TeeChart.Styles
     End Class
 
     ''' <summary>
-    ''' A Smith chart series. The stand-in draws its points as a polyline like the others, with
-    ''' no Smith grid; CircleBackColor and ImagSymbol are kept as set.
+    ''' A Smith chart series. The stand-in draws its points as a polyline scaled to their own
+    ''' range, not to the axes, with no Smith grid; CircleBackColor and ImagSymbol are kept as set.
     ''' </summary>
     Public Class Smith
         Inherits Series

@@ -1,7 +1,8 @@
 ' Stand-in for the Steema TeeChart charting library: the chart control. It keeps its series and
-' tools and paints each visible series as a polyline scaled to its axes, the visible axes with
-' their end values, the Left and Bottom axis captions and the active cursors. There is no
-' legend, no marks, no 3D and no Smith grid.
+' tools and paints each visible series as a polyline scaled to its axes (a Smith series to its own
+' points, as a Smith chart has a circle of its own), the visible axes with their end values, the
+' Left and Bottom axis captions and the active cursors. There is no legend, no marks, no 3D and
+' no Smith grid.
 
 Namespace Steema.TeeChart
 
@@ -96,6 +97,16 @@ Namespace Steema.TeeChart
         End Function
 
         ''' <summary>
+        ''' A linear scale over the values themselves, whatever the axes.
+        ''' </summary>
+        Private Shared Function OwnScale(values As Styles.ValueList) As AxisScale
+            Dim low As Double = values.Minimum
+            Dim high As Double = values.Maximum
+            If low = high Then low -= 1 : high += 1
+            Return New AxisScale With {.Low = low, .High = high}
+        End Function
+
+        ''' <summary>
         ''' The values at the low and high end of a scale, as text (none without a scale).
         ''' </summary>
         Private Shared Function EndLabels(scale As AxisScale) As String()
@@ -152,11 +163,13 @@ Namespace Steema.TeeChart
             If bottomScale Is Nothing Then Return
             g.SetClip(mPlot)
             For Each s As Styles.Series In Series.Items
+                Dim horizontal As AxisScale = bottomScale
                 Dim vertical As AxisScale = If(s.OnRightAxis, rightScale, leftScale)
+                If TypeOf s Is Styles.Smith Then horizontal = OwnScale(s.XValues) : vertical = OwnScale(s.YValues)
                 If Not s.Visible OrElse vertical Is Nothing Then Continue For
                 Dim points As New List(Of PointF)
                 For i As Integer = 0 To s.XValues.Values.Count - 1
-                    Dim x As Single = bottomScale.ToPixel(s.XValues.Values(i), mPlot.Left, mPlot.Right)
+                    Dim x As Single = horizontal.ToPixel(s.XValues.Values(i), mPlot.Left, mPlot.Right)
                     Dim y As Single = vertical.ToPixel(s.YValues.Values(i), mPlot.Bottom, mPlot.Top)
                     If Not Single.IsNaN(x) AndAlso Not Single.IsNaN(y) Then points.Add(New PointF(x, y))
                 Next

@@ -166,10 +166,15 @@ Partial Public Class Form1
         PictureBox3.Series(1).Visible = False
         PictureBox3.Series(2).Visible = False
         ' Automatic is turned off so the fixed Minimum and Maximum hold. The range runs from -60
-        ' dB to 0.1 dB, so a trace at 0 dB stays just inside the plot.
+        ' dB to 0.1 dB, so a trace at 0 dB stays just inside the plot. The dB axes are linear and
+        ' the frequency axes span the part's data, whatever an earlier view left.
         PictureBox1.Axes.Left.Automatic = False
         PictureBox1.Axes.Left.Minimum = -60
         PictureBox1.Axes.Left.Maximum = 0.1
+        PictureBox1.Axes.Left.Logarithmic = False : PictureBox1.Axes.Right.Logarithmic = False
+        PictureBox1.Axes.Bottom.Automatic = True : PictureBox1.Axes.Bottom.Logarithmic = False
+        PictureBox3.Axes.Left.Automatic = True : PictureBox3.Axes.Left.Logarithmic = False
+        PictureBox3.Axes.Bottom.Automatic = True : PictureBox3.Axes.Bottom.Logarithmic = False
         PictureBox1.Axes.Left.Title.Caption = "dB"
         PictureBox1.Axes.Bottom.Title.Caption = "MHz"
         PictureBox3.Axes.Left.Title.Caption = "dB"

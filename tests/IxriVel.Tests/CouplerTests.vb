@@ -1,5 +1,6 @@
 ''' <summary>
-''' Couplers and Low Pass Filters: a part's curves in pane 1 and its readouts at a frequency.
+''' Couplers and Low Pass Filters: a part's curves on linear dB axes in the colours their legend
+''' names, and its readouts at a frequency.
 ''' Expected values come from the shipped scripts (linear magnitudes, shown as 20*log10).
 ''' </summary>
 <Collection("Program")>
@@ -8,6 +9,35 @@ Public Class CouplerTests
     Private Shared Function Db(ByVal linear As Double) As Double
         Return 20 * Math.Log10(linear)
     End Function
+
+    <Fact>
+    Public Sub CurvesLieOnLinearDBAxesOverThePartsWholeRange()
+        ' A capacitor view first leaves pane 1's bottom axis fixed at 10 to 2000 MHz (SQCA1A101's
+        ' 20 to 1000 MHz, padded by 10 and 1000).
+        Dim f = Pick(Function(x) x.AccuLToolStripMenuItem, "SQCA", "101 = 100pF", "A = NP0")
+        Ui(Sub() f.View1.SelectedItem = "S12/S21 vs FREQ (x,y)")
+        Ui(Sub() f.DBToolStripMenuItem.PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = "CH0603A1900B")
+        Dim p1 = Ui(Function() f.PictureBox1.Axes)
+        Dim p3 = Ui(Function() f.PictureBox3.Axes)
+        For Each a As Steema.TeeChart.Axis In {p1.Left, p1.Right, p1.Bottom, p3.Left, p3.Bottom}
+            Assert.False(Ui(Function() a.Logarithmic))
+        Next
+        Assert.True(Ui(Function() p1.Bottom.Automatic AndAlso p3.Bottom.Automatic AndAlso p3.Left.Automatic))
+        ' IxriVeldb.sql, CH0603A1900B: 21 points, 950 to 2850 MHz, -30.5 to -2.6 dB; insertion
+        ' loss (1) in series 3 on the right axis (-12 to 0.001 dB), the others on the left (-60 to 0.1).
+        For s As Integer = 3 To 6
+            Dim axis As Steema.TeeChart.Axis = If(s = 3, p1.Right, p1.Left)
+            Dim i As Integer = s
+            Assert.True(Ui(Function() f.PictureBox1.Series(i).YValues.Minimum >= axis.Minimum AndAlso f.PictureBox1.Series(i).YValues.Maximum <= axis.Maximum))
+        Next
+        For s As Integer = 3 To 4
+            Dim i As Integer = s
+            Assert.True(Ui(Function() f.PictureBox3.Series(i).Visible))
+            Assert.Equal(950.0, Ui(Function() f.PictureBox3.Series(i).XValues.Minimum))
+            Assert.Equal(2850.0, Ui(Function() f.PictureBox3.Series(i).XValues.Maximum))
+        Next
+    End Sub
 
     <Fact>
     Public Sub ThreeDBCouplerPartDrawsItsCurvesAndReadsAtItsCentre()

@@ -78,9 +78,9 @@ Partial Public Class Form1
         Label41.Visible = True
         Label40.Visible = True
         Label39.Visible = True
-        Label38.Text = " ---- Return Loss"
+        Label38.Text = " ---- Insertion Loss (1)"
         Label39.Text = " ---- Isolation"
-        Label41.Text = " ---- Insertion Loss (1)"
+        Label41.Text = " ---- Return Loss"
         Label40.Text = " ---- Insertion Loss (2)"
 
         Label35.Visible = True

@@ -33,12 +33,13 @@ Partial Public Class Form1
     Private Sub LoadCouplerPart(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim SPvalue As OleDb.OleDbDataReader
         Dim I, S As Integer
-        ' Chart series 3 to 6 of PictureBox1, in order, take these SParray rows: the insertion
-        ' loss, coupling, isolation and return loss series as GetSP reads the rows; for filters
-        ' series 5 holds S21, whose marks GetFilterVar shows.
+        ' Chart series 3 to 6 of PictureBox1 (red, violet, blue, green, as the legend names them)
+        ' take these SParray rows: the insertion loss, coupling, isolation and return loss as GetSP
+        ' reads the rows; for 3dB insertion loss (1), isolation, insertion loss (2), return loss;
+        ' for filters S11 in series 4 and S21 in series 5, whose marks GetFilterVar shows.
         Dim rowOf() As Integer = {2, 3, 4, 1}
-        If Me.Text = "FENVINIX Component Simulator: 3dB Couplers" Then rowOf = New Integer() {2, 3, 1, 4}
-        If Me.Text = "FENVINIX Component Simulator: Low Pass Filter" Then rowOf = New Integer() {1, 2, 3, 4}
+        If Me.Text = "FENVINIX Component Simulator: 3dB Couplers" Then rowOf = New Integer() {2, 1, 3, 4}
+        If Me.Text = "FENVINIX Component Simulator: Low Pass Filter" Then rowOf = New Integer() {2, 1, 3, 4}
 
         FENVINIXPartNumber.Text = selSize.Text : FENVINIXPartNumberFINAL.Text = selSize.Text
 

@@ -2317,7 +2317,7 @@ Partial Class Form1
         '
         'FastLine5
         '
-        Me.FastLine5.LinePen.Color = System.Drawing.Color.Green
+        Me.FastLine5.LinePen.Color = System.Drawing.Color.Red
         Me.FastLine5.Marks.Callout.ArrowHead = Steema.TeeChart.Styles.ArrowHeadStyles.None
         Me.FastLine5.Marks.Callout.ArrowHeadSize = 8
         Me.FastLine5.Marks.Callout.Brush.Color = System.Drawing.Color.Black

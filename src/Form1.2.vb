@@ -141,8 +141,8 @@ Partial Public Class Form1
         SelectCouplerFamily("Low Pass Filters", "FENVINIX Component Simulator: Low Pass Filter", "C:\FENVINIX\Datafiles\IxriVelLPF.mdb", sender, e)
         Label34.Text = "Attenuation 2xf" : Label33.Text = "Attenuation 3xf"
         Label32.Visible = False : Label31.Visible = False : txtRL.Visible = False : txtIs.Visible = False
-        Label38.Text = "----  S11" : Label39.Text = "----  S21"
-        Label41.Visible = False : Label40.Visible = False
+        Label39.Text = "----  S11" : Label40.Text = "----  S21"
+        Label41.Visible = False : Label38.Visible = False
     End Sub
 
     ''' <summary>

@@ -10,6 +10,21 @@ Public Class CouplerTests
         Return 20 * Math.Log10(linear)
     End Function
 
+    ''' <summary>
+    ''' Each shown legend line names a curve of pane 1 drawn in its colour (the hues within 30
+    ''' degrees): the visible series holding that quantity's dB value at the given row.
+    ''' </summary>
+    Private Shared Sub LegendNamesItsCurve(ByVal f As IxriVel.Form1, ByVal row As Integer, ByVal expected As Dictionary(Of String, Double))
+        Dim shown = Ui(Function() New Label() {f.Label38, f.Label39, f.Label41, f.Label40}.Where(Function(l) l.Visible).Select(Function(l) Tuple.Create(l.Text.Trim(" -".ToCharArray()), l.ForeColor)).ToArray())
+        Assert.Equal(expected.Keys.OrderBy(Function(k) k), shown.Select(Function(l) l.Item1).OrderBy(Function(k) k))
+        For Each line In shown
+            Dim dB As Double = expected(line.Item1)
+            Dim curve As Color = Ui(Function() Enumerable.Range(3, 4).Select(Function(i) f.PictureBox1.Series(i)).Where(Function(s) s.Visible AndAlso Math.Abs(s.YValues.Value(row) - dB) < 0.000001).Select(Function(s) CType(CObj(s).LinePen.Color, Color)).Single())
+            Dim apart As Double = Math.Abs(curve.GetHue() - line.Item2.GetHue())
+            Assert.True(Math.Min(apart, 360 - apart) < 30, line.Item1 & ": legend " & line.Item2.ToString() & ", curve " & curve.ToString())
+        Next
+    End Sub
+
     <Fact>
     Public Sub CurvesLieOnLinearDBAxesOverThePartsWholeRange()
         ' A capacitor view first leaves pane 1's bottom axis fixed at 10 to 2000 MHz (SQCA1A101's
@@ -40,6 +55,23 @@ Public Class CouplerTests
     End Sub
 
     <Fact>
+    Public Sub LegendLinesNameTheCurvesOfTheirColour()
+        Dim f As IxriVel.Form1 = App()
+        ' IxriVelCpl.sql, CP0603A2400B at 2400 MHz (row 10): S11 0.05, S12 0.97294, S21 0.1778, S22 0.008.
+        Ui(Sub() f.HighDirectivityToolStripMenuItem.PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = "CP0603A2400B")
+        LegendNamesItsCurve(f, 10, New Dictionary(Of String, Double) From {{"Insertion Loss", Db(0.97294)}, {"Coupling Factor", Db(0.1778)}, {"Return Loss", Db(0.05)}, {"Isolation", Db(0.008)}})
+        ' IxriVeldb.sql, CH0603A1900B at 1900 MHz (row 10): S11 0.03, S12 0.69914, S21 0.67171, S22 0.04.
+        Ui(Sub() f.DBToolStripMenuItem.PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = "CH0603A1900B")
+        LegendNamesItsCurve(f, 10, New Dictionary(Of String, Double) From {{"Return Loss", Db(0.04)}, {"Isolation", Db(0.03)}, {"Insertion Loss (1)", Db(0.69914)}, {"Insertion Loss (2)", Db(0.67171)}})
+        ' IxriVelLPF.sql, LP0805A0900B at 900 MHz (row 17): S11 0.08182, S21 0.96802.
+        Ui(Sub() f.FiltersToolStripMenuItem.PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = "LP0805A0900B")
+        LegendNamesItsCurve(f, 17, New Dictionary(Of String, Double) From {{"S11", Db(0.08182)}, {"S21", Db(0.96802)}})
+    End Sub
+
+    <Fact>
     Public Sub ThreeDBCouplerPartDrawsItsCurvesAndReadsAtItsCentre()
         Dim f As IxriVel.Form1 = App()
         Ui(Sub() f.DBToolStripMenuItem.PerformClick())
@@ -48,7 +80,8 @@ Public Class CouplerTests
         Assert.Equal("1900", Ui(Function() f.selFreq2.Text))
         Assert.Equal(950, Ui(Function() f.FreqBar2.Minimum))
         Assert.Equal(2850, Ui(Function() f.FreqBar2.Maximum))
-        Dim expected() As Double = {Db(0.69914), Db(0.67171), Db(0.03), Db(0.04)}
+        ' Series 3 to 6 as the legend names them: insertion loss (1), isolation, insertion loss (2), return loss.
+        Dim expected() As Double = {Db(0.69914), Db(0.03), Db(0.67171), Db(0.04)}
         For s As Integer = 3 To 6
             Dim i As Integer = s
             Assert.True(Ui(Function() f.PictureBox1.Series(i).Visible))
@@ -109,9 +142,9 @@ Public Class CouplerTests
         Ui(Sub() f.selSize.SelectedItem = "LP0805A0900B")
         ' IxriVelLPF.sql: 60 points, 50 to 3000 MHz; S11 0.08182 and S21 0.96802 at 900 (row 17).
         Assert.Equal(3000, Ui(Function() f.FreqBar2.Maximum))
-        Assert.Equal(Db(0.08182), Ui(Function() f.PictureBox1.Series(3).YValues.Value(17)), 6)
+        Assert.Equal(Db(0.08182), Ui(Function() f.PictureBox1.Series(4).YValues.Value(17)), 6)
         Assert.Equal(Db(0.96802), Ui(Function() f.PictureBox1.Series(5).YValues.Value(17)), 6)
-        Assert.False(Ui(Function() f.PictureBox1.Series(4).Visible))
+        Assert.False(Ui(Function() f.PictureBox1.Series(3).Visible))
         Assert.False(Ui(Function() f.PictureBox1.Series(6).Visible))
         ' 2f = 1800: S21 at 1800 and 1850 (0.03423, 0.02937); 3f = 2700: 2700 and 2750 (0.01941).
         Assert.Equal("0.03", Ui(Function() f.txtCpl.Text))

@@ -485,8 +485,8 @@ L5:
     End Function
 
     ''' <summary>
-    ''' Reports the S21 values near the 2nd and 3rd harmonics of curFreq and shows their chart
-    ''' marks.
+    ''' Reports the S21 values near the 2nd and 3rd harmonics of curFreq in dB, "---" past the
+    ''' part's data, and shows their chart marks.
     ''' </summary>
     Private Function GetFilterVar(curFreq As Double) As Double
         Dim I, K As Integer
@@ -513,14 +513,16 @@ L2:
 L4:
 
 
-        ' The midpoint of the two neighbouring points, not an interpolation at the harmonic.
-        ' Example: -1.2 and -1.8 give -1.50.
+        ' The midpoint of the two neighbouring linear magnitudes, not an interpolation at the
+        ' harmonic, shown as 20*log10. Example: 0.03423 and 0.02937 give -29.95. A harmonic past
+        ' the part's data finds no higher frequency and ends on a cleared frequency of 0.
         curPosgain = (SParray(3, I) + SParray(3, I - 1)) / 2
         curPosLoss = (SParray(3, K) + SParray(3, K - 1)) / 2
 
-        txtCpl.Text = Format(curPosgain, "0.00")
-        txtIL.Text = Format(curPosLoss, "0.00")
-        If txtIL.Text = "0.00" Then txtIL.Text = "---"
+        txtCpl.Text = Format(20 * Math.Log(curPosgain, 10), "0.00")
+        txtIL.Text = Format(20 * Math.Log(curPosLoss, 10), "0.00")
+        If SParray(0, I) = 0 Then txtCpl.Text = "---"
+        If SParray(0, K) = 0 Then txtIL.Text = "---"
         ' Mark indices are SParray row numbers, so series 5 must hold the points in the same order
         ' as SParray.
         PictureBox1.Series(5).Marks.Items(I).Visible = True

@@ -146,14 +146,23 @@ Public Class CouplerTests
         Assert.Equal(Db(0.96802), Ui(Function() f.PictureBox1.Series(5).YValues.Value(17)), 6)
         Assert.False(Ui(Function() f.PictureBox1.Series(3).Visible))
         Assert.False(Ui(Function() f.PictureBox1.Series(6).Visible))
-        ' 2f = 1800: S21 at 1800 and 1850 (0.03423, 0.02937); 3f = 2700: 2700 and 2750 (0.01941).
-        Assert.Equal("0.03", Ui(Function() f.txtCpl.Text))
-        Assert.Equal("0.02", Ui(Function() f.txtIL.Text))
-        ' < to 899: 2f = 1798 takes 1750 and 1800 (0.04119, 0.03423).
+        ' 2f = 1800: 20*log10 of the mean of S21 at 1800 and 1850 (0.03423, 0.02937);
+        ' 3f = 2700: of 2700 and 2750 (0.01941, 0.01941).
+        Assert.Equal("-29.95", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("-34.24", Ui(Function() f.txtIL.Text))
+        ' < to 899: 2f = 1798 takes 1750 and 1800 (0.04119, 0.03423), 3f = 2697 2650 and 2700.
         Ui(Sub() f.Button7.PerformClick())
         Assert.Equal("899", Ui(Function() f.selFreq2.Text))
-        Assert.Equal("0.04", Ui(Function() f.txtCpl.Text))
-        Assert.Equal("0.02", Ui(Function() f.txtIL.Text))
+        Assert.Equal("-28.47", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("-34.24", Ui(Function() f.txtIL.Text))
+        ' The data ends at 3000 MHz: 3f = 3300 has no value; 2f = 2200 takes 2200 and 2250
+        ' (0.01995, 0.01977). At 1600 neither 3200 nor 4800 has one.
+        Ui(Sub() f.selFreq2.Text = "1100")
+        Assert.Equal("-34.04", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("---", Ui(Function() f.txtIL.Text))
+        Ui(Sub() f.selFreq2.Text = "1600")
+        Assert.Equal("---", Ui(Function() f.txtCpl.Text))
+        Assert.Equal("---", Ui(Function() f.txtIL.Text))
     End Sub
 
     <Fact>

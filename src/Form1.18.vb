@@ -122,11 +122,17 @@ EndChanged:
 
     ''' <summary>
     ''' Keeps the chosen packaging for the report. IDC and LGA parts, and LICC parts through the
-    ''' same queries, are loaded for their packaging and thickness.
+    ''' same queries, are loaded for their packaging and thickness. The termination handlers clear
+    ''' the packaging before they add "TR" for radPack1, so for the capacitor codes they build
+    ''' radPack1 adds it here, and another packaging takes it off again.
     ''' </summary>
     Private Sub radPack_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radPack1.CheckedChanged, radPack2.CheckedChanged, radPack3.CheckedChanged, radPack4.CheckedChanged
         If sender.Checked = False Then Exit Sub
         curPack = sender.Text
+        If Me.Text = "FENVINIX Component Simulator: Accu-P RF Capacitors" Or Me.Text = "FENVINIX Component Simulator: U Series Capacitors" Or Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Or Me.Text = "FENVINIX Component Simulator: SQ Series Capacitors" Then
+            If Microsoft.VisualBasic.Right(FENVINIXPartNumberFINAL.Text, 2) = "TR" Then FENVINIXPartNumberFINAL.Text = Microsoft.VisualBasic.Left(FENVINIXPartNumberFINAL.Text, Len(FENVINIXPartNumberFINAL.Text) - 2)
+            If sender Is radPack1 Then FENVINIXPartNumberFINAL.Text = FENVINIXPartNumberFINAL.Text & "TR"
+        End If
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then BuildESRSPforIDC(curPack)
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Or Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" Then BuildESRSPforLGA(curPack)
     End Sub

@@ -21,8 +21,10 @@ Public Class RfCapacitorTests
         Ui(Sub() f.radTol8.Checked = True)
         Assert.Equal("06035A100GB", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         Ui(Sub() f.radTerm2.Checked = True)
-        Ui(Sub() f.radPack1.Checked = True)
         Assert.Equal("06035A100GBT", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+        ' The reel completes the code with the "TR" the termination handlers build for radPack1.
+        Ui(Sub() f.radPack1.Checked = True)
+        Assert.Equal("06035A100GBTTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         Assert.Equal("G = +-2%", Ui(Function() f.curTol))
         Assert.Equal("T = Nickel / High Temp Solder Coat", Ui(Function() f.curTerm))
         Assert.Equal("TR = Tape and Reel", Ui(Function() f.curPack))
@@ -41,6 +43,9 @@ Public Class RfCapacitorTests
 
         Ui(Sub() f.RadTol10.Checked = True)
         Ui(Sub() f.radTerm4.Checked = True)
+        ' radPack1 adds "TR" as for the other capacitors; a waffle pack adds nothing.
+        Ui(Sub() f.radPack1.Checked = True)
+        Assert.Equal("SQCA1A101KATTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         Ui(Sub() f.radPack3.Checked = True)
         Assert.Equal("SQCA1A101KAT", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         Assert.Equal("K = +-10%", Ui(Function() f.curTol))
@@ -62,7 +67,7 @@ Public Class RfCapacitorTests
         Ui(Sub() f.radTol4.Checked = True)
         Ui(Sub() f.radTerm3.Checked = True)
         Ui(Sub() f.radPack1.Checked = True)
-        Assert.Equal("LD052A1R0BAS", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+        Assert.Equal("LD052A1R0BASTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         Assert.Equal("B = +-0.1 pF", Ui(Function() f.curTol))
         Assert.Equal("S = Nickel / Lead Free Solder Coat", Ui(Function() f.curTerm))
         Assert.Equal("TR = Tape and Reel", Ui(Function() f.curPack))

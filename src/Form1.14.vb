@@ -9,10 +9,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub radTerm1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radTerm1.CheckedChanged
         'FENVINIX Part Number Generator
+        curTerm = radTerm1.Text
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Or Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - IDC" Then Exit Sub
 
 
-        curTerm = radTerm1.Text
         Dim curTol As String
         Dim xTerm As String
         ' All packaging choices are cleared first; the coupler and inductor branches re-check
@@ -206,6 +206,7 @@ Partial Public Class Form1
         If radTol9.Checked = True Then curTol = Mid(radTol9.Text, 1, 1) & IIf(selChip.Text = "Accu-P RF Capacitors", "B", "A")
         If radTol10.Checked = True Then curTol = Mid(radTol10.Text, 1, 1) & IIf(selChip.Text = "Accu-P RF Capacitors", "B", "A")
         If radTol11.Checked = True Then curTol = Mid(radTol11.Text, 1, 1) & IIf(selChip.Text = "Accu-P RF Capacitors", "B", "A")
+        If radTol12.Checked = True Then curTol = Mid(radTol12.Text, 1, 1) & IIf(selChip.Text = "Accu-P RF Capacitors", "B", "A")
 
         If radTerm1.Checked = True Then xTerm = Microsoft.VisualBasic.Left(radTerm1.Text, 1)
         If radTerm2.Checked = True Then xTerm = Microsoft.VisualBasic.Left(radTerm2.Text, 1)

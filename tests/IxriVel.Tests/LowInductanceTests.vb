@@ -38,6 +38,8 @@ Public Class LowInductanceTests
         Ui(Sub() f.radTol1.Checked = True)
         Ui(Sub() f.radTerm1.Checked = True)
         Assert.Equal("LG224C104MAT", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+        ' The report prints the chosen termination.
+        Assert.Equal("T = Plated Ni and Sn", Ui(Function() f.curTerm))
     End Sub
 
     <Fact>

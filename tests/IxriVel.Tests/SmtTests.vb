@@ -28,6 +28,22 @@ Public Class SmtTests
     End Sub
 
     <Fact>
+    Public Sub NpoKThenTKeepsTheKAndTheReel()
+        Dim f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "101 = 100pF", "A = NP0")
+        Assert.Equal("08051A101K", Ui(Function() f.FENVINIXPartNumber.Text))
+        ' Dielectric A: the W and T terminations.
+        Assert.True(Ui(Function() f.radTerm2.Visible))
+
+        Ui(Sub() f.radTol12.Checked = True)
+        Ui(Sub() f.radTerm2.Checked = True)
+        Assert.Equal("08051A101KAT", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+        Assert.Equal("T = Nickel / High Temp Solder Coat", Ui(Function() f.curTerm))
+        ' The reel adds the "TR" the termination handlers build for radPack1.
+        Ui(Sub() f.radPack1.Checked = True)
+        Assert.Equal("08051A101KATTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+    End Sub
+
+    <Fact>
     Public Sub EsrOutputIsDrawnFromThePerFrequencyRows()
         Dim f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "102 = 1000pF", "D = X5R")
         Assert.Equal("08055D102K", Ui(Function() f.FENVINIXPartNumber.Text))

@@ -113,6 +113,12 @@ Partial Public Class Form1
             Dim ESRresultdataL As System.Data.OleDb.OleDbDataReader
             Dim HPresult As System.Data.OleDb.OleDbDataReader
             Dim LocChar As Integer
+            ' As for capacitors, the previous value's choices are cleared. The handlers of the
+            ' cleared buttons rewrite the code and check termination 1 and packaging 1 again, so
+            ' this comes first and packaging last.
+            radTol3.Checked = False : radTol4.Checked = False : radTol5.Checked = False
+            radTol6.Checked = False : radTol8.Checked = False : radTol9.Checked = False
+            radTerm1.Checked = False : radTerm2.Checked = False : radPack1.Checked = False
             ' Inductor numbers are "L" + size + 3-character code, with no voltage, temperature or
             ' suffix. The two fields hold the same text.
             FENVINIXPartNumber.Text = "L" + selSize.Text + Mid(selCap.Text, 1, 3)
@@ -176,18 +182,19 @@ Partial Public Class Form1
             tempLocChar = CDbl(LforPrint)
             Dim tempL As Integer
             tempLocChar = tempLocChar
-            ' Inductors never offer tolerances 1, 2, 3, 7, 10 or 11. The size and value bands
-            ' below decide the rest.
+            ' Inductors never offer tolerances 1, 2, 7, 10 or 11, and 3 only in 0402. The size and
+            ' value bands below show the rest.
             radTol1.Visible = False
             radTol2.Visible = False
             radTol3.Visible = False
             radTol7.Visible = False
             RadTol10.Visible = False
             RadTol11.Visible = False
+            radTol4.Visible = False : radTol5.Visible = False : radTol6.Visible = False
+            radTol8.Visible = False : radTol9.Visible = False
 
             ' These three bands do not overlap, so exactly one applies: below 4.7 gives 4/5/6, 4.7
-            ' up to 10 gives 5/6, and 10 or more gives 8/9. For sizes other than 0805, 0603 and
-            ' 0402, options 4, 5, 6, 8 and 9 keep whatever state they had.
+            ' up to 10 gives 5/6, and 10 or more gives 8/9. 0402 has its own bands below.
             If selSize.Text = "0805" Or selSize.Text = "0603" Then
                 If tempLocChar < 4.7 Then
                     radTol4.Visible = True
@@ -226,9 +233,9 @@ Partial Public Class Form1
                     radTol9.Enabled = True
                 End If
             End If
-            ' These bands only show and enable options, never hide them, and they overlap. A value
-            ' of 3.0 matches both the second and third bands and offers 3/4/5/6. Values below
-            ' 0.82, and values between 0.82 and 1.0, change nothing here.
+            ' These bands only show and enable options, and they overlap. A value of 3.0 matches
+            ' both the second and third bands and offers 3/4/5/6. Values below 0.82, and values
+            ' between 0.82 and 1.0, show none.
             If selSize.Text = "0402" Then
                 If tempLocChar = 0.82 Or tempLocChar = 1.0 Then
                     radTol3.Visible = True

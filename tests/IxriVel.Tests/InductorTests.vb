@@ -44,6 +44,29 @@ Public Class InductorTests
     End Sub
 
     <Fact>
+    Public Sub EachValueStartsWithoutChoicesAndWithItsOwnTolerances()
+        Dim f As IxriVel.Form1 = App()
+        Choose(f, "0603", "6R8 = 6.8nH")
+        Ui(Sub() f.radTol5.Checked = True)
+        Ui(Sub() f.radTerm1.Checked = True)
+        Assert.Equal("L06036R8CGWTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+
+        ' Another value clears tolerance, termination and reel; C then gives its code.
+        Ui(Sub() f.selCap.SelectedItem = "2R2 = 2.2nH")
+        Assert.Equal("L06032R2", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+        Assert.False(Ui(Function() f.radTol5.Checked Or f.radTerm1.Checked Or f.radTerm2.Checked Or f.radPack1.Checked))
+        Ui(Sub() f.radTol5.Checked = True)
+        Assert.Equal("L06032R2CG", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+
+        ' 10 nH in 0603 offers G and J; 1.0 nH in 0402 then only A and B.
+        Ui(Sub() f.selCap.SelectedItem = "100 = 10nH")
+        Assert.Equal({False, False, False, False, False, False, False, True, True}, Offered(f))
+        Ui(Sub() f.selSize.SelectedItem = "0402")
+        Ui(Sub() f.selCap.SelectedItem = "1R0 = 1.0nH")
+        Assert.Equal({False, False, True, True, False, False, False, False, False}, Offered(f))
+    End Sub
+
+    <Fact>
     Public Sub LViewAndReadoutsFollowTheCubicFits()
         Dim f As IxriVel.Form1 = App()
         Choose(f, "0805", "220 = 22nH")

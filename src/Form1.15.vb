@@ -113,13 +113,9 @@ Partial Public Class Form1
                 e.Graphics.DrawString(Label8.Text & ": " & selVoltage.Text, Me.Font, New SolidBrush(Color.Black), 290, 215)
                 e.Graphics.DrawString("Tolerance: " & curTol, Me.Font, New SolidBrush(Color.Black), 290, 230)
 
-                ' For LICC the slash split is applied to curTerm rather than curPack. Termination
-                ' comes before the "/" and Packaging after it. curTerm needs a "/" for the same
-                ' reason as curPack does in the LGA branch.
-                e.Graphics.DrawString("Termination: " & Mid(curTerm, 1, InStr(curTerm, "/") - 1), Me.Font, New SolidBrush(Color.Black), 290, 245)
-                e.Graphics.DrawString("Packaging: " & Mid(curTerm, InStr(curTerm, "/") + 2, Len(curTerm) - InStr(curTerm, "/")), Me.Font, New SolidBrush(Color.Black), 290, 260)
-                ' Thickness prints the whole of curPack, unsplit.
-                e.Graphics.DrawString("Thickness: " & curPack, Me.Font, New SolidBrush(Color.Black), 290, 275)
+                e.Graphics.DrawString("Termination: " & curTerm, Me.Font, New SolidBrush(Color.Black), 290, 245)
+                e.Graphics.DrawString("Packaging: " & Mid(curPack, 1, InStr(curPack, "/") - 1), Me.Font, New SolidBrush(Color.Black), 290, 260)
+                e.Graphics.DrawString("Thickness: " & Mid(curPack, InStr(curPack, "/") + 2, Len(curPack) - InStr(curPack, "/")), Me.Font, New SolidBrush(Color.Black), 290, 275)
             End If
             If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
                 e.Graphics.DrawString(Label12.Text & ": " & selSize.Text, Me.Font, New SolidBrush(Color.Black), 290, 170)
@@ -225,7 +221,7 @@ Partial Public Class Form1
             ' Caption positions for low-inductance types are fixed and do not depend on NumGraphs.
             e.Graphics.DrawString("Graph 1: " & View1.Text, Me.Font, New SolidBrush(Color.Black), 175, 470)
 
-            If View3.Text <> "Select Graph" Then e.Graphics.DrawString("Graph 2: " & View3.Text, Me.Font, New SolidBrush(Color.Black), 450, 470)
+            If View3.Text <> "Select Output" Then e.Graphics.DrawString("Graph 2: " & View3.Text, Me.Font, New SolidBrush(Color.Black), 450, 470)
 
         Else
             ' Each graph count has its own caption position for Graph 1, matching where the charts

@@ -174,6 +174,7 @@ EndChanged:
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        RequestAddress.PartNumber.Text = FENVINIXPartNumberFINAL.Text
         RequestAddress.Visible = True
     End Sub
 

@@ -33,7 +33,7 @@ Public Class RequestAddress
         ObjCommand.Dispose()
 
 
-        ' The part number is taken from Form1 once, when this form loads.
+        ' The part number is taken from Form1 when this form loads; Request Sample sets it each time.
         PartNumber.Text = Form1.FENVINIXPartNumberFINAL.Text
 
 

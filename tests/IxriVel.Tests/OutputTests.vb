@@ -7,7 +7,8 @@ Imports System.Runtime.Remoting.Proxies
 ''' <summary>
 ''' What the user does with a chosen part: print preview, the web pages, the chart cursor and
 ''' closing the window. The part is the Accu-P 0603 10pF (06035A100 in IxriVel.sql), with its ESR
-''' drawn on pane 1.
+''' drawn on pane 1; the low-inductance report pages are those of LICC and LGA 100 nF parts
+''' (IxriVelLICC.sql, IxriVelLGA.sql) on their 7" reel.
 ''' </summary>
 <Collection("Program")>
 Public Class OutputTests
@@ -23,6 +24,56 @@ Public Class OutputTests
     <Fact>
     Public Sub PrintPreviewDrawsTheReportPageOfThePart()
         Dim f As IxriVel.Form1 = ChoosePart()
+        Dim page As Bitmap = Preview(f)
+        ' Title and specification in the label font and the form's font, at the handler's places.
+        Dim title As Font = Ui(Function() f.Label16.Font)
+        Dim body As Font = Ui(Function() f.Font)
+        Assert.True(Ui(Function() Drew(page, "FENVINIX Chart Output for part: 06035A100", title, 195, 140)))
+        Assert.True(Ui(Function() Drew(page, "Size: 0603", body, 290, 170)))
+        Assert.True(Ui(Function() Drew(page, "Cap (pF): 100 = 10pF", body, 290, 185)))
+        Assert.True(Ui(Function() Drew(page, "Dieletctric: A = NP0", body, 290, 200)))
+        Assert.True(Ui(Function() Drew(page, "Voltage: 5 = 50V", body, 290, 215)))
+        ' One view chosen: the results block at x 220 and the caption of graph 1 below it.
+        Assert.True(Ui(Function() Drew(page, "Series Resonance:       2516 GHz", body, 220, 285)))
+        Assert.True(Ui(Function() Drew(page, "Graph 1: ESR vs FREQ (x,y)", body, 200, 485)))
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewOfLiccPrintsTerminationPackagingAndThickness()
+        Dim f As IxriVel.Form1 = Pick(Function(x) x.LICCRoHSToolStripMenuItem, "0508", "104 = 100000pF", "C = X7R")
+        Ui(Sub() f.radTol1.Checked = True)
+        Ui(Sub() f.radTerm1.Checked = True)
+        Ui(Sub() f.radPack1.Checked = True)
+        Ui(Sub() f.View1.SelectedItem = "Impedance vs FREQ (x,y)")
+        Dim page As Bitmap = Preview(f)
+        Dim body As Font = Ui(Function() f.Font)
+        ' The LICC command's captions: the termination whole, the packaging split at its "/".
+        Assert.True(Ui(Function() Drew(page, "Termination: T = Plated Ni and Sn", body, 290, 245)))
+        Assert.True(Ui(Function() Drew(page, "Packaging: 2 = 7"" Reel ", body, 290, 260)))
+        Assert.True(Ui(Function() Drew(page, "Thickness: S=0.55mm max", body, 290, 275)))
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewOfLgaWithoutPane3HasNoGraph2Caption()
+        Dim f As IxriVel.Form1 = Pick(Function(x) x.LGAToolStripMenuItem, "0306", "104 = 100000pF", "C = X7R")
+        Ui(Sub() f.radTol1.Checked = True)
+        Ui(Sub() f.radTerm1.Checked = True)
+        Ui(Sub() f.radPack1.Checked = True)
+        Ui(Sub() f.View1.SelectedItem = "Impedance vs FREQ (x,y)")
+        Dim page As Bitmap = Preview(f)
+        Dim body As Font = Ui(Function() f.Font)
+        Assert.True(Ui(Function() Drew(page, "Packaging: 2 = 7"" Reel ", body, 290, 260)))
+        Assert.True(Ui(Function() Drew(page, "Thickness: S=0.55mm max", body, 290, 275)))
+        ' Pane 1 only: graph 1's caption at the low-inductance place, none for pane 3's "Select Output".
+        Assert.True(Ui(Function() Drew(page, "Graph 1: Impedance vs FREQ (x,y)", body, 175, 470)))
+        Assert.False(Ui(Function() Drew(page, "Graph 2: Select Output", body, 450, 470)))
+    End Sub
+
+    ''' <summary>
+    ''' Output > Print Preview: the first page rendered, after Form1's handler drew it once; the
+    ''' preview, and any error box the printing left, are closed.
+    ''' </summary>
+    Private Shared Function Preview(ByVal f As IxriVel.Form1) As Bitmap
         ' Handlers run in the order they were added, so this one runs after Form1's has drawn.
         Dim pages As Integer = 0
         Dim counter As PrintPageEventHandler = Sub(s, e) pages += 1
@@ -43,21 +94,11 @@ Public Class OutputTests
             Next
             App().EndInvoke(shown)
             Assert.Equal(1, pages)
-            ' Title and specification in the label font and the form's font, at the handler's places.
-            Dim title As Font = Ui(Function() f.Label16.Font)
-            Dim body As Font = Ui(Function() f.Font)
-            Assert.True(Ui(Function() Drew(page, "FENVINIX Chart Output for part: 06035A100", title, 195, 140)))
-            Assert.True(Ui(Function() Drew(page, "Size: 0603", body, 290, 170)))
-            Assert.True(Ui(Function() Drew(page, "Cap (pF): 100 = 10pF", body, 290, 185)))
-            Assert.True(Ui(Function() Drew(page, "Dieletctric: A = NP0", body, 290, 200)))
-            Assert.True(Ui(Function() Drew(page, "Voltage: 5 = 50V", body, 290, 215)))
-            ' One view chosen: the results block at x 220 and the caption of graph 1 below it.
-            Assert.True(Ui(Function() Drew(page, "Series Resonance:       2516 GHz", body, 220, 285)))
-            Assert.True(Ui(Function() Drew(page, "Graph 1: ESR vs FREQ (x,y)", body, 200, 485)))
+            Return page
         Finally
             RemoveHandler f.PictureBox1.ChartPrint, counter
         End Try
-    End Sub
+    End Function
 
     ''' <summary>The first page the preview rendered (Mono keeps the pages in page_infos).</summary>
     Private Shared Function PageOf(ByVal d As PrintPreviewDialog) As Bitmap

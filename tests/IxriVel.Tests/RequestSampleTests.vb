@@ -2,7 +2,7 @@ Imports System.Data.Common
 
 ''' <summary>
 ''' Request Sample: the shipping form opens on the saved record (ShipData.sql) and the chosen part,
-''' and Submit replaces the record and mails the request.
+''' also when it is already open, and Submit replaces the record and mails the request.
 ''' </summary>
 <Collection("Program")>
 Public Class RequestSampleTests
@@ -62,6 +62,22 @@ Public Class RequestSampleTests
         Dim shown As String() = Ui(Function() Fields(again))
         Ui(Sub() again.Close())
         Assert.Equal(New String() {"Lee Tester", "Bench Labs", "7 Test Road", "Unit 2", "Testville, TS 12345", "555-0199", "06035A100FB"}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub RequestSampleAgainShowsThePartChosenNow()
+        Dim f As IxriVel.Form1 = Pick(Function(x) x.AccuPToolStripMenuItem1, "0603", "100 = 10pF", "A = NP0")
+        Ui(Sub() f.radTol7.Checked = True)
+        Dim r As IxriVel.RequestAddress = Request()
+        Try
+            Assert.Equal("06035A100FB", Ui(Function() r.PartNumber.Text))
+            ' The form is left open; another part (04025A1R0 in IxriVel.sql), then Request Sample again.
+            Pick(Function(x) x.AccuPToolStripMenuItem1, "0402", "1R0 = 1.0pF", "A = NP0")
+            Assert.Same(r, Request())
+            Assert.Equal("04025A1R0", Ui(Function() r.PartNumber.Text))
+        Finally
+            Ui(Sub() r.Close())
+        End Try
     End Sub
 
 End Class

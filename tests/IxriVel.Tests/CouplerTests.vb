@@ -166,6 +166,26 @@ Public Class CouplerTests
     End Sub
 
     <Fact>
+    Public Sub SwitchingFamiliesReadsNothingUntilAPartIsChosen()
+        Dim f As IxriVel.Form1 = App()
+        Dim readouts As Func(Of String()) = Function() {f.txtCpl.Text, f.txtIL.Text, f.txtRL.Text, f.txtIs.Text, f.FENVINIXPartNumberFINAL.Text}
+        Dim empty() As String = {"", "", "", "", "None Selected"}
+        ' From an inductor part to 3dB, from a 3dB part to the filters, from a filter part to the
+        ' filters again: each command's centre frequency of 900 MHz reads no part.
+        Ui(Sub() f.InductorsToolStripMenuItem.PerformClick())
+        Ui(Sub() f.selSize.SelectedItem = "0603")
+        Ui(Sub() f.selCap.SelectedItem = "100 = 10nH")
+        Ui(Sub() f.DBToolStripMenuItem.PerformClick())
+        Assert.Equal(empty, Ui(readouts))
+        Ui(Sub() f.selSize.SelectedItem = "CH0603A1900B")
+        Ui(Sub() f.FiltersToolStripMenuItem.PerformClick())
+        Assert.Equal(empty, Ui(readouts))
+        Ui(Sub() f.selSize.SelectedItem = "LP0805A0900B")
+        Ui(Sub() f.FiltersToolStripMenuItem.PerformClick())
+        Assert.Equal(empty, Ui(readouts))
+    End Sub
+
+    <Fact>
     Public Sub FrequencyPastTheSliderLeavesTheReadouts()
         Dim f As IxriVel.Form1 = App()
         Ui(Sub() f.HighDirectivityToolStripMenuItem.PerformClick())

@@ -87,4 +87,16 @@ Public Class InductorTests
         Assert.Equal({"87.8529", "24.4083"}, Ui(Function() {f.CurQ.Text, f.TextBox7.Text}))
     End Sub
 
+    <Fact>
+    Public Sub ReadoutsAreTheInductorsOwnWithS12InDb()
+        Dim f = Pick(Function(x) x.AccuPToolStripMenuItem1, "0603", "100 = 10pF", "A = NP0")
+        Ui(Sub() f.View3.SelectedItem = "ESR vs FREQ (x,y)")
+        Choose(f, "0603", "100 = 10nH")
+        Ui(Sub() f.View3.SelectedItem = "L vs FREQ (x,y)")
+        ' L0603100's S11 and S12 in dB between its 1400 and 1500 MHz rows.
+        Assert.Equal({"1450", "-3.1334", "-3.0203"}, Ui(Function() {f.selFREQ.Text, f.CurS11.Text, f.CurS12.Text}))
+        ' ESR, effective capacitance, inductance and Imax are a capacitor's readouts.
+        Assert.Equal({False, False, False, False}, Ui(Function() {f.TextBox5.Visible, f.EffCapval.Visible, f.TextBox6.Visible, f.CurS21.Visible}))
+    End Sub
+
 End Class

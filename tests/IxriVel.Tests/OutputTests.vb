@@ -209,9 +209,6 @@ Public Class OutputTests
     Public Sub DraggingTheCursorOnPane1ReadsThePartAtThatFrequency()
         Dim f As IxriVel.Form1 = ChoosePart()
         Dim chart As Steema.TeeChart.TChart = f.PictureBox1
-        ' Pane 3's ESR view sets the slider to the part's frequencies; pane 1's leaves it.
-        Ui(Sub() f.View3.SelectedItem = "Q vs FREQ (x,y)")
-        Ui(Sub() f.View3.SelectedItem = "ESR vs FREQ (x,y)")
         ' The chart lays out its plot area when it paints; the frequency box starts from 0 so that
         ' only the drag can show 50.
         Ui(Sub() chart.Refresh())

@@ -74,6 +74,25 @@ Public Class RfCapacitorTests
     End Sub
 
     <Fact>
+    Public Sub AnotherFamilyStartsWithNoPart()
+        Dim f = Pick(Function(x) x.AccuPToolStripMenuItem1, "0603", "100 = 10pF", "A = NP0")
+        Ui(Sub() f.radTol8.Checked = True)
+        Ui(Sub() f.radTerm2.Checked = True)
+        Ui(Sub() f.radPack1.Checked = True)
+        Ui(Sub() f.View2.SelectedItem = "ESR vs FREQ (x,y)")
+
+        Ui(Sub() f.AccuLToolStripMenuItem.PerformClick())
+        Assert.Equal({"None Selected", "None Selected", ""}, Ui(Function() {f.FENVINIXPartNumberFINAL.Text, f.FENVINIXPartNumber.Text, f.SRFval.Text}))
+        Assert.Equal(New Object() {Nothing, Nothing, Nothing}, Ui(Function() New Object() {f.curTol, f.curTerm, f.curPack}))
+        Assert.Equal(New String() {Nothing, Nothing, Nothing}, Ui(Function() {f.SpecHyperlink, f.PadHyperlink, f.S2PHyperlink}))
+        ' Neither pane 2's curve nor an output chosen before a part shows the Accu-P part.
+        Assert.Throws(Of ArgumentOutOfRangeException)(Function() f.PictureBox2a.Series(2).XValues.Value(0))
+        Ui(Sub() f.View1.SelectedItem = "Q vs FREQ (x,y)")
+        Assert.Throws(Of ArgumentOutOfRangeException)(Function() f.PictureBox1.Series(2).XValues.Value(0))
+        Assert.Equal({"", ""}, Ui(Function() {f.TextBox5.Text, f.CurS11.Text}))
+    End Sub
+
+    <Fact>
     Public Sub ChosenOutputFillsItsPaneFromTheSParameters()
         Dim f = Pick(Function(x) x.AccuLToolStripMenuItem, "SQCA", "101 = 100pF", "A = NP0")
         Ui(Sub() f.View1.SelectedItem = "S12/S21 vs FREQ (x,y)")

@@ -83,4 +83,14 @@ Public Class SmtTests
         Assert.Equal("-0.0195", Ui(Function() f.CurS12.Text))
     End Sub
 
+    <Fact>
+    Public Sub OnlyTheValuesTolerancesAreEnabledAfterAnotherFamily()
+        Dim f As IxriVel.Form1 = App()
+        ' LGA's command enables tolerances P to D; 1000 pF X7R offers only K.
+        Ui(Sub() f.LGAToolStripMenuItem.PerformClick())
+        f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "102 = 1000pF", "C = X7R")
+        Assert.Equal({True, True, True}, Ui(Function() {f.radTol6.Visible, f.radTol8.Visible, f.radTol12.Visible}))
+        Assert.Equal({False, False, True}, Ui(Function() {f.radTol6.Enabled, f.radTol8.Enabled, f.radTol12.Enabled}))
+    End Sub
+
 End Class

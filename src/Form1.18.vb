@@ -127,9 +127,9 @@ EndChanged:
 
     ''' <summary>
     ''' Keeps the chosen packaging for the report. IDC and LGA parts, and LICC parts through the
-    ''' same queries, are loaded for their packaging and thickness. The termination handlers clear
-    ''' the packaging before they add "TR" for radPack1, so for the capacitor codes they build
-    ''' radPack1 adds it here, and another packaging takes it off again.
+    ''' same queries, are loaded for their packaging and thickness, and the chosen views redrawn. The
+    ''' termination handlers clear the packaging before they add "TR" for radPack1, so for the
+    ''' capacitor codes they build radPack1 adds it here, and another packaging takes it off again.
     ''' </summary>
     Private Sub radPack_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radPack1.CheckedChanged, radPack2.CheckedChanged, radPack3.CheckedChanged, radPack4.CheckedChanged
         If sender.Checked = False Then Exit Sub
@@ -138,8 +138,8 @@ EndChanged:
             If Microsoft.VisualBasic.Right(FENVINIXPartNumberFINAL.Text, 2) = "TR" Then FENVINIXPartNumberFINAL.Text = Microsoft.VisualBasic.Left(FENVINIXPartNumberFINAL.Text, Len(FENVINIXPartNumberFINAL.Text) - 2)
             If sender Is radPack1 Then FENVINIXPartNumberFINAL.Text = FENVINIXPartNumberFINAL.Text & "TR"
         End If
-        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then BuildESRSPforIDC(curPack)
-        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Or Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" Then BuildESRSPforLGA(curPack)
+        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then BuildESRSPforIDC(curPack) : MasterPartList_SelectedIndexChanged(sender, e)
+        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Or Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" Then BuildESRSPforLGA(curPack) : MasterPartList_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub radTerm3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radTerm3.CheckedChanged

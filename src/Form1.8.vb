@@ -178,6 +178,8 @@ Partial Public Class Form1
             If HPresult.Item("S2PVal").ToString & "" > "" Then S2PHyperlink = HPresult.Item("S2PVal").ToString
 
             HPdata.Dispose()
+            ' The chosen views follow the new value.
+            MasterPartList_SelectedIndexChanged(sender, e)
             Dim tempLocChar As Double
             tempLocChar = CDbl(LforPrint)
             Dim tempL As Integer
@@ -288,6 +290,25 @@ Partial Public Class Form1
                 selTemp.Items.Insert(zTemp, CodeResults.Item("Dval").ToString)
                 zTemp += 1
             End While
+            ' A new value starts with no tolerance, termination or packaging chosen. The handlers of
+            ' the cleared buttons rewrite the code and curTerm, so the choices are forgotten after
+            ' them, and each family's own number is built below.
+            radTol1.Checked = False
+            radTol2.Checked = False
+            radTol3.Checked = False
+            radTol4.Checked = False
+            radTol5.Checked = False
+            radTol6.Checked = False
+            radTol7.Checked = False
+            radTol8.Checked = False
+            radTol9.Checked = False
+            radTerm1.Checked = False
+            radTerm2.Checked = False
+            radTerm3.Checked = False
+            RadTol10.Checked = False : RadTol11.Checked = False : radTol12.Checked = False
+            radTerm4.Checked = False : RadTerm5.Checked = False
+            radPack1.Checked = False : radPack2.Checked = False : radPack3.Checked = False : radPack4.Checked = False
+            curTol = Nothing : curTerm = Nothing : curPack = Nothing
             ' The tolerances for surface mount were set at the top of this handler. This mode only
             ' needs the part number built at the end.
             If Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Then
@@ -355,18 +376,9 @@ Partial Public Class Form1
                     FENVINIXPartNumberFINAL.Text = tempPartStr6 + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT"
                     Exit Sub
                 End If
-                ' This is the generic capacitor path. All options are unchecked and shown first,
-                ' then enabled by value band.
+                ' This is the generic capacitor path. All options are shown first, then enabled
+                ' by value band.
                 If selCap.Text & "" > "" Then ' if capacitance Not null
-                    radTol1.Checked = False
-                    radTol2.Checked = False
-                    radTol3.Checked = False
-                    radTol4.Checked = False
-                    radTol5.Checked = False
-                    radTol6.Checked = False
-                    radTol7.Checked = False
-                    radTol8.Checked = False
-                    radTol9.Checked = False
                     radTol1.Visible = True
                     radTol2.Visible = True
                     radTol3.Visible = True
@@ -376,9 +388,6 @@ Partial Public Class Form1
                     radTol7.Visible = True
                     radTol8.Visible = True
                     radTol9.Visible = True
-                    radTerm1.Checked = False
-                    radTerm2.Checked = False
-                    radTerm3.Checked = False
                     Dim tempLocChar As Double
                     tempLocChar = CDbl(Mid(selCap.Text, InStr(selCap.Text, "=") + 2, Len(selCap.Text) - InStr(selCap.Text, "=") - 3))
                     ' These five bands are disjoint and cover every value. For example, 4.7 falls

@@ -182,13 +182,26 @@ err_handler:
     End Sub
     ''' <summary>
     ''' "Select Output" is the placeholder text. Only views that already have an output chosen are
-    ''' redrawn for the new part.
+    ''' redrawn for the new part. A list the part's loader rebuilt has dropped its selection, so its
+    ''' output is chosen again, which runs its handler; a list left as it was still holds it.
     ''' </summary>
     Private Sub MasterPartList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        If View1.Text <> "Select Output" Then Call View1_SelectedIndexChanged(View1, e)
-        If View2.Text <> "Select Output" Then Call View2_SelectedIndexChanged(View2, e)
-        If View3.Text <> "Select Output" Then Call View3_SelectedIndexChanged(View3, e)
+        If View1.SelectedItem Is Nothing Then
+            View1.SelectedItem = View1.Text
+        ElseIf View1.Text <> "Select Output" Then
+            Call View1_SelectedIndexChanged(View1, e)
+        End If
+        If View2.SelectedItem Is Nothing Then
+            View2.SelectedItem = View2.Text
+        ElseIf View2.Text <> "Select Output" Then
+            Call View2_SelectedIndexChanged(View2, e)
+        End If
+        If View3.SelectedItem Is Nothing Then
+            View3.SelectedItem = View3.Text
+        ElseIf View3.Text <> "Select Output" Then
+            Call View3_SelectedIndexChanged(View3, e)
+        End If
         If View4.Text <> "Select Output" Then Call View4_SelectedIndexChanged(View4, e)
 
 

@@ -88,6 +88,18 @@ Public Class InductorTests
     End Sub
 
     <Fact>
+    Public Sub AnotherValueRedrawsTheChosenView()
+        Dim f As IxriVel.Form1 = App()
+        Choose(f, "0603", "100 = 10nH")
+        Ui(Sub() f.View1.SelectedItem = "L vs FREQ (x,y)")
+        Ui(Sub() f.selCap.SelectedItem = "2R2 = 2.2nH")
+        ' L06032R2's cubic fits, without choosing the view again.
+        Dim s = Ui(Function() f.PictureBox1.Series(2))
+        Assert.Equal({2.20611, 2.34998}, Ui(Function() {Math.Round(s.YValues.Minimum, 5), Math.Round(s.YValues.Maximum, 5)}))
+        Assert.Equal({"1450", "46.9335", "2.2524"}, Ui(Function() {f.selFREQ.Text, f.CurQ.Text, f.TextBox7.Text}))
+    End Sub
+
+    <Fact>
     Public Sub ReadoutsAreTheInductorsOwnWithS12InDb()
         Dim f = Pick(Function(x) x.AccuPToolStripMenuItem1, "0603", "100 = 10pF", "A = NP0")
         Ui(Sub() f.View3.SelectedItem = "ESR vs FREQ (x,y)")

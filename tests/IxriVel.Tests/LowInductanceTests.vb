@@ -65,6 +65,25 @@ Public Class LowInductanceTests
     End Sub
 
     <Fact>
+    Public Sub AnotherSizesPackagingRedrawsTheChosenView()
+        Dim f As IxriVel.Form1 = App()
+        Ui(Sub() f.LGAToolStripMenuItem.PerformClick())
+        Choose(f, "0306")
+        Ui(Sub() f.radTerm1.Checked = True)
+        Pack(f.radPack1)
+        Ui(Sub() f.View1.SelectedItem = "ESR vs FREQ (x,y)")
+        Choose(f, "0508")
+        Ui(Sub() f.radTerm1.Checked = True)
+        Pack(f.radPack1)
+        ' LG324C104's seven rows, and its ESR at 26 MHz, without choosing the view again.
+        Dim s = Ui(Function() f.PictureBox1.Series(2))
+        Assert.Equal({0.008, 0.013}, Ui(Function() {s.YValues.Minimum, s.YValues.Maximum}))
+        Assert.Throws(Of ArgumentOutOfRangeException)(Sub() s.XValues.Value(7).ToString())
+        Assert.Equal({"26", "0.0109"}, Ui(Function() {f.selFREQ.Text, f.TextBox5.Text}))
+        Assert.Equal({"T = Plated Ni and Sn", "2 = 7"" Reel / S=0.55mm max"}, Ui(Function() {f.curTerm, f.curPack}))
+    End Sub
+
+    <Fact>
     Public Sub LiccLoadsItsPartUnderTheToleranceKey()
         Dim f As IxriVel.Form1 = App()
         Ui(Sub() f.LICCRoHSToolStripMenuItem.PerformClick())

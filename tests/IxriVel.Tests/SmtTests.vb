@@ -44,6 +44,25 @@ Public Class SmtTests
     End Sub
 
     <Fact>
+    Public Sub AnotherValueStartsWithNoChoices()
+        Dim f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "101 = 100pF", "A = NP0")
+        Ui(Sub() f.radTol5.Checked = True)
+        Ui(Sub() f.radTerm1.Checked = True)
+        Ui(Sub() f.radPack1.Checked = True)
+        Assert.Equal("08051A101CAWTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+
+        ' 1000 pF X7R: C, W and the reel are no longer chosen, so choosing them again builds its code.
+        Ui(Sub() f.selCap.SelectedItem = "102 = 1000pF")
+        Ui(Sub() f.selTemp.SelectedItem = "C = X7R")
+        Assert.False(Ui(Function() f.radTol5.Checked Or f.radTerm1.Checked Or f.radPack1.Checked))
+        Assert.Equal({Nothing, Nothing, Nothing}, Ui(Function() {f.curTol, f.curTerm, f.curPack}))
+        Ui(Sub() f.radTol5.Checked = True)
+        Ui(Sub() f.radTerm1.Checked = True)
+        Ui(Sub() f.radPack1.Checked = True)
+        Assert.Equal("08055C102CAWTR", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
+    End Sub
+
+    <Fact>
     Public Sub EsrOutputIsDrawnFromThePerFrequencyRows()
         Dim f = Pick(Function(x) x.SMTToolStripMenuItem, "0805", "102 = 1000pF", "D = X5R")
         Assert.Equal("08055D102K", Ui(Function() f.FENVINIXPartNumber.Text))

@@ -132,7 +132,7 @@ Partial Public Class Form1
         Me.radPack4.Checked = False
     End Sub
     Private Sub radTol2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radTol2.CheckedChanged
-        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" Then
+        If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" And Me.radTol2.Checked Then
             Dim chipSize As String
             chipSize = Me.selSize.Text
             Me.radTol1.Checked = False

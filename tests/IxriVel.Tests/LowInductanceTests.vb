@@ -91,8 +91,12 @@ Public Class LowInductanceTests
         Assert.Equal("LD174C104", Ui(Function() f.FENVINIXPartNumber.Text))
         Assert.Equal("LD174C104MAT", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         ' A tolerance turns the key into size & "XX" & value; the order code starts with the size.
+        ' M, then K: K stays.
+        Ui(Sub() f.radTol2.Checked = True)
+        Assert.Equal("0508XX104", Ui(Function() f.FENVINIXPartNumber.Text))
         Ui(Sub() f.radTol1.Checked = True)
         Ui(Sub() f.radTerm1.Checked = True)
+        Assert.Equal({True, False}, Ui(Function() {f.radTol1.Checked, f.radTol2.Checked}))
         Assert.Equal("0508XX104", Ui(Function() f.FENVINIXPartNumber.Text))
         Assert.Equal("05084C104KAT", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         ' The packaging then loads LD174C104's data under that key.

@@ -57,10 +57,10 @@ Partial Public Class Form1
                 selVoltage.Items.Insert(v, dbrV("Vval").ToString)
                 v = v + 1
             End While
+            dbrV.Close()
 
-            ' This assumes the query returned at least one voltage; setting index 0 on an empty
-            ' list throws.
-            selVoltage.SelectedIndex = 0
+            ' The first voltage is chosen when the query returned any.
+            If v > 0 Then selVoltage.SelectedIndex = 0
         End If
         Dim aval As String
         Dim aAccessor As String
@@ -236,8 +236,8 @@ Partial Public Class Form1
 
         vSP = False
 
-        ' This first Read supplies only the part-level fields. The surface-mount loop below
-        ' continues from the second row, so the first row's frequency data is not stored.
+        ' This first Read supplies the part-level fields. The surface-mount loop below starts
+        ' from this same row, so its frequency data is stored too.
         dbrT.Read()
 
         If dbrT.HasRows = True Then
@@ -421,7 +421,7 @@ Partial Public Class Form1
             wVolt = Mid(selVoltage.Text, 5, Len(selVoltage.Text) - 5) * 5
 
             If Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Then
-                While dbrT.Read()
+                Do
                     ' Rows with a blank Mhz are skipped without advancing i, so the stored points
                     ' stay contiguous.
                     If dbrT("Mhz").ToString & "" > "" Then
@@ -437,7 +437,7 @@ Partial Public Class Form1
                         End If
                         i = i + 1
                     End If
-                End While
+                Loop While dbrT.Read()
 
             Else
 
@@ -481,10 +481,10 @@ Partial Public Class Form1
 
                 ' Each pass multiplies c by 10^(1/PPD); PPD=10 steps by about 1.2589, which gives
                 ' ten points per decade. The test runs before the step, so the last point can lie
-                ' up to one step above hFreq. lFreq must be above zero, because zero never grows.
-                ' A PPD of 0 makes the step infinite and ends the loop after one more point. i
-                ' must stay within ESRarray's second bound.
-                Do Until c > hFreq
+                ' up to one step above hFreq. A lFreq of zero or less never grows, so it ends the
+                ' loop at once. A PPD of 0 makes the step infinite and ends the loop after one more
+                ' point. i must stay within ESRarray's second bound.
+                Do Until c > hFreq Or c <= 0
                     ESRarray(0, i) = c * (10 ^ (1 / PPD))
                     c = ESRarray(0, i)
 
@@ -516,6 +516,7 @@ Partial Public Class Form1
 
         End If
 
+        dbrT.Close()
         ESRdata.Dispose()
 
         ' S21 and S22 are a constant 0; only S11 and S12 come from qry_LoadSPnative.
@@ -531,8 +532,8 @@ Partial Public Class Form1
         SPdata.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
         dbrP = SPdata.ExecuteReader()
 
-        ' Only indexes 0 to 9 of row 0 are cleared; later entries persist until overwritten.
-        For i = 0 To 9
+        ' The whole of row 0 is cleared, so a part with fewer points keeps none of the last one's.
+        For i = 0 To 5000
             SParray(0, i) = 0
         Next i
         i = 0
@@ -551,6 +552,7 @@ Partial Public Class Form1
             End If
         End While
 
+        dbrP.Close()
         SPdata.Dispose()
 
         ' Each view with an output chosen is redrawn for the new part: the lists above were
@@ -597,6 +599,7 @@ Partial Public Class Form1
         If dbrH("S2PVal").ToString & "" > "" Then
             S2PHyperlink = dbrH("S2PVal").ToString
         End If
+        dbrH.Close()
 
 
 

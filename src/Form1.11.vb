@@ -76,8 +76,8 @@ EndChanged:
         Dim IndVal As Double
         Dim PointsPerDecade As Integer
         vSP = False
-        ' This first row supplies the part-level fields; the point loop below continues from the
-        ' second row.
+        ' This first row supplies the part-level fields; the point loop below starts from this same
+        ' row.
         ESRvalue.Read()
         ' With no row the jump skips both arrays and the links, so they keep the previous part's
         ' data apart from the cleared frequency row.
@@ -234,7 +234,7 @@ EndChanged:
         End If
 
 
-        Do Until Not ESRvalue.Read
+        Do
             ' Rows without a frequency are skipped without using a column, keeping the filled
             ' points contiguous.
             If (ESRvalue("Mhz").ToString + "") > "" Then
@@ -249,13 +249,13 @@ EndChanged:
                 ESRarray(4, i) = CDbl(IIf((ESRvalue("LVal").ToString + "") > "", ESRvalue("LVal").ToString, 0))
                 i = i + 1
             End If
-        Loop
+        Loop While ESRvalue.Read
         'Retreive S parameter information for the selected size.
         SPdata = New OleDbCommand("SELECT qry_LoadSPnative.[Mhz] as FreqVal, qry_LoadSPnative.[S11dB] as S11val, qry_LoadSPnative.[S12dB] as S12val, qry_LoadSPnative.[S21dB] as S21val, qry_LoadSPnative.[S22dB] as S22val FROM(qry_LoadSPnative) ", ObjConnection)
         SPdata.Parameters.AddWithValue("PNum", CObj(FENVINIXPartNumber.Text))
         SPvalue = CType(SPdata.ExecuteReader(), OleDbDataReader)
         i = 0
-        For i = 0 To 9
+        For i = 0 To 5000
             SParray(0, i) = 0
         Next
         i = 0
@@ -273,6 +273,7 @@ EndChanged:
                 i = i + 1
             End If
         Loop
+        SPvalue.Close()
         SPdata.Dispose()
         HPdata = New OleDbCommand("SELECT qryGetSizeVariables.[hyperlinkPAD] as PadVal, qryGetSizeVariables.[hyperlinkSPEC] as Specval FROM(qryGetSizeVariables) ", ObjConnection)
         ' A size must be selected; otherwise SelectedItem is Nothing and ToString throws.
@@ -288,8 +289,10 @@ EndChanged:
         If (HPvalue("SpecVal").ToString + "") > "" Then
             SpecHyperlink = HPvalue("SpecVal").ToString
         End If
+        HPvalue.Close()
 
 AddHyperlinksforIDC:
+        ESRvalue.Close()
     End Function
 
 End Class

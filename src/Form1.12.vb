@@ -192,9 +192,9 @@ Partial Public Class Form1
 
             End If
 
-            ' The first Read above already advanced the reader, so this loop starts from the
-            ' second row.
-            While datareader.Read()
+            ' The first Read above already advanced the reader, so this loop starts from that
+            ' same first row.
+            Do
                 If CStr(datareader("Mhz").ToString & "") > "" Then
 
                     ESRarray(0, I) = IIf(CStr(datareader("Mhz").ToString & "") > "", datareader("Mhz").ToString, 0)
@@ -214,7 +214,9 @@ Partial Public Class Form1
 
                     I = I + 1
                 End If
-            End While
+            Loop While datareader.Read()
+            datareader.Close()
+            ESRdata.Dispose()
 
             SPdata = New OleDbCommand("SELECT qry_LoadSPnative.[Mhz] as FreqVal, qry_LoadSPnative.[S11dB] as S11val, qry_LoadSPnative.[S12dB] as S12val, qry_LoadSPnative.[S21dB] as S21val, qry_LoadSPnative.[S22dB] as S22val FROM(qry_LoadSPnative) ", ObjConnection)
             SPdata.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
@@ -223,7 +225,7 @@ Partial Public Class Form1
             I = 0
 
 
-            Do Until I > 9
+            Do Until I > 5000
                 SParray(0, I) = 0
                 I = I + 1
             Loop
@@ -248,7 +250,7 @@ Partial Public Class Form1
                 End If
             End While
 
-
+            spdatareader.Close()
             SPdata.Dispose()
 
 
@@ -275,6 +277,8 @@ Partial Public Class Form1
             If CStr(hpdatareader("S2Pval").ToString & "") > "" Then
                 S2PHyperlink = CStr(hpdatareader("S2Pval").ToString)
             End If
+            hpdatareader.Close()
+            HPdata.Dispose()
 
         End If
 
@@ -425,7 +429,7 @@ L4:
             Dim DYHImp As Double
             DYHImp = ESRarray(4, Do2) - ESRarray(4, Do2 - 1)
 
-            TextBox6.Text = Format((CDbl(DYHImp) * (curFreq - CDbl(ESRarray(0, Do2 - 1))) / CDbl(DXHL) + CDbl(ESRarray(4, Do2 - 1))), "0.0000")
+            TextBox6.Text = Format((CDbl(DYHImp) * (curFreq - CDbl(ESRarray(0, Do2 - 1))) / CDbl(ESRarray(0, Do2) - ESRarray(0, Do2 - 1)) + CDbl(ESRarray(4, Do2 - 1))), "0.0000")
 
         End If
 
@@ -472,8 +476,8 @@ L4:
         End If
 
         If Me.Text = "FENVINIX Component Simulator: Low Pass Filter" Then
-            txtCpl.Text = Format(DY11, "0.00")
-            txtIL.Text = Format(DY21, "0.00")
+            txtCpl.Text = Format(CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1)), "0.00")
+            txtIL.Text = Format(CDbl(DY21) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1)), "0.00")
             If DY21 = 0 Then
                 txtIL.Text = "---"
             End If

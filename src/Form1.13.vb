@@ -41,6 +41,7 @@ Partial Public Class Form1
                     If ResultSet.Item("Termval").ToString = Me.radTerm3.Text Then Me.radTerm3.Enabled = True
                 End While
             End If
+            ResultSet.Close()
         End If
 
     End Function
@@ -120,9 +121,9 @@ Partial Public Class Form1
         ' curTol holds the text of the tolerance button whose handler ran last, which may be one
         ' being cleared.
         Me.curTol = Me.radTol1.Text
-        ' These clears run after the family branches, so the radTerm1 check made above is undone.
-        ' Only the Enabled state set in the LGA branch survives.
-        Me.radTerm1.Checked = False
+        ' These clears run after the family branches; the radTerm1 check a family branch made above
+        ' is kept.
+        If Not handled Then Me.radTerm1.Checked = False
         Me.radTerm2.Checked = False
         Me.radTerm3.Checked = False
         Me.radTerm4.Checked = False

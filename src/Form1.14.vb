@@ -36,7 +36,7 @@ Partial Public Class Form1
                 Me.FENVINIXPartNumberFINAL.Text = selSize.Text & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT2"
 
             End If
-
+            Exit Sub
         End If
 
 

@@ -44,6 +44,8 @@ Partial Public Class Form1
             selSize.Items.Insert(i, CStr(mReader("Sval").ToString))
             i = i + 1
         Loop
+        mReader.Close()
+        objCommand.Dispose()
 
         radTol1.Visible = False : radTol1.Text = "P = +-0.02 pF"
         radTol2.Visible = False
@@ -241,9 +243,9 @@ Partial Public Class Form1
             FENVINIXPartNumberFINAL.Text = selSize.Text & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & strTol & strTerm
 
             ' For U Series the first two characters of the code are replaced by "LD" and the rest
-            ' is kept, since Mid(text, 3, Len - 2) takes everything after the second character.
-            ' Example: a code starting "0306" becomes one starting "LD06".
-            If selChip.Text = "U Series Capacitors" Then FENVINIXPartNumberFINAL.Text = "LD" & Mid(FENVINIXPartNumberFINAL.Text, 3, Len(FENVINIXPartNumberFINAL.Text) - 2)
+            ' is kept, since Mid(text, 3) takes everything after the second character, and nothing
+            ' from a shorter code. Example: a code starting "0306" becomes one starting "LD06".
+            If selChip.Text = "U Series Capacitors" Then FENVINIXPartNumberFINAL.Text = "LD" & Mid(FENVINIXPartNumberFINAL.Text, 3)
 
         End If
 

@@ -73,6 +73,8 @@ Partial Public Class Form1
             selSize.Items.Insert(i, odr.Item("Sval").ToString)
             i = i + 1
         End While
+        odr.Close()
+        Ocmd.Dispose()
 
         Label38.Visible = True
         Label41.Visible = True
@@ -293,6 +295,8 @@ Partial Public Class Form1
             selSize.Items.Insert(i, odr.Item("Sval").ToString)
             i = i + 1
         End While
+        odr.Close()
+        Ocmd.Dispose()
 
         radTol1.Visible = True
         ' radTol1 is reused per family: here it carries the single M tolerance, while the
@@ -535,6 +539,8 @@ Partial Public Class Form1
             selSize.Items.Insert(i, odr.Item("Sval").ToString)
             i = i + 1
         End While
+        odr.Close()
+        Ocmd.Dispose()
 
         ' Tolerances K and M (the K/M letter of its order codes), termination T and two reels.
         ProductSelectionToolStripMenuItem_Click(sender, e)
@@ -671,6 +677,8 @@ Partial Public Class Form1
             selSize.Items.Insert(i, odr.Item("Sval").ToString)
             i = i + 1
         End While
+        odr.Close()
+        Ocmd.Dispose()
 
         radTol1.Visible = True
         radTol1.Text = "M = +-20%"

@@ -22,6 +22,7 @@ Partial Public Class Form1
         Do While capReader.Read()
             selCap.Items.Add(capReader("Cval").ToString)
         Loop
+        capReader.Close()
         capCommand.Dispose()
     End Sub
 
@@ -56,6 +57,7 @@ Partial Public Class Form1
             SParray(4, I) = SPvalue.Item("S22val")
             I = I + 1
         End While
+        SPvalue.Close()
         SPdata.Dispose()
         If I = 0 Then Exit Sub
 

@@ -181,6 +181,8 @@ Partial Public Class Form1
         Do While mReader.Read()
             selSize.Items.Add(mReader("Sval").ToString)
         Loop
+        mReader.Close()
+        objCommand.Dispose()
     End Sub
 
 End Class

@@ -219,6 +219,7 @@ Partial Public Class Form1
         If LogY = "Log" Then
             LogYB = True
         End If
+        reader.Close()
         objCommand.Dispose()
         PictureBox3.Series(0).Clear()        'Turn everything off
         PictureBox3.Series(1).Clear()
@@ -275,6 +276,7 @@ Partial Public Class Form1
                             PictureBox3.Series(2).Add(reader3("Mhz").ToString, reader3("dB").ToString)
                             reader.Read()
                         Loop
+                        reader3.Close()
                         objCMD3.Dispose()
                     Case 5
                         If Me.Text <> "FENVINIX Component Simulator: Low Inductance Capacitors - LGA" Then
@@ -287,6 +289,8 @@ Partial Public Class Form1
                                 PictureBox3.Series(2).Add(reader3("Mhz").ToString, reader3("dB").ToString)
                                 reader.Read()
                             Loop
+                            reader3.Close()
+                            objCMD3.Dispose()
                         Else
                             Dim g As Integer = 0
                             PictureBox3.Series(2).Clear()
@@ -313,14 +317,16 @@ Partial Public Class Form1
                     PictureBox3.Series(1).XValues.DataMember = Xval 'plots the cursors and scds
                     PictureBox3.Series(1).YValues.DataMember = Yval
                     If LogXB = True Then
-                        PictureBox3.Axes.Left.LogarithmicBase = 10
-                    Else
-                        PictureBox3.Axes.Left.Logarithmic = False
-                    End If
-                    If LogYB = True Then
                         PictureBox3.Axes.Bottom.LogarithmicBase = 10
+                        PictureBox3.Axes.Bottom.Logarithmic = True
                     Else
                         PictureBox3.Axes.Bottom.Logarithmic = False
+                    End If
+                    If LogYB = True Then
+                        PictureBox3.Axes.Left.LogarithmicBase = 10
+                        PictureBox3.Axes.Left.Logarithmic = True
+                    Else
+                        PictureBox3.Axes.Left.Logarithmic = False
                     End If
                     PictureBox3.Series(0).CheckDataSource()
                     PictureBox3.Header.Text = ""
@@ -368,8 +374,8 @@ Partial Public Class Form1
 
                     PictureBox3.Axes.Left.Title.Caption = Yval
                     PictureBox3.Axes.Bottom.Title.Caption = Xval
-                    PictureBox3.Axes.Left.Labels.Text = Xval      'Adds message on graph too
-                    PictureBox3.Axes.Bottom.Labels.Text = Yval
+                    PictureBox3.Axes.Left.Labels.Text = Yval      'Adds message on graph too
+                    PictureBox3.Axes.Bottom.Labels.Text = Xval
                 End If
             End If
             'GRAPH #2

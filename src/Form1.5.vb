@@ -63,6 +63,7 @@ Partial Public Class Form1
             boolYlog = True
         End If
 
+        datareader1.Close()
         cmd.Dispose()
 
         ' Series 2 holds the manually added points, and its X/Y range drives the axis limits and
@@ -152,6 +153,7 @@ Partial Public Class Form1
                         datareader1.Read()
 
                     Loop
+                    datareadermHz.Close()
                 Case 5
 
                     Select Case Me.Text
@@ -168,6 +170,7 @@ Partial Public Class Form1
                                 Me.PictureBox1.Series(2).Add(CDbl(datareadermHz("Mhz").ToString), CDbl(datareadermHz("dB").ToString))
                                 datareader1.Read()
                             Loop
+                            datareadermHz.Close()
                         Case Is = "FENVINIX Component Simulator: Low Inductance Capacitors - LGA"
 
                             Dim i As Integer = 0
@@ -212,6 +215,7 @@ Partial Public Class Form1
 
                 If boolYlog = True Then
                     Me.PictureBox1.Axes.Left.LogarithmicBase = 10
+                    Me.PictureBox1.Axes.Left.Logarithmic = True
                 Else
                     Me.PictureBox1.Axes.Left.Logarithmic = False
                 End If

@@ -39,6 +39,7 @@ Partial Public Class Form1
         If CT = "Log" Then xLog = True
         yLog = False
         If PT = "Log" Then yLog = True
+        myReader.Close()
         myCommand.Dispose()
 
 
@@ -126,6 +127,7 @@ Partial Public Class Form1
                         PictureBox2a.Series(2).Add(CDbl(myReader3.Item("Mhz").ToString), CDbl(myReader3.Item("dB").ToString))
                         myReader.Read()
                     Loop
+                    myReader3.Close()
                     myCommand3.Dispose()
                 Case 5
                     If Me.Text <> "FENVINIX Component Simulator: Low Inductance Capacitors - LGA" Then
@@ -137,6 +139,8 @@ Partial Public Class Form1
                             PictureBox2a.Series(2).Add(CDbl(myReader4.Item("Mhz").ToString), CDbl(myReader4.Item("dB").ToString))
                             myReader.Read()
                         Loop
+                        myReader4.Close()
+                        myCommand4.Dispose()
                     Else
                         ' LGA parts plot S12/S21 from rows 0 and 1 of ESRarray instead of querying
                         ' the database.
@@ -166,14 +170,16 @@ Partial Public Class Form1
                 PictureBox2a.Series(1).XValues.DataMember = xTitle
                 PictureBox2a.Series(1).YValues.DataMember = yTitle
                 If xLog Then
-                    PictureBox2a.Axes.Left.LogarithmicBase = 10
-                Else
-                    PictureBox2a.Axes.Left.Logarithmic = False
-                End If
-                If yLog Then
                     PictureBox2a.Axes.Bottom.LogarithmicBase = 10
+                    PictureBox2a.Axes.Bottom.Logarithmic = True
                 Else
                     PictureBox2a.Axes.Bottom.Logarithmic = False
+                End If
+                If yLog Then
+                    PictureBox2a.Axes.Left.LogarithmicBase = 10
+                    PictureBox2a.Axes.Left.Logarithmic = True
+                Else
+                    PictureBox2a.Axes.Left.Logarithmic = False
                 End If
                 PictureBox2a.Series(0).CheckDataSource()
                 PictureBox2a.Header.Text = ""
@@ -223,8 +229,8 @@ Partial Public Class Form1
                 PictureBox2a.Series(1).CheckDataSource()
                 PictureBox2a.Axes.Left.Title.Caption = yTitle
                 PictureBox2a.Axes.Bottom.Title.Caption = xTitle
-                PictureBox2a.Axes.Left.Labels.Text = xTitle
-                PictureBox2a.Axes.Bottom.Labels.Text = yTitle
+                PictureBox2a.Axes.Left.Labels.Text = yTitle
+                PictureBox2a.Axes.Bottom.Labels.Text = xTitle
             End If
         End If
         If vGID = 2 Or vGID = 3 Or vGID = 7 Or vGID = 8 Or vGID = 9 Or vGID = 10 Or vGID = 11 Then

@@ -102,6 +102,7 @@ Partial Public Class Form1
                     LocChar += 1
                 End If
             End While
+            ESRresultdata.Close()
             ESRdata.Dispose()
             ' Leaving here keeps the Else branch from clearing selTemp and from overwriting the
             ' part number at the end.
@@ -140,6 +141,7 @@ Partial Public Class Form1
             L2 = QLresult.Item("L2").ToString
             L1 = QLresult.Item("L1").ToString
             Lval = QLresult.Item("Lval").ToString
+            QLresult.Close()
             SPdata.Dispose()
 
 
@@ -162,6 +164,7 @@ Partial Public Class Form1
                     LocChar += 1
                 End If
             End While
+            ESRresultdataL.Close()
             SPdataL.Dispose()
 
             ' These values are looked up by size alone, not by part number. The defaults set below
@@ -177,6 +180,7 @@ Partial Public Class Form1
             If HPresult.Item("SpecVal").ToString & "" > "" Then SpecHyperlink = HPresult.Item("SpecVal").ToString
             If HPresult.Item("S2PVal").ToString & "" > "" Then S2PHyperlink = HPresult.Item("S2PVal").ToString
 
+            HPresult.Close()
             HPdata.Dispose()
             ' The chosen views follow the new value.
             MasterPartList_SelectedIndexChanged(sender, e)
@@ -290,6 +294,7 @@ Partial Public Class Form1
                 selTemp.Items.Insert(zTemp, CodeResults.Item("Dval").ToString)
                 zTemp += 1
             End While
+            CodeResults.Close()
             ' A new value starts with no tolerance, termination or packaging chosen. The handlers of
             ' the cleared buttons rewrite the code and curTerm, so the choices are forgotten after
             ' them, and each family's own number is built below.

@@ -144,7 +144,7 @@ err_handler:
             End If
 
         Next
-        If first > 1000 Then first += 1
+        If first > 1000 Then first -= 1
         Dim delta1 As Double
         Dim delta2 As Double
 
@@ -168,10 +168,10 @@ err_handler:
         'This routine maps the changes made to the plot by the mouse to the selfreq.text item
         'it also maps some text to some of the cursortools. See also FreqUp.Click
         On Error GoTo err_handler
-        ' This takes the cursor X value without dividing it by graph1Power. A value outside the
+        ' The cursor X value is scaled by graph1Power to the trackbar's steps. A value outside the
         ' trackbar range raises an error and skips the rest.
-        FreqBar1.Value = CInt(CursorTool1.XValue)
-        CursorTool2.XValue = FreqBar1.Value
+        FreqBar1.Value = CInt(CursorTool1.XValue * graph1Power)
+        CursorTool2.XValue = FreqBar1.Value / graph1Power
         selFREQ.Text = (FreqBar1.Value.ToString / graph1Power)
         'Here we call the frequency dependant SP
         callSP = GetSP(CDbl(selFREQ.Text))
@@ -225,6 +225,8 @@ err_handler:
                 SRFval.Text = (myReader.Item("SRF").ToString)
                 calcCap.Text = (myReader.Item("C1MHz").ToString)
             End While
+            myReader.Close()
+            command.Dispose()
         End If
 
 err_handler:

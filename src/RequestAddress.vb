@@ -30,6 +30,7 @@ Public Class RequestAddress
             CityStZip.Text = ObjReader("CityStZip").ToString
             Ph1.Text = ObjReader("Ph1").ToString
         End If
+        ObjReader.Close()
         ObjCommand.Dispose()
 
 
@@ -82,6 +83,10 @@ Public Class RequestAddress
         MsgBox("Done")
         Me.Close()
 
+    End Sub
+
+    Private Sub RequestAddress_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        ObjConnection.Close()
     End Sub
 
 End Class

@@ -152,12 +152,8 @@ GROUP BY Voltage ORDER BY MIN(SortOrder);
 CREATE VIEW qryGetSizeVariables AS
 SELECT hyperlinkPAD, hyperlinkSPEC, hyperlinkS2P FROM tblSize WHERE Size = Param(1) COLLATE NOCASE;
 
--- 1 = part number key. A header row first (Mhz NULL), then one row per frequency.
+-- 1 = part number key. One row per frequency, each with the part's own fields.
 CREATE VIEW qryGetPART AS
-SELECT SRF, PointsPerDecade, C1Mhz, Ind1, LowF, HighF, CalcQ1, ESRatSRF, SParam, ESLval, PC1, PL1, PL2, PR1, PR2,
-       NULL AS Mhz, NULL AS ESRval, NULL AS Impval, NULL AS Qval, NULL AS LVal
-FROM tblPart WHERE PartNumber = Param(1) COLLATE NOCASE
-UNION ALL
 SELECT p.SRF, p.PointsPerDecade, p.C1Mhz, p.Ind1, p.LowF, p.HighF, p.CalcQ1, p.ESRatSRF, p.SParam, p.ESLval,
        p.PC1, p.PL1, p.PL2, p.PR1, p.PR2, f.Mhz, f.ESRval, f.Impval, f.Qval, f.LVal
 FROM tblPart p JOIN tblPartFreq f ON f.PartNumber = p.PartNumber

@@ -248,16 +248,10 @@ CREATE VIEW qry_voltselect AS
     WHERE Size = Param(1) COLLATE NOCASE AND Cap = Param(2) COLLATE NOCASE AND Temp = Param(3) COLLATE NOCASE
     ORDER BY Voltage;
 
--- First row: the part header (Mhz NULL, so it sorts first); then one row per frequency.
--- ESLval is the series inductance again (the header must have one).
+-- One row per frequency, each with the part's own fields. ESLval is the series inductance again.
 CREATE VIEW qryGetPART AS
     SELECT c.SRF, p.PointsPerDecade, c.C1MHz AS C1Mhz, p.Ind1, p.LowF, p.HighF, p.CalcQ1, p.ESRatSRF, p.SParam,
-           NULL AS ESRval, NULL AS Impval, NULL AS Qval, NULL AS Mhz, p.Ind1 AS ESLval
-    FROM tblPart p JOIN FENVINIX_Caps c ON c.[Part Number] = p.PartNumber
-    WHERE p.PartNumber = Param(1) COLLATE NOCASE
-    UNION ALL
-    SELECT c.SRF, p.PointsPerDecade, c.C1MHz AS C1Mhz, p.Ind1, p.LowF, p.HighF, p.CalcQ1, p.ESRatSRF, p.SParam,
-           s.ESR, s.Imp, s.Q, s.Mhz, p.Ind1
+           s.ESR AS ESRval, s.Imp AS Impval, s.Q AS Qval, s.Mhz, p.Ind1 AS ESLval
     FROM tblPart p JOIN FENVINIX_Caps c ON c.[Part Number] = p.PartNumber
     JOIN tblSweep s ON s.PartNumber = p.PartNumber
     WHERE p.PartNumber = Param(1) COLLATE NOCASE

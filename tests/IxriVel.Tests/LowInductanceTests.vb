@@ -91,8 +91,10 @@ Public Class LowInductanceTests
         Assert.Equal("LD174C104", Ui(Function() f.FENVINIXPartNumber.Text))
         Assert.Equal("LD174C104MAT", Ui(Function() f.FENVINIXPartNumberFINAL.Text))
         ' A tolerance turns the key into size & "XX" & value; the order code starts with the size.
-        ' M, then K: K stays.
+        ' K, then M: M stays; M, then K: K stays.
+        Ui(Sub() f.radTol1.Checked = True)
         Ui(Sub() f.radTol2.Checked = True)
+        Assert.Equal({False, True}, Ui(Function() {f.radTol1.Checked, f.radTol2.Checked}))
         Assert.Equal("0508XX104", Ui(Function() f.FENVINIXPartNumber.Text))
         Ui(Sub() f.radTol1.Checked = True)
         Ui(Sub() f.radTerm1.Checked = True)

@@ -55,6 +55,9 @@ Public Class RfCapacitorTests
 
     <Fact>
     Public Sub USeriesChainGivesPartSrfAndLdOrderCode()
+        ' The SQ Series' termination T, chosen before a part, is cleared as U Series is chosen.
+        Ui(Sub() App().AccuLToolStripMenuItem.PerformClick())
+        Ui(Sub() App().radTerm4.Checked = True)
         Dim f = Pick(Function(x) x.USeriesToolStripMenuItem, "0805", "1R0 = 1.0pF", "A = NP0")
         Assert.Equal("FENVINIX Component Simulator: U Series Capacitors", Ui(Function() f.Text))
         Assert.Equal("2 = 200V", Ui(Function() f.selVoltage.Text))

@@ -71,7 +71,7 @@ Public Class SmtTests
         Assert.DoesNotContain("Current vs FREQ (x,y)", Ui(Function() f.View2.Items.Cast(Of Object)().ToArray()))
 
         Ui(Sub() f.View2.SelectedItem = "ESR vs FREQ (x,y)")
-        ' tblSweep, 08055D102K, after qryGetPART's header row.
+        ' tblSweep, 08055D102K, from qryGetPART's first row on.
         Dim mhz() As Double = {20, 30, 50, 70, 100, 140, 180}
         Dim esr() As Double = {0.11378, 0.12692, 0.15359, 0.17755, 0.20905, 0.24527, 0.27697}
         Dim s = Ui(Function() f.PictureBox2a.Series(2))

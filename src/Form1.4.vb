@@ -219,7 +219,6 @@ Partial Public Class Form1
         If LogY = "Log" Then
             LogYB = True
         End If
-        reader.Close()
         objCommand.Dispose()
         PictureBox3.Series(0).Clear()        'Turn everything off
         PictureBox3.Series(1).Clear()
@@ -570,6 +569,7 @@ begin_here:
 ' slider steps. Max of 1 or more uses 1, [0.1,1) uses 1000, [0.01,0.1) uses 10000, [0.001,0.01)
 ' uses 100000, and below 0.001 stays 1.
 Scale_Slider:
+        reader.Close()
         'THE CODE FOR SCALING THE SLIDE BOXES IN
         ' As in pane 1, a Smith view leaves series 2 empty, so it is refilled from SParray rows 0
         ' and 1 for the slider range below.

@@ -63,7 +63,6 @@ Partial Public Class Form1
             boolYlog = True
         End If
 
-        datareader1.Close()
         cmd.Dispose()
 
         ' Series 2 holds the manually added points, and its X/Y range drives the axis limits and
@@ -420,6 +419,7 @@ FM7:
 
 ' The S-parameter views bind Series 1 to the ESR query, and the axes are then sized from Series 2.
 FM11:
+        datareader1.Close()
         Dim cmdFreq As New OleDb.OleDbCommand
         cmdFreq.Connection = Me.ObjConnection
         cmdFreq.CommandText = "qryESRvsFREQ"

@@ -39,7 +39,6 @@ Partial Public Class Form1
         If CT = "Log" Then xLog = True
         yLog = False
         If PT = "Log" Then yLog = True
-        myReader.Close()
         myCommand.Dispose()
 
 
@@ -429,6 +428,7 @@ MeNow:
             PictureBox2a.Axes.Bottom.Maximum = PictureBox2a.Series(2).XValues.Maximum + 1000
         End If
 51234:
+        myReader.Close()
         ' As in pane 1, a Smith view leaves series 2 empty, so it is refilled from SParray rows 0
         ' and 1 for the slider range below.
         If PictureBox2a.Series(0).Visible = True Then

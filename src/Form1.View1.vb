@@ -16,11 +16,7 @@ Imports System.Xml.Serialization
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-#Region "COM1"
+#Region "Pane 1 view"
 
     Sub View1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles View1.SelectedIndexChanged
         ' Any runtime error is skipped and the next statement runs. A failed query or an empty
@@ -42,15 +38,15 @@ Partial Public Class Form1
         ' OLE DB binds parameters by position and does not match this name.
         cmd.Parameters.AddWithValue("GName", Me.View1.SelectedItem.ToString)
 
-        Dim datareader1 As OleDb.OleDbDataReader = cmd.ExecuteReader
+        Dim datareaderSetup As OleDb.OleDbDataReader = cmd.ExecuteReader
 
         ' Only the first row is read, and the axis types and column names come from it.
-        datareader1.Read()
+        datareaderSetup.Read()
 
-        Dim varXAxisType As String = datareader1("XAxisType").ToString
-        Dim varYAxisType As String = datareader1("YAxisType").ToString
-        Dim varXaxisName As String = datareader1("XValue").ToString
-        Dim varYaxisName As String = datareader1("YValue").ToString
+        Dim varXAxisType As String = datareaderSetup("XAxisType").ToString
+        Dim varYAxisType As String = datareaderSetup("YAxisType").ToString
+        Dim varXaxisName As String = datareaderSetup("XValue").ToString
+        Dim varYaxisName As String = datareaderSetup("YValue").ToString
 
         Dim boolXLog As Boolean = False
         If varXAxisType = "Log" Then
@@ -109,8 +105,8 @@ Partial Public Class Form1
 
         If Me.vGID = 0 Or Me.vGID = 1 Or Me.vGID = 4 Or Me.vGID = 5 Or Me.vGID = 6 Then
 
-            Dim cmdESR As New OleDb.OleDbCommand
-            cmdESR.Connection = Me.ObjConnection
+            Dim cmdSP As New OleDb.OleDbCommand
+            cmdSP.Connection = Me.ObjConnection
             ' vGID 0 and 1 show only Series 0 with the cursor off. The other S-parameter views
             ' show Series 2 with the cursor on.
             If Me.vGID < 2 Then
@@ -125,19 +121,19 @@ Partial Public Class Form1
                 Me.PictureBox1.Axes.Left.Visible = True
                 Me.CursorTool1.Active = True
             End If
-            cmdESR.CommandType = CommandType.StoredProcedure
-            cmdESR.Parameters.AddWithValue("PNum", Me.FENVINIXPartNumber.Text)
+            cmdSP.CommandType = CommandType.StoredProcedure
+            cmdSP.Parameters.AddWithValue("PNum", Me.FENVINIXPartNumber.Text)
 
             Select Case Me.vGID
 
                 Case 0
-                    cmdESR.CommandText = "qryS11pnumFLY"
+                    cmdSP.CommandText = "qryS11pnumFLY"
                 Case 1
-                    cmdESR.CommandText = "qryS12pnumFLY"
+                    cmdSP.CommandText = "qryS12pnumFLY"
                 Case 2
-                    cmdESR.CommandText = "qryS21pnumFLY"
+                    cmdSP.CommandText = "qryS21pnumFLY"
                 Case 3
-                    cmdESR.CommandText = "qryS22pnumFLY"
+                    cmdSP.CommandText = "qryS22pnumFLY"
                 Case 4
                     Dim cmdmHz As New OleDb.OleDbCommand("SELECT qryXYSParam11.Mhz, qryXYSParam11.dB" _
                     & " FROM qryXYSParam11 ", Me.ObjConnection)
@@ -149,7 +145,7 @@ Partial Public Class Form1
                     Me.PictureBox1.Series(2).Clear()
                     Do While datareadermHz.Read()
                         Me.PictureBox1.Series(2).Add(CDbl(datareadermHz("Mhz").ToString), CDbl(datareadermHz("dB").ToString))
-                        datareader1.Read()
+                        datareaderSetup.Read()
 
                     Loop
                     datareadermHz.Close()
@@ -167,7 +163,7 @@ Partial Public Class Form1
                             Me.PictureBox1.Series(2).Clear()
                             Do While datareadermHz.Read()
                                 Me.PictureBox1.Series(2).Add(CDbl(datareadermHz("Mhz").ToString), CDbl(datareadermHz("dB").ToString))
-                                datareader1.Read()
+                                datareaderSetup.Read()
                             Loop
                             datareadermHz.Close()
                         Case Is = "FENVINIX Component Simulator: Low Inductance Capacitors - LGA"
@@ -187,20 +183,20 @@ Partial Public Class Form1
                     End Select
 
                 Case 6
-                    cmdESR.CommandText = "qryXYSParam21"
+                    cmdSP.CommandText = "qryXYSParam21"
                 Case 7
-                    cmdESR.CommandText = "qryXYSParam22"
+                    cmdSP.CommandText = "qryXYSParam22"
 
             End Select
 
-            Dim adapterESR As New OleDb.OleDbDataAdapter
-            Dim dsESR As New DataSet
-            adapterESR.SelectCommand = cmdESR
-            adapterESR.Fill(dsESR, "qry11pnum")
+            Dim adapterSP As New OleDb.OleDbDataAdapter
+            Dim dsSP As New DataSet
+            adapterSP.SelectCommand = cmdSP
+            adapterSP.Fill(dsSP, "qry11pnum")
 
             If Me.vGID < 2 Then
 
-                Me.PictureBox1.Series(0).DataSource = dsESR.Tables(0)
+                Me.PictureBox1.Series(0).DataSource = dsSP.Tables(0)
 
                 Me.PictureBox1.Series(1).XValues.DataMember = varXaxisName
                 Me.PictureBox1.Series(1).YValues.DataMember = varYaxisName
@@ -225,7 +221,7 @@ Partial Public Class Form1
                 Me.PictureBox1.Footer.Text = ""
             Else
                 Me.PictureBox1.Series(1).Clear()
-                Me.PictureBox1.Series(1).DataSource = dsESR.Tables(0)
+                Me.PictureBox1.Series(1).DataSource = dsSP.Tables(0)
 
                 Me.PictureBox1.Series(1).XValues.DataMember = varXaxisName
                 Me.PictureBox1.Series(1).YValues.DataMember = varYaxisName
@@ -280,10 +276,10 @@ Partial Public Class Form1
 
         End If
 
-        ' Only vGID 2, 3 and 7–11 continue into AllX. Every other view skips to FM11.
+        ' Only vGID 2, 3 and 7–11 continue into AllX. Every other view skips to BindEsrAndScale.
         If Me.vGID <> 2 And Me.vGID <> 3 AndAlso Me.vGID <> 7 AndAlso Me.vGID <> 8 AndAlso Me.vGID <> 9 AndAlso Me.vGID <> 10 AndAlso Me.vGID <> 11 Then
 
-            GoTo FM11
+            GoTo BindEsrAndScale
 
         End If
 
@@ -349,19 +345,19 @@ AllX:   Me.CursorTool1.Active = True
             ' points. The loop ends only because 500 + 50k lands exactly on 2450, so any new start
             ' or step must still hit 2450. At f = 1000 the terms are Q3·1e9 + Q2·1e6 + Q1·1000 +
             ' Qval.
-            Dim tempFloat As Integer = 500
-            Do While tempFloat <> 2450
-                Me.PictureBox1.Series(2).Add(CDbl(tempFloat), CDbl((Me.Q3 * (CDbl(tempFloat) ^ 3)) + (Me.Q2 * (CDbl(tempFloat) ^ 2)) + (Me.Q1 * CDbl(tempFloat)) + Me.Qval))
-                tempFloat = tempFloat + 50
+            Dim freq As Integer = 500
+            Do While freq <> 2450
+                Me.PictureBox1.Series(2).Add(CDbl(freq), (Me.Q3 * (freq ^ 3)) + (Me.Q2 * (freq ^ 2)) + (Me.Q1 * freq) + Me.Qval)
+                freq = freq + 50
             Loop
         End If
 
         If Me.vGID = 9 And Me.Text = "FENVINIX Component Simulator: Inductors" Then
             Me.PictureBox1.Series(2).Clear()
-            Dim tempFloat As Integer = 500
-            Do While tempFloat <> 2450
-                Me.PictureBox1.Series(2).Add(CDbl(tempFloat), CDbl((Me.L3 * (CDbl(tempFloat) ^ 3)) + (Me.L2 * (CDbl(tempFloat) ^ 2)) + (Me.L1 * CDbl(tempFloat)) + Me.Lval))
-                tempFloat = tempFloat + 50
+            Dim freq As Integer = 500
+            Do While freq <> 2450
+                Me.PictureBox1.Series(2).Add(CDbl(freq), (Me.L3 * (freq ^ 3)) + (Me.L2 * (freq ^ 2)) + (Me.L1 * freq) + Me.Lval)
+                freq = freq + 50
             Loop
         End If
 
@@ -406,8 +402,7 @@ AllX:   Me.CursorTool1.Active = True
         End If
 
 
-' The AllX path shows Series 2 here and goes on to the axis scaling and slider setup after FM11.
-FM7:
+' The AllX path shows Series 2 here and goes on to the axis scaling and slider setup after BindEsrAndScale.
 
         Me.PictureBox1.Series(0).Visible = False
 
@@ -418,8 +413,8 @@ FM7:
 
 
 ' The S-parameter views bind Series 1 to the ESR query, and the axes are then sized from Series 2.
-FM11:
-        datareader1.Close()
+BindEsrAndScale:
+        datareaderSetup.Close()
         Dim cmdFreq As New OleDb.OleDbCommand
         cmdFreq.Connection = Me.ObjConnection
         cmdFreq.CommandText = "qryESRvsFREQ"
@@ -542,13 +537,13 @@ FM11:
         ' The TrackBar holds integers only, so frequencies are scaled by graph1Power: a maximum of
         ' 1 or more gives 1, [0.1, 1) gives 1000, [0.01, 0.1) gives 10000, and [0.001, 0.01) gives
         ' 100000. For example, a maximum of 0.05 becomes 500 slider steps.
-        Dim findGraphMax As Double = Me.PictureBox1.Series(2).XValues.Maximum
+        Dim maxFreq As Double = Me.PictureBox1.Series(2).XValues.Maximum
         Me.graph1Power = 1
 
-        If findGraphMax < 1 Then
-            If findGraphMax < 0.1 Then
-                If findGraphMax < 0.01 Then
-                    If findGraphMax < 0.001 Then
+        If maxFreq < 1 Then
+            If maxFreq < 0.1 Then
+                If maxFreq < 0.01 Then
+                    If maxFreq < 0.001 Then
                         Exit Sub
                     Else
                         Me.graph1Power = 100000

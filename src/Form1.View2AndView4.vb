@@ -29,16 +29,16 @@ Partial Public Class Form1
         myReader = myCommand.ExecuteReader()
         ' Only the first row returned is used for the axis types and titles.
         myReader.Read()
-        Dim CT As String = myReader.Item("XAxisType").ToString
-        Dim PT As String = myReader.Item("YAxisType").ToString
+        Dim xAxisType As String = myReader.Item("XAxisType").ToString
+        Dim yAxisType As String = myReader.Item("YAxisType").ToString
         Dim xTitle As String = myReader.Item("XValue").ToString
         Dim yTitle As String = myReader.Item("YValue").ToString
 
         Dim xLog, yLog As Boolean
         xLog = False
-        If CT = "Log" Then xLog = True
+        If xAxisType = "Log" Then xLog = True
         yLog = False
-        If PT = "Log" Then yLog = True
+        If yAxisType = "Log" Then yLog = True
         myCommand.Dispose()
 
 
@@ -78,14 +78,14 @@ Partial Public Class Form1
         ' Current jumps straight to the array-plotting block with vGID 7, which plots row 4
         ' against row 0.
         If View2.SelectedItem.ToString = "Current vs FREQ (x,y)" Then
-            GoTo 100
+            GoTo AllX
         End If
 
         If vGID = 0 Or vGID = 1 Or vGID = 4 Or vGID = 5 Or vGID = 6 Then
             Dim da As New OleDbDataAdapter
             Dim ds As New DataSet
             Dim myCommand1 As New OleDbCommand
-            myCommand1.Connection = objConnection
+            myCommand1.Connection = ObjConnection
 
             ' vGID 0 and 1 use series 0 with the cursor off. The other S-parameter views use
             ' series 2 with the cursor on.
@@ -233,83 +233,83 @@ Partial Public Class Form1
             End If
         End If
         If vGID = 2 Or vGID = 3 Or vGID = 7 Or vGID = 8 Or vGID = 9 Or vGID = 10 Or vGID = 11 Then
-100:
-            Dim qq As Integer = 0
+AllX:
+            Dim i As Integer = 0
             PictureBox2a.Series(2).Clear()
             If vGID = 2 Then
 
                 ' ESR comes from row 1, except for LGA parts, which use row 2.
                 If Me.Text <> "FENVINIX Component Simulator: Low Inductance Capacitors - LGA" Then
-                    Do While ESRarray(0, qq) <> 0.0
-                        PictureBox2a.Series(2).Add(ESRarray(0, qq), ESRarray(1, qq))
-                        qq += 1
+                    Do While ESRarray(0, i) <> 0.0
+                        PictureBox2a.Series(2).Add(ESRarray(0, i), ESRarray(1, i))
+                        i += 1
                     Loop
                 Else
-                    Do While ESRarray(0, qq) <> 0.0
-                        PictureBox2a.Series(2).Add(ESRarray(0, qq), ESRarray(2, qq))
-                        qq += 1
+                    Do While ESRarray(0, i) <> 0.0
+                        PictureBox2a.Series(2).Add(ESRarray(0, i), ESRarray(2, i))
+                        i += 1
                     Loop
                 End If
             End If
             ' Inductors are excluded here because their Q is drawn from the polynomial below.
             If vGID = 3 And Me.Text <> "FENVINIX Component Simulator: Inductors" Then
-                Do While ESRarray(0, qq) <> 0.0
-                    If ESRarray(0, qq) <> 0.0 Then
-                        PictureBox2a.Series(2).Add(ESRarray(0, qq), ESRarray(3, qq))
+                Do While ESRarray(0, i) <> 0.0
+                    If ESRarray(0, i) <> 0.0 Then
+                        PictureBox2a.Series(2).Add(ESRarray(0, i), ESRarray(3, i))
                     End If
-                    qq += 1
+                    i += 1
                 Loop
             End If
             If vGID = 7 Then
-                Do While ESRarray(0, qq) <> 0.0
-                    If ESRarray(0, qq) <> 0.0 Then
-                        PictureBox2a.Series(2).Add(ESRarray(0, qq), ESRarray(4, qq))
+                Do While ESRarray(0, i) <> 0.0
+                    If ESRarray(0, i) <> 0.0 Then
+                        PictureBox2a.Series(2).Add(ESRarray(0, i), ESRarray(4, i))
                     End If
-                    qq += 1
+                    i += 1
                 Loop
             End If
             If vGID = 8 Then
-                Do While ESRarray(0, qq) <> 0.0
-                    If ESRarray(0, qq) <> 0.0 Then
-                        PictureBox2a.Series(2).Add(ESRarray(0, qq), ESRarray(5, qq))
+                Do While ESRarray(0, i) <> 0.0
+                    If ESRarray(0, i) <> 0.0 Then
+                        PictureBox2a.Series(2).Add(ESRarray(0, i), ESRarray(5, i))
                     End If
-                    qq += 1
+                    i += 1
                 Loop
             End If
             If vGID = 3 And Me.Text = "FENVINIX Component Simulator: Inductors" Then
                 PictureBox2a.Series(2).Clear()
-                Dim u As Integer = 500
-                Do Until u = 2450
-                    ' Q for inductors comes from a cubic in u, not from stored points. u runs 500,
-                    ' 550, … 2400, and the loop exits when u reaches 2450, so it draws 39 points:
+                Dim freq As Integer = 500
+                Do Until freq = 2450
+                    ' Q for inductors comes from a cubic in freq, not from stored points. freq runs
+                    ' 500, 550, … 2400, and the loop exits when freq reaches 2450, so it draws 39 points:
                     ' (2400 − 500) / 50 + 1.
-                    PictureBox2a.Series(2).Add(CDbl(u), (CDbl(Q3) * (u ^ 3) + Q2 * (u ^ 2) + Q1 * u + Qval))
-                    u += 50
+                    PictureBox2a.Series(2).Add(CDbl(freq), (Q3 * (freq ^ 3) + Q2 * (freq ^ 2) + Q1 * freq + Qval))
+                    freq += 50
                 Loop
             End If
 
             If vGID = 9 And Me.Text = "FENVINIX Component Simulator: Inductors" Then
                 PictureBox2a.Series(2).Clear()
-                Dim u As Integer = 500
-                Do Until u = 2450
+                Dim freq As Integer = 500
+                Do Until freq = 2450
                     ' Same sweep as the Q curve: 39 points from 500 to 2400. Here L3, L2, L1 and
                     ' Lval are the cubic's coefficients and constant.
-                    PictureBox2a.Series(2).Add(CDbl(u), (CDbl(L3) * (u ^ 3) + L2 * (u ^ 2) + L1 * u + Lval))
-                    u += 50
+                    PictureBox2a.Series(2).Add(CDbl(freq), (L3 * (freq ^ 3) + L2 * (freq ^ 2) + L1 * freq + Lval))
+                    freq += 50
                 Loop
             End If
             ' The temperature view plots rows 6 and 7 but still stops at the first zero in row 0,
             ' so it shows exactly as many points as there are frequency entries.
             If vGID = 10 Then
-                Do While ESRarray(0, qq) <> 0.0
-                    PictureBox2a.Series(2).Add(ESRarray(6, qq), ESRarray(7, qq))
-                    qq += 1
+                Do While ESRarray(0, i) <> 0.0
+                    PictureBox2a.Series(2).Add(ESRarray(6, i), ESRarray(7, i))
+                    i += 1
                 Loop
             End If
             If vGID = 11 Then
-                Do While ESRarray(0, qq) <> 0.0
-                    PictureBox2a.Series(2).Add(ESRarray(0, qq), ESRarray(4, qq))
-                    qq += 1
+                Do While ESRarray(0, i) <> 0.0
+                    PictureBox2a.Series(2).Add(ESRarray(0, i), ESRarray(4, i))
+                    i += 1
                 Loop
             End If
 
@@ -325,8 +325,6 @@ Partial Public Class Form1
             PictureBox2a.Series(1).Visible = False
             PictureBox2a.Series(2).Visible = True
             PictureBox2a.Axes.Left.Visible = True
-            GoTo MeNow
-MeNow:
             PictureBox2a.Axes.Left.Automatic = False
             ' This left-axis log setting is provisional. The yLog block further down runs later
             ' and sets the final Logarithmic state.
@@ -427,7 +425,7 @@ MeNow:
             PictureBox2a.Axes.Bottom.Minimum = PictureBox2a.Series(2).XValues.Minimum - 10
             PictureBox2a.Axes.Bottom.Maximum = PictureBox2a.Series(2).XValues.Maximum + 1000
         End If
-51234:
+Scale_Slider:
         myReader.Close()
         ' As in pane 1, a Smith view leaves series 2 empty, so it is refilled from SParray rows 0
         ' and 1 for the slider range below.
@@ -475,7 +473,7 @@ MeNow:
 
         End If
         If View4.SelectedItem.ToString = "Current vs FREQ (x,y)" Then
-            GoTo 200
+            GoTo EsrQuery
         End If
 
         ' View4 branches on list position, not on item text as View2 does, so reordering its items
@@ -485,7 +483,7 @@ MeNow:
             Dim da As New OleDbDataAdapter
             Dim ds As New DataSet
             Dim myCommand As New OleDbCommand
-            myCommand.Connection = objConnection
+            myCommand.Connection = ObjConnection
 
             If View4.SelectedIndex < 4 Then
                 PictureBox4.Series(0).Visible = True
@@ -542,9 +540,9 @@ MeNow:
         ' Every index except 4 and 5 ends here. Only those two, plus Current, continue to the ESR
         ' query.
         If View4.SelectedIndex <> 4 And View4.SelectedIndex <> 5 Then
-            GoTo 90
+            GoTo Done
         End If
-200:
+EsrQuery:
         PictureBox4.Series(0).Visible = False
         PictureBox4.Series(1).Visible = False
         PictureBox4.Series(2).Visible = True
@@ -575,7 +573,7 @@ MeNow:
             PictureBox4.Series(1).YValues.DataMember = "FREQ"
         End If
         PictureBox4.Series(1).CheckDataSource()
-90:
+Done:
     End Sub
 
     ''' <summary>

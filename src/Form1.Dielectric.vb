@@ -447,7 +447,7 @@ Partial Public Class Form1
                 ' ESR = (7e7/(2πc)/Q1/C1 + ESRsrf·√(c/SRF)) / 1000. For example, c=100, Q1=1000,
                 ' C1=100, ESRsrf=0.1 and SRF=400 give (1.114 + 0.05)/1000 ≈ 0.00116. Zero divisors
                 ' give Infinity or NaN rather than an exception, since these are Doubles.
-                ESRarray(1, i) = ((7 * (10 ^ 7) / (6.283185307179586 * c)) / q1val / c1val + esrsrfVal * Math.Sqrt(c / srfValue)) / 1000
+                ESRarray(1, i) = ((7 * (10 ^ 7) / (2 * Math.PI * c)) / q1val / c1val + esrsrfVal * Math.Sqrt(c / srfValue)) / 1000
 
                 ESRarray(2, i) = ind
                 ' This is the capacitance seen at frequency c: c1val / (1 -
@@ -463,10 +463,10 @@ Partial Public Class Form1
                 ' reuses it, while Q uses ctemp recomputed at each frequency.
                 cCap = ctemp
                 xL = 2 * Math.PI * cfreq * ind * 0.001
-                xC = xL - 10 ^ 6 / (2 * Math.PI * cfreq * cCap)
+                xNet = xL - 10 ^ 6 / (2 * Math.PI * cfreq * cCap)
                 ' |Z| = √(X² + ESR²), where X is inductive minus capacitive reactance. Format
                 ' rounds it to four decimals before it is stored back as a number.
-                ESRarray(5, i) = Format(Math.Sqrt(xC ^ 2 + ESRarray(1, i) ^ 2), "0.0000")
+                ESRarray(5, i) = Format(Math.Sqrt(xNet ^ 2 + ESRarray(1, i) ^ 2), "0.0000")
 
                 'Current based on Voltage--------------------------
                 If (0.707 * wVolt / ESRarray(5, i)) > Math.Sqrt(vWatt / ESRarray(1, i)) Then
@@ -488,7 +488,7 @@ Partial Public Class Form1
                     ESRarray(0, i) = c * (10 ^ (1 / PPD))
                     c = ESRarray(0, i)
 
-                    ESRarray(1, i) = ((7 * (10 ^ 7) / (6.283185307179586 * c)) / q1val / c1val + esrsrfVal * Math.Sqrt(c / srfValue)) / 1000
+                    ESRarray(1, i) = ((7 * (10 ^ 7) / (2 * Math.PI * c)) / q1val / c1val + esrsrfVal * Math.Sqrt(c / srfValue)) / 1000
 
                     ESRarray(2, i) = ind
                     ctemp = c1val / (1 - (6.2832 * c) ^ (2) * (ind * (10 ^ -9) * c1val))
@@ -498,8 +498,8 @@ Partial Public Class Form1
 
                     'Current (Amps) & Impedance calcs based on Frequency -------------->>>>>>>>>>>>>>>>>>>>>>>>>>>
                     xL = 2 * Math.PI * c * ind * 0.001
-                    xC = xL - 10 ^ 6 / (2 * Math.PI * c * cCap)
-                    ESRarray(5, i) = Format(Math.Sqrt(xC ^ 2 + ESRarray(1, i) ^ 2), "0.0000")
+                    xNet = xL - 10 ^ 6 / (2 * Math.PI * c * cCap)
+                    ESRarray(5, i) = Format(Math.Sqrt(xNet ^ 2 + ESRarray(1, i) ^ 2), "0.0000")
 
                     'Current based on Voltage--------------------------
                     If (0.707 * wVolt / ESRarray(5, i)) > Math.Sqrt(vWatt / ESRarray(1, i)) Then

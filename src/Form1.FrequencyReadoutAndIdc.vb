@@ -32,12 +32,12 @@ Partial Public Class Form1
         ImaxUnits.Text = "A RMS at " + selFREQ.Text + " MHz"
         ' CInt rounds to even on a half, so 12.5 gives 12 and 13.5 gives 14; the Q and L
         ' polynomials below are evaluated at that whole number.
-        y = CInt(CursorTool1.XValue)
+        cursorFreq = CInt(CursorTool1.XValue)
         ' The Q and L readouts update only while the form title matches this exact string.
         If Me.Text = "FENVINIX Component Simulator: Inductors" Then
-            ' Cubic fit, e.g. Q3=0, Q2=0, Q1=2, Qval=5 at y=10 gives 25.0000.
-            CurQ.Text = Format(CDbl(Q3 * y ^ 3 + Q2 * y ^ 2 + Q1 * y + Qval), "0.0000")
-            TextBox7.Text = Format(CDbl(L3 * y ^ 3 + L2 * y ^ 2 + L1 * y + Lval), "0.0000")
+            ' Cubic fit, e.g. Q3=0, Q2=0, Q1=2, Qval=5 at cursorFreq=10 gives 25.0000.
+            CurQ.Text = Format(Q3 * cursorFreq ^ 3 + Q2 * cursorFreq ^ 2 + Q1 * cursorFreq + Qval, "0.0000")
+            TextBox7.Text = Format(L3 * cursorFreq ^ 3 + L2 * cursorFreq ^ 2 + L1 * cursorFreq + Lval, "0.0000")
         End If
 EndChanged:
     End Sub
@@ -54,11 +54,11 @@ EndChanged:
         ESRdata = New OleDbCommand("SELECT qryGetPART.SRF as SRFval, qryGetPART.PointsPerDecade as PPD, qryGetPART.C1Mhz as C1Val, qryGetPART.Ind1 as IndVal, qryGetPart.LowF as FreqLow, qryGetPart.HighF as FreqHigh, qryGetPart.CalcQ1 as Q1val, qryGetPart.ESRatSRF as ESRSRFval, qryGetPart.SParam, qryGetPart.ESRval, qryGetPart.Impval, qryGetPart.Qval, qryGetPart.Mhz, qryGetPart.ESLval, qryGetPart.PC1, qryGetPart.PL1, qryGetPart.PL2, qryGetPart.PR1, qryGetPart.PR2, qryGetPart.LVal  FROM qryGetPART", ObjConnection)
         ' OLE DB binds parameters by position, not by name, so this must stay the only value
         ' qryGetPART expects.
-        ESRdata.Parameters.AddWithValue("PNum", CObj(FENVINIXPartNumber.Text))
+        ESRdata.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
 
         Dim i As Integer
 
-        ESRvalue = CType(ESRdata.ExecuteReader(), OleDbDataReader)
+        ESRvalue = ESRdata.ExecuteReader()
         i = 0
         ' Only the frequency row is cleared; other rows keep the previous part's values beyond the
         ' new point count.
@@ -115,31 +115,31 @@ EndChanged:
                 FreqLow = CDbl(ESRvalue("FreqLow").ToString)
             Else
                 MsgBox("No Lower Frequency defined for this part.")
-                FreqLow = CDbl(0)
+                FreqLow = 0
             End If
             If (ESRvalue("FreqHigh").ToString + "") > "" Then
                 FreqHigh = CDbl(ESRvalue("FreqHigh").ToString)
             Else
                 MsgBox("No Upper Frequency defined for this part.")
-                FreqHigh = CDbl(0)
+                FreqHigh = 0
             End If
             If (ESRvalue("SRFVal").ToString + "") > "" Then
                 SRFValue = CDbl(ESRvalue("SRFVal").ToString)
             Else
                 MsgBox("No SRF Value defined for this part.")
-                SRFValue = CDbl(0)
+                SRFValue = 0
             End If
             If (ESRvalue("ESLval").ToString + "") > "" Then
                 ESLVal = CDbl(ESRvalue("ESLval").ToString)
             Else
                 MsgBox("No ESL Value defined for this part size.")
-                ESLVal = CDbl(0)
+                ESLVal = 0
             End If
             If (ESRvalue("IndVal").ToString + "") > "" Then
                 IndVal = CDbl(ESRvalue("IndVal").ToString)
             Else
                 MsgBox("No Ind value defined for this part.")
-                IndVal = CDbl(0)
+                IndVal = 0
             End If
             If (ESRvalue("PPD").ToString + "") > "" Then
                 ' This function has no error handler, so a non-numeric value throws to the caller.
@@ -152,19 +152,19 @@ EndChanged:
                 Q1Val = CDbl(ESRvalue("Q1val").ToString)
             Else
                 MsgBox("No Q1 value indicated for this part.")
-                Q1Val = CDbl(0)
+                Q1Val = 0
             End If
             If (ESRvalue("C1val").ToString + "") > "" Then
                 C1Val = CDbl(ESRvalue("C1val").ToString)
             Else
                 MsgBox("No C1 value indicated for this part.")
-                C1Val = CDbl(0)
+                C1Val = 0
             End If
             If (ESRvalue("ESRSRFval").ToString + "") > "" Then
                 ESRatSRFVal = CDbl(ESRvalue("ESRSRFval").ToString)
             Else
                 MsgBox("No ESR at SRF value indicated for this part.")
-                ESRatSRFVal = CDbl(0)
+                ESRatSRFVal = 0
             End If
 
             ' Only the exact text "YES" enables S-parameter views; an empty field leaves vSP False
@@ -229,7 +229,7 @@ EndChanged:
 
         Else
             MsgBox("No IDC Part exists for this particular packaging option.")
-            GoTo AddHyperlinksforIDC
+            GoTo Done
 
         End If
 
@@ -243,7 +243,7 @@ EndChanged:
 
                 ' Row 2 repeats the part's single inductance value for every point; row 4 holds
                 ' the per-point value.
-                ESRarray(2, i) = CDbl(IndVal)
+                ESRarray(2, i) = IndVal
                 ESRarray(3, i) = CDbl(IIf((ESRvalue("Qval").ToString + "") > "", ESRvalue("Qval").ToString, 0))
                 ESRarray(5, i) = CDbl(IIf((ESRvalue("Impval").ToString + "") > "", ESRvalue("Impval").ToString, 0))
                 ESRarray(4, i) = CDbl(IIf((ESRvalue("LVal").ToString + "") > "", ESRvalue("LVal").ToString, 0))
@@ -252,8 +252,8 @@ EndChanged:
         Loop While ESRvalue.Read
         'Retreive S parameter information for the selected size.
         SPdata = New OleDbCommand("SELECT qry_LoadSPnative.[Mhz] as FreqVal, qry_LoadSPnative.[S11dB] as S11val, qry_LoadSPnative.[S12dB] as S12val, qry_LoadSPnative.[S21dB] as S21val, qry_LoadSPnative.[S22dB] as S22val FROM(qry_LoadSPnative) ", ObjConnection)
-        SPdata.Parameters.AddWithValue("PNum", CObj(FENVINIXPartNumber.Text))
-        SPvalue = CType(SPdata.ExecuteReader(), OleDbDataReader)
+        SPdata.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
+        SPvalue = SPdata.ExecuteReader()
         i = 0
         For i = 0 To 5000
             SParray(0, i) = 0
@@ -277,8 +277,8 @@ EndChanged:
         SPdata.Dispose()
         HPdata = New OleDbCommand("SELECT qryGetSizeVariables.[hyperlinkPAD] as PadVal, qryGetSizeVariables.[hyperlinkSPEC] as Specval FROM(qryGetSizeVariables) ", ObjConnection)
         ' A size must be selected; otherwise SelectedItem is Nothing and ToString throws.
-        HPdata.Parameters.AddWithValue("Size", CObj(selSize.SelectedItem.ToString))
-        HPvalue = CType(HPdata.ExecuteReader(), OleDbDataReader)
+        HPdata.Parameters.AddWithValue("Size", selSize.SelectedItem.ToString)
+        HPvalue = HPdata.ExecuteReader()
         ' These defaults stay when the size's link column is empty.
         PadHyperlink = "http://www.components.example"
         SpecHyperlink = "http://www.components.example"
@@ -291,7 +291,7 @@ EndChanged:
         End If
         HPvalue.Close()
 
-AddHyperlinksforIDC:
+Done:
         ESRvalue.Close()
     End Function
 

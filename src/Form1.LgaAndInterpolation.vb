@@ -321,7 +321,7 @@ L2:
 
             CurQ.Text = Format(DYLQ * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(3, I - 1), "0.0000")
 
-            GetIND = CDbl(Format((CDbl(DYLEL) * (curFreq - CDbl(ESRarray(0, I - 1))) / CDbl(DXHL) + CDbl(ESRarray(2, I - 1))), "0.0000"))
+            curInd = CDbl(Format((CDbl(DYLEL) * (curFreq - CDbl(ESRarray(0, I - 1))) / CDbl(DXHL) + CDbl(ESRarray(2, I - 1))), "0.0000"))
 
             Dim Omegal, Xcap, newcapval, newZval As Double
 
@@ -334,21 +334,21 @@ L2:
             ' With frequency in MHz, inductance in nH and capacitance in pF, these factors give
             ' ohms. Example: f 100, L 1, C 100 gives Omegal 0.628, and Xcap becomes 0.628 - 15.92
             ' = -15.29.
-            Omegal = 2 * PI * getval * GetIND * 0.001
+            Omegal = 2 * PI * getval * curInd * 0.001
             Xcap = Omegal - (1000000 / (2 * PI * getval * newcapval))
 
             newZval = CDbl(Format(Math.Sqrt((Xcap ^ 2) + (GetESR ^ 2)), "0.0000"))
 
             ' C/(1 - w^2*L*C) in the same units. Example: f 100, L 1, C 100 gives 100/(1 - 0.0395)
             ' = 104.1 pF.
-            EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * getval) ^ 2) * GetIND * 0.000000001 * newcapval))), "0.0000")
+            EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * getval) ^ 2) * curInd * 0.000000001 * newcapval))), "0.0000")
 
             ' The branch depends on the exact form caption text, so changing a caption changes the
             ' calculation path.
             If Me.Text <> "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" And Me.Text <> "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" And Me.Text <> "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
 
                 TextBox7.Text = newZval
-                TextBox6.Text = GetIND
+                TextBox6.Text = curInd
                 Label14.Text = "pF"
                 If Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Then
                     If EffCapval.Text >= 1000 Then
@@ -365,8 +365,8 @@ L2:
 
 
                 TextBox6.Text = Format(DYHImp * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(4, I - 1), "0.0000")
-                GetIND = Format(DYHImp * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(4, I - 1), "0.0000")
-                EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * getval) ^ 2) * GetIND * 0.000000001 * newcapval))), "0.0000")
+                curInd = Format(DYHImp * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(4, I - 1), "0.0000")
+                EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * getval) ^ 2) * curInd * 0.000000001 * newcapval))), "0.0000")
                 EffCapval.Text = Format(EffCapval.Text / 1000, "0.0000")
                 Label14.Text = "nF"
             End If

@@ -60,9 +60,7 @@ Partial Public Class Form1
     ''' nothing.
     ''' </summary>
     Private Sub SizeBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SizeBox1.SelectedIndexChanged
-        Dim select_Size As String
-        select_Size = SizeBox1.SelectedItem.ToString
-        Select Case select_Size
+        Select Case SizeBox1.SelectedItem.ToString
             Case "Normal"
                 PictureBox1.Width = 378
                 PictureBox1.Height = 273
@@ -101,9 +99,7 @@ Partial Public Class Form1
     ''' hidden; Normal moves it back to 619.
     ''' </summary>
     Private Sub SizeBox3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SizeBox3.SelectedIndexChanged
-        Dim select_Size As String
-        select_Size = SizeBox3.SelectedItem.ToString
-        Select Case select_Size
+        Select Case SizeBox3.SelectedItem.ToString
             Case "Normal"
                 View3.Left = 619
                 SizeBox3.Left = 843
@@ -207,17 +203,17 @@ Partial Public Class Form1
         ' Only the first row is used. With no row the lookups fail, the strings stay Nothing, and
         ' both axes fall back to linear.
         reader.Read()
-        Dim LogX As String = reader("XAxisType").ToString
-        Dim LogY As String = reader("YAxisType").ToString
+        Dim xAxisType As String = reader("XAxisType").ToString
+        Dim yAxisType As String = reader("YAxisType").ToString
         Dim Xval As String = reader("XValue").ToString
         Dim Yval As String = reader("YValue").ToString
-        Dim LogXB As Boolean = False
-        If LogX = "Log" Then
-            LogXB = True
+        Dim xLog As Boolean = False
+        If xAxisType = "Log" Then
+            xLog = True
         End If
-        Dim LogYB As Boolean = False
-        If LogY = "Log" Then
-            LogYB = True
+        Dim yLog As Boolean = False
+        If yAxisType = "Log" Then
+            yLog = True
         End If
         objCommand.Dispose()
         PictureBox3.Series(0).Clear()        'Turn everything off
@@ -266,30 +262,30 @@ Partial Public Class Form1
                     Case 2 : objCMD.CommandText = "qryS21pnumFLY"
                     Case 3 : objCMD.CommandText = "qryS22pnumFLY"
                     Case 4
-                        Dim objCMD3 As New System.Data.OleDb.OleDbCommand("SELECT qryXYSParam11.Mhz, qryXYSParam11.dB FROM qryXYSParam11 ", ObjConnection)
-                        objCMD3.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
-                        Dim reader3 As System.Data.OleDb.OleDbDataReader
-                        reader3 = objCMD3.ExecuteReader()
+                        Dim xyCommand As New System.Data.OleDb.OleDbCommand("SELECT qryXYSParam11.Mhz, qryXYSParam11.dB FROM qryXYSParam11 ", ObjConnection)
+                        xyCommand.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
+                        Dim xyReader As System.Data.OleDb.OleDbDataReader
+                        xyReader = xyCommand.ExecuteReader()
                         PictureBox3.Series(2).Clear()
-                        Do While reader3.Read()
-                            PictureBox3.Series(2).Add(reader3("Mhz").ToString, reader3("dB").ToString)
+                        Do While xyReader.Read()
+                            PictureBox3.Series(2).Add(xyReader("Mhz").ToString, xyReader("dB").ToString)
                             reader.Read()
                         Loop
-                        reader3.Close()
-                        objCMD3.Dispose()
+                        xyReader.Close()
+                        xyCommand.Dispose()
                     Case 5
                         If Me.Text <> "FENVINIX Component Simulator: Low Inductance Capacitors - LGA" Then
-                            Dim objCMD3 As New System.Data.OleDb.OleDbCommand("SELECT qryXYSParam12.Mhz, qryXYSParam12.dB FROM qryXYSParam12 ", ObjConnection)
-                            objCMD3.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
-                            Dim reader3 As System.Data.OleDb.OleDbDataReader
-                            reader3 = objCMD3.ExecuteReader()
+                            Dim xyCommand As New System.Data.OleDb.OleDbCommand("SELECT qryXYSParam12.Mhz, qryXYSParam12.dB FROM qryXYSParam12 ", ObjConnection)
+                            xyCommand.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
+                            Dim xyReader As System.Data.OleDb.OleDbDataReader
+                            xyReader = xyCommand.ExecuteReader()
                             PictureBox3.Series(2).Clear()
-                            Do While reader3.Read()
-                                PictureBox3.Series(2).Add(reader3("Mhz").ToString, reader3("dB").ToString)
+                            Do While xyReader.Read()
+                                PictureBox3.Series(2).Add(xyReader("Mhz").ToString, xyReader("dB").ToString)
                                 reader.Read()
                             Loop
-                            reader3.Close()
-                            objCMD3.Dispose()
+                            xyReader.Close()
+                            xyCommand.Dispose()
                         Else
                             Dim g As Integer = 0
                             PictureBox3.Series(2).Clear()
@@ -315,13 +311,13 @@ Partial Public Class Form1
                     PictureBox3.Series(0).DataSource = dataSet.Tables(0) 'just your basic sparameter plot
                     PictureBox3.Series(1).XValues.DataMember = Xval 'plots the cursors and scds
                     PictureBox3.Series(1).YValues.DataMember = Yval
-                    If LogXB = True Then
+                    If xLog = True Then
                         PictureBox3.Axes.Bottom.LogarithmicBase = 10
                         PictureBox3.Axes.Bottom.Logarithmic = True
                     Else
                         PictureBox3.Axes.Bottom.Logarithmic = False
                     End If
-                    If LogYB = True Then
+                    If yLog = True Then
                         PictureBox3.Axes.Left.LogarithmicBase = 10
                         PictureBox3.Axes.Left.Logarithmic = True
                     Else
@@ -351,7 +347,7 @@ Partial Public Class Form1
                     Else
                         PictureBox3.Axes.Left.Maximum = PictureBox3.Series(2).YValues.Maximum
                     End If
-                    If LogYB = True Then
+                    If yLog = True Then
                         PictureBox3.Axes.Left.Automatic = False
                         PictureBox3.Axes.Left.LogarithmicBase = 10
                         PictureBox3.Axes.Left.MinorGrid.Visible = True
@@ -360,7 +356,7 @@ Partial Public Class Form1
                         PictureBox3.Axes.Left.Logarithmic = False
                         PictureBox3.Axes.Left.MinorGrid.Visible = False
                     End If
-                    If LogXB = True Then
+                    If xLog = True Then
                         PictureBox3.Axes.Bottom.Automatic = False
                         PictureBox3.Axes.Bottom.LogarithmicBase = 10
                         PictureBox3.Axes.Bottom.Logarithmic = True
@@ -470,7 +466,7 @@ begin_here:
         PictureBox3.Series(2).Visible = True
         PictureBox3.Axes.Left.Visible = True
 
-        ' This forces a log left axis for every plot. The LogYB block further down runs later and
+        ' This forces a log left axis for every plot. The yLog block further down runs later and
         ' turns it off again for linear views, so that block must stay after this one.
         PictureBox3.Axes.Left.Automatic = False
         PictureBox3.Axes.Left.Logarithmic = True
@@ -535,7 +531,7 @@ begin_here:
             PictureBox3.Axes.Left.Maximum = Int(PictureBox3.Series(2).YValues.Maximum) + 1
         End If
 
-        If LogXB = True Then
+        If xLog = True Then
             PictureBox3.Axes.Bottom.Automatic = False
             PictureBox3.Axes.Bottom.LogarithmicBase = 10
             PictureBox3.Axes.Bottom.Logarithmic = True
@@ -545,7 +541,7 @@ begin_here:
             PictureBox3.Axes.Bottom.MinorGrid.Visible = False
         End If
         'Here - modifying low inductance so that it works like the original Spice Mic...
-        If LogYB = True Then
+        If yLog = True Then
             PictureBox3.Axes.Left.MinorGrid.Visible = True
             If Yval = "Ohms" Then
                 PictureBox3.Axes.Left.Automatic = False

@@ -6,9 +6,8 @@ Partial Public Class Form1
 #Region "Text size setting -> Options Form"
 
     Private Sub SizeBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SizeBox4.SelectedIndexChanged
-        Dim varSizeBoxTxt As String = SizeBox4.SelectedItem.ToString
         ' Any text other than these three cases leaves the layout unchanged.
-        Select Case varSizeBoxTxt
+        Select Case SizeBox4.SelectedItem.ToString
             Case "Normal"
                 ' Normal puts the selector row 26 px above the chart (360 to 386) and the chart
                 ' fills 602 to 946 across, then shows the other three panes again.

@@ -30,7 +30,7 @@ Partial Public Class Form1
 
 
             dqIndex = 0
-            y = 1
+            cursorFreq = 1
             ' This loop only ever enables termination buttons. A button whose code does not come
             ' back keeps whatever Enabled state it already had.
             If ResultSet.HasRows Then

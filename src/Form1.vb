@@ -59,9 +59,9 @@ Partial Public Class Form1
     ''' </summary>
     Public L1, L2, L3, Lval As Double
     Public LforPrint As String
-    Public GetIND As Double
+    Public curInd As Double
     Public callSP As Double
-    Public y As Integer
+    Public cursorFreq As Integer
     ''' <summary>
     ''' These Double fields start at 0 before their first assignment. Dividing a Double by 0 gives
     ''' Infinity or NaN rather than an exception, so a result built from an unset field comes out as
@@ -70,7 +70,7 @@ Partial Public Class Form1
     Public cfreq As Double
     Public cCap As Double
     Public xL As Double
-    Public xC As Double
+    Public xNet As Double
     Public wVolt As Double
     Public vWatt As Double
     Friend WithEvents LowInductanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

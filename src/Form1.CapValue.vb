@@ -20,12 +20,11 @@ Partial Public Class Form1
         ' the temperature list and builds the part number, but skips the tolerance bands there, so
         ' the settings made here remain.
         If Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Then
-            Dim tempLocChar As Double
-            Dim LocChar As Integer
+            Dim capValue As Double
             ' Takes the number between "= " and the last two characters. For "101 = 100pF", "=" is
             ' at 5, so Mid starts at 7 and takes 11-5-3 = 3 characters, giving "100".
-            tempLocChar = CDbl(Mid(selCap.Text, InStr(selCap.Text, "=") + 2, Len(selCap.Text) - InStr(selCap.Text, "=") - 3))
-            If tempLocChar < 10 Then
+            capValue = CDbl(Mid(selCap.Text, InStr(selCap.Text, "=") + 2, Len(selCap.Text) - InStr(selCap.Text, "=") - 3))
+            If capValue < 10 Then
                 radTol1.Enabled = True
                 radTol2.Enabled = True
                 radTol3.Enabled = True
@@ -55,15 +54,9 @@ Partial Public Class Form1
         ' with Exit Sub, so the inductor and Else branches never run for it.
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - LICC (RoHs)" Then
             Dim ESRresultdata As System.Data.OleDb.OleDbDataReader
-            Dim LocChar As Integer
-            Dim tempLocChar As Integer
-            Dim posi As Integer
-            Dim tempPartStr3 As String
-            Dim NVPDataR As System.Data.OleDb.OleDbDataReader
-            Dim tempPartStr2 As String
-            Dim tempPartStr5, tempPartStr As String
-            Dim tempPartStr4, tempVolt1, tempTemp1 As Double
-            tempPartStr = selSize.Text
+            Dim i As Integer
+            Dim chipSize As String
+            chipSize = selSize.Text
             ' The text before "=" in selVoltage must parse as an integer, because it becomes the
             ' voltage bar limit.
             VoltBar.Maximum = CInt(Mid(selVoltage.Text, 1, InStr(selVoltage.Text, "=") - 1))
@@ -71,10 +64,10 @@ Partial Public Class Form1
             ' The lookup key is size + first character of voltage + first character of temperature
             ' + 3-character capacitance code, for example "0508" + "2" + "X" + "101" =
             ' "05082X101".
-            FENVINIXPartNumber.Text = tempPartStr + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
+            FENVINIXPartNumber.Text = chipSize + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
             ' Only the suffixed form gets "MAT2A". The query below is keyed on the unsuffixed
             ' number.
-            FENVINIXPartNumberFINAL.Text = tempPartStr + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT2A"
+            FENVINIXPartNumberFINAL.Text = chipSize + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT2A"
             ' The SQL has no markers of its own, so the saved query takes its parameters in order.
             ' OLE DB binds by position, so the parameter name is not used for matching.
             ESRdata = New System.Data.OleDb.OleDbCommand("SELECT qry_LoadLGA.[Mhz] as FreqVal, qry_LoadLGA.[Zval] as Zval, qry_LoadLGA.[ESR] as ESR, qry_LoadLGA.[S21] as S21, qry_LoadLGA.[Ind1] as Ind1, qry_LoadLGA.[TempChg] as Temp1, qry_LoadLGA.[CapChg] as Cap1 FROM(qry_LoadLGA) ", ObjConnection)
@@ -82,24 +75,24 @@ Partial Public Class Form1
             ESRresultdata = ESRdata.ExecuteReader()
             ' Only the frequency row of columns 0 to 7 is cleared. The other rows, and any column
             ' past 7, keep their earlier values until the read loop overwrites them.
-            For LocChar = 0 To 7
-                ESRarray(0, LocChar) = 0.0 ' Mhz
+            For i = 0 To 7
+                ESRarray(0, i) = 0.0 ' Mhz
             Next
-            LocChar = 0
+            i = 0
             While ESRresultdata.Read
                 ' DBNull.ToString gives "", so an empty or null column becomes 0. This runs for
                 ' every row, so the box ends up holding the last row's value.
                 TextBox6.Text = IIf(ESRresultdata.Item("Ind1").ToString & "" > "", ESRresultdata.Item("Ind1").ToString, 0)
-                ' Rows with no frequency are skipped without advancing LocChar, which keeps the
+                ' Rows with no frequency are skipped without advancing i, which keeps the
                 ' loaded points packed from column 0. Rows 3 and 4 are not written here.
                 If ESRresultdata.Item("FreqVal").ToString & "" > "" Then
-                    ESRarray(0, LocChar) = IIf(ESRresultdata.Item("FreqVal").ToString & "" > "", ESRresultdata.Item("FreqVal").ToString, 0)
-                    ESRarray(1, LocChar) = IIf(ESRresultdata.Item("S21").ToString & "" > "", ESRresultdata.Item("S21").ToString, 0)
-                    ESRarray(2, LocChar) = IIf(ESRresultdata.Item("ESR").ToString & "" > "", ESRresultdata.Item("ESR").ToString, 0)
-                    ESRarray(5, LocChar) = IIf(ESRresultdata.Item("Zval").ToString & "" > "", ESRresultdata.Item("Zval").ToString, 0)
-                    ESRarray(6, LocChar) = IIf(ESRresultdata.Item("Temp1").ToString & "" > "", ESRresultdata.Item("Temp1").ToString, 0)
-                    ESRarray(7, LocChar) = IIf(ESRresultdata.Item("Cap1").ToString & "" > "", ESRresultdata.Item("Cap1").ToString, 0)
-                    LocChar += 1
+                    ESRarray(0, i) = IIf(ESRresultdata.Item("FreqVal").ToString & "" > "", ESRresultdata.Item("FreqVal").ToString, 0)
+                    ESRarray(1, i) = IIf(ESRresultdata.Item("S21").ToString & "" > "", ESRresultdata.Item("S21").ToString, 0)
+                    ESRarray(2, i) = IIf(ESRresultdata.Item("ESR").ToString & "" > "", ESRresultdata.Item("ESR").ToString, 0)
+                    ESRarray(5, i) = IIf(ESRresultdata.Item("Zval").ToString & "" > "", ESRresultdata.Item("Zval").ToString, 0)
+                    ESRarray(6, i) = IIf(ESRresultdata.Item("Temp1").ToString & "" > "", ESRresultdata.Item("Temp1").ToString, 0)
+                    ESRarray(7, i) = IIf(ESRresultdata.Item("Cap1").ToString & "" > "", ESRresultdata.Item("Cap1").ToString, 0)
+                    i += 1
                 End If
             End While
             ESRresultdata.Close()
@@ -111,9 +104,9 @@ Partial Public Class Form1
         End If
         If Me.Text = "FENVINIX Component Simulator: Inductors" Then
             Dim QLresult As System.Data.OleDb.OleDbDataReader
-            Dim ESRresultdataL As System.Data.OleDb.OleDbDataReader
+            Dim SPresult As System.Data.OleDb.OleDbDataReader
             Dim HPresult As System.Data.OleDb.OleDbDataReader
-            Dim LocChar As Integer
+            Dim i As Integer
             ' As for capacitors, the previous value's choices are cleared. The handlers of the
             ' cleared buttons rewrite the code and check termination 1 and packaging 1 again, so
             ' this comes first and packaging last.
@@ -147,24 +140,24 @@ Partial Public Class Form1
 
             SPdataL = New System.Data.OleDb.OleDbCommand("SELECT qry_LoadSPnative.[Mhz] as FreqVal, qry_LoadSPnative.[S11dB] as S11dBval, qry_LoadSPnative.[S11Phase] as S11Phaseval, qry_LoadSPnative.[S12dB] as S12dBval, qry_LoadSPnative.[S12Phase] as S12Phaseval FROM(qry_LoadSPnative) ", ObjConnection)
             SPdataL.Parameters.AddWithValue("PNum", FENVINIXPartNumber.Text)
-            ESRresultdataL = SPdataL.ExecuteReader()
+            SPresult = SPdataL.ExecuteReader()
             ' SParray must have at least 5001 columns. The read loop has no bound of its own, so
             ' the array size limits how many rows can load.
-            For LocChar = 0 To 5000
-                SParray(0, LocChar) = 0.0 ' Mhz
+            For i = 0 To 5000
+                SParray(0, i) = 0.0 ' Mhz
             Next
-            LocChar = 0
-            While ESRresultdataL.Read
-                If ESRresultdataL.Item("FreqVal").ToString & "" > "" Then
-                    SParray(0, LocChar) = IIf(ESRresultdataL.Item("FreqVal").ToString & "" > "", ESRresultdataL.Item("FreqVal").ToString, 0)
-                    SParray(1, LocChar) = IIf(ESRresultdataL.Item("S11dBval").ToString & "" > "", ESRresultdataL.Item("S11dBval").ToString, 0)
-                    SParray(2, LocChar) = IIf(ESRresultdataL.Item("S12dBval").ToString & "" > "", ESRresultdataL.Item("S12dBval").ToString, 0)
-                    SParray(3, LocChar) = IIf(ESRresultdataL.Item("S11Phaseval").ToString & "" > "", ESRresultdataL.Item("S11Phaseval").ToString, 0)
-                    SParray(4, LocChar) = IIf(ESRresultdataL.Item("S12Phaseval").ToString & "" > "", ESRresultdataL.Item("S12Phaseval").ToString, 0)
-                    LocChar += 1
+            i = 0
+            While SPresult.Read
+                If SPresult.Item("FreqVal").ToString & "" > "" Then
+                    SParray(0, i) = IIf(SPresult.Item("FreqVal").ToString & "" > "", SPresult.Item("FreqVal").ToString, 0)
+                    SParray(1, i) = IIf(SPresult.Item("S11dBval").ToString & "" > "", SPresult.Item("S11dBval").ToString, 0)
+                    SParray(2, i) = IIf(SPresult.Item("S12dBval").ToString & "" > "", SPresult.Item("S12dBval").ToString, 0)
+                    SParray(3, i) = IIf(SPresult.Item("S11Phaseval").ToString & "" > "", SPresult.Item("S11Phaseval").ToString, 0)
+                    SParray(4, i) = IIf(SPresult.Item("S12Phaseval").ToString & "" > "", SPresult.Item("S12Phaseval").ToString, 0)
+                    i += 1
                 End If
             End While
-            ESRresultdataL.Close()
+            SPresult.Close()
             SPdataL.Dispose()
 
             ' These values are looked up by size alone, not by part number. The defaults set below
@@ -184,10 +177,8 @@ Partial Public Class Form1
             HPdata.Dispose()
             ' The chosen views follow the new value.
             MasterPartList_SelectedIndexChanged(sender, e)
-            Dim tempLocChar As Double
-            tempLocChar = CDbl(LforPrint)
-            Dim tempL As Integer
-            tempLocChar = tempLocChar
+            Dim indValue As Double
+            indValue = CDbl(LforPrint)
             ' Inductors never offer tolerances 1, 2, 7, 10 or 11, and 3 only in 0402. The size and
             ' value bands below show the rest.
             radTol1.Visible = False
@@ -202,7 +193,7 @@ Partial Public Class Form1
             ' These three bands do not overlap, so exactly one applies: below 4.7 gives 4/5/6, 4.7
             ' up to 10 gives 5/6, and 10 or more gives 8/9. 0402 has its own bands below.
             If selSize.Text = "0805" Or selSize.Text = "0603" Then
-                If tempLocChar < 4.7 Then
+                If indValue < 4.7 Then
                     radTol4.Visible = True
                     radTol5.Visible = True
                     radTol6.Visible = True
@@ -214,7 +205,7 @@ Partial Public Class Form1
                     radTol8.Enabled = False
                     radTol9.Enabled = False
                 End If
-                If tempLocChar >= 4.7 And tempLocChar < 10 Then
+                If indValue >= 4.7 And indValue < 10 Then
                     radTol4.Visible = False
                     radTol5.Visible = True
                     radTol6.Visible = True
@@ -226,7 +217,7 @@ Partial Public Class Form1
                     radTol8.Enabled = False
                     radTol9.Enabled = False
                 End If
-                If tempLocChar >= 10 Then
+                If indValue >= 10 Then
                     radTol4.Visible = False
                     radTol5.Visible = False
                     radTol6.Visible = False
@@ -243,13 +234,13 @@ Partial Public Class Form1
             ' both the second and third bands and offers 3/4/5/6. Values below 0.82, and values
             ' between 0.82 and 1.0, show none.
             If selSize.Text = "0402" Then
-                If tempLocChar = 0.82 Or tempLocChar = 1.0 Then
+                If indValue = 0.82 Or indValue = 1.0 Then
                     radTol3.Visible = True
                     radTol4.Visible = True
                     radTol3.Enabled = True
                     radTol4.Enabled = True
                 End If
-                If tempLocChar > 1.0 And tempLocChar < 3.3 Then
+                If indValue > 1.0 And indValue < 3.3 Then
                     radTol3.Visible = True
                     radTol4.Visible = True
                     radTol5.Visible = True
@@ -257,7 +248,7 @@ Partial Public Class Form1
                     radTol4.Enabled = True
                     radTol5.Enabled = True
                 End If
-                If tempLocChar > 2.7 Then
+                If indValue > 2.7 Then
                     radTol4.Visible = True
                     radTol5.Visible = True
                     radTol6.Visible = True
@@ -270,14 +261,14 @@ Partial Public Class Form1
 
             ' Every mode except inductors and LICC RoHs reaches this branch. The order of the
             ' parameters (size, then capacitance) must match the order of the query's parameters.
-            Dim CodeDataLabel As System.Data.OleDb.OleDbCommand
-            Dim CodeResults As System.Data.OleDb.OleDbDataReader
-            Dim zTemp As Integer
-            CodeDataLabel = New System.Data.OleDb.OleDbCommand("SELECT qry_DialSelect.[Temp] as Dval FROM(qry_DialSelect) ", ObjConnection)
-            CodeDataLabel.Parameters.AddWithValue("sval", selSize.Text)
-            CodeDataLabel.Parameters.AddWithValue("cval", selCap.Text)
-            CodeResults = CodeDataLabel.ExecuteReader()
-            zTemp = 0
+            Dim DialData As System.Data.OleDb.OleDbCommand
+            Dim DialResults As System.Data.OleDb.OleDbDataReader
+            Dim dialCount As Integer
+            DialData = New System.Data.OleDb.OleDbCommand("SELECT qry_DialSelect.[Temp] as Dval FROM(qry_DialSelect) ", ObjConnection)
+            DialData.Parameters.AddWithValue("sval", selSize.Text)
+            DialData.Parameters.AddWithValue("cval", selCap.Text)
+            DialResults = DialData.ExecuteReader()
+            dialCount = 0
 
             ' After these are cleared, the part number built below holds only the size and
             ' capacitance code until voltage and temperature are chosen again.
@@ -288,13 +279,13 @@ Partial Public Class Form1
             selTemp.Text = ""
             selTolerance.Text = ""
 
-            While CodeResults.Read
+            While DialResults.Read
                 ' Inserting at the running count appends, so the list keeps the order the reader
                 ' returns.
-                selTemp.Items.Insert(zTemp, CodeResults.Item("Dval").ToString)
-                zTemp += 1
+                selTemp.Items.Insert(dialCount, DialResults.Item("Dval").ToString)
+                dialCount += 1
             End While
-            CodeResults.Close()
+            DialResults.Close()
             ' A new value starts with no tolerance, termination or packaging chosen. The handlers of
             ' the cleared buttons rewrite the code and curTerm, so the choices are forgotten after
             ' them, and each family's own number is built below.
@@ -321,64 +312,52 @@ Partial Public Class Form1
             Else
 
                 If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
-                    Dim tempPartStr5, tempPartStr3 As String
-                    Dim tempPartStr4, tempPartStr As String
-                    Dim tempPartStr2, tempPartStr6, tempPartStr7 As String
-                    Dim LocChar As Integer
-                    tempPartStr = selSize.Text
+                    Dim partPrefix As String
                     ' Only the sizes listed here get a prefix. For any other size the prefix stays
                     ' Nothing, and VB concatenates that as an empty string.
-                    Select Case tempPartStr
+                    Select Case selSize.Text
                         Case Is = "0508"
-                            tempPartStr6 = "W2L1"
+                            partPrefix = "W2L1"
                         Case Is = "0612"
-                            tempPartStr6 = "W3L1"
+                            partPrefix = "W3L1"
                     End Select
                     radTol1.Checked = True
-                    FENVINIXPartNumber.Text = tempPartStr6 + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
-                    FENVINIXPartNumberFINAL.Text = tempPartStr6 + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT"
+                    FENVINIXPartNumber.Text = partPrefix + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
+                    FENVINIXPartNumberFINAL.Text = partPrefix + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT"
                     ' IDC, LGA and LICC leave here with their suffixed number, so the generic part
                     ' number at the end never overwrites it.
                     Exit Sub
                 End If
                 If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Then
-                    Dim tempPartStr5, tempPartStr3 As String
-                    Dim tempPartStr4, tempPartStr As String
-                    Dim tempPartStr2, tempPartStr6, tempPartStr7 As String
-                    Dim LocChar As Integer
-                    tempPartStr = selSize.Text
-                    Select Case tempPartStr
+                    Dim partPrefix As String
+                    Select Case selSize.Text
                         Case Is = "0204"
                             ' The termination code becomes part of the prefix, so Terminators must
                             ' be set before a capacitance is chosen.
-                            tempPartStr6 = "LG12" + Terminators.Text
+                            partPrefix = "LG12" + Terminators.Text
                         Case Is = "0306"
-                            tempPartStr6 = "LG22" + Terminators.Text
+                            partPrefix = "LG22" + Terminators.Text
                         Case Is = "0508"
-                            tempPartStr6 = "LG32" + Terminators.Text
+                            partPrefix = "LG32" + Terminators.Text
                         Case Is = "0805"
-                            tempPartStr6 = "LGC2" + Terminators.Text
+                            partPrefix = "LGC2" + Terminators.Text
                     End Select
-                    FENVINIXPartNumber.Text = tempPartStr6 + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
-                    FENVINIXPartNumberFINAL.Text = tempPartStr6 + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT"
+                    FENVINIXPartNumber.Text = partPrefix + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
+                    FENVINIXPartNumberFINAL.Text = partPrefix + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT"
                     Exit Sub
                 End If
                 If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" Then
-                    Dim tempPartStr5, tempPartStr3 As String
-                    Dim tempPartStr4, tempPartStr As String
-                    Dim tempPartStr2, tempPartStr6 As String
-                    Dim LocChar As Integer
-                    tempPartStr = selSize.Text
-                    Select Case tempPartStr
+                    Dim partPrefix As String
+                    Select Case selSize.Text
                         Case Is = "0306"
-                            tempPartStr6 = "LD16" + Terminators.Text
+                            partPrefix = "LD16" + Terminators.Text
                         Case Is = "0508"
-                            tempPartStr6 = "LD17" + Terminators.Text
+                            partPrefix = "LD17" + Terminators.Text
                         Case Is = "0805"
-                            tempPartStr6 = "LD18" + Terminators.Text
+                            partPrefix = "LD18" + Terminators.Text
                     End Select
-                    FENVINIXPartNumber.Text = tempPartStr6 + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
-                    FENVINIXPartNumberFINAL.Text = tempPartStr6 + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT"
+                    FENVINIXPartNumber.Text = partPrefix + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3)
+                    FENVINIXPartNumberFINAL.Text = partPrefix + Mid(selVoltage.Text, 1, 1) + Mid(selTemp.Text, 1, 1) + Mid(selCap.Text, 1, 3) + "MAT"
                     Exit Sub
                 End If
                 ' This is the generic capacitor path. All options are shown first, then enabled
@@ -393,11 +372,11 @@ Partial Public Class Form1
                     radTol7.Visible = True
                     radTol8.Visible = True
                     radTol9.Visible = True
-                    Dim tempLocChar As Double
-                    tempLocChar = CDbl(Mid(selCap.Text, InStr(selCap.Text, "=") + 2, Len(selCap.Text) - InStr(selCap.Text, "=") - 3))
+                    Dim capValue As Double
+                    capValue = CDbl(Mid(selCap.Text, InStr(selCap.Text, "=") + 2, Len(selCap.Text) - InStr(selCap.Text, "=") - 3))
                     ' These five bands are disjoint and cover every value. For example, 4.7 falls
                     ' in the (3.0, 5.6] band and enables 3/4/5.
-                    If tempLocChar <= 2.0 Then
+                    If capValue <= 2.0 Then
                         radTol1.Enabled = True
                         radTol2.Enabled = True
                         radTol3.Enabled = True
@@ -408,7 +387,7 @@ Partial Public Class Form1
                         radTol8.Enabled = False
                         radTol9.Enabled = False
                     End If
-                    If tempLocChar > 2.0 And tempLocChar <= 3.0 Then
+                    If capValue > 2.0 And capValue <= 3.0 Then
                         radTol1.Enabled = False
                         radTol2.Enabled = True
                         radTol3.Enabled = True
@@ -419,7 +398,7 @@ Partial Public Class Form1
                         radTol8.Enabled = False
                         radTol9.Enabled = False
                     End If
-                    If tempLocChar > 3.0 And tempLocChar <= 5.6 Then
+                    If capValue > 3.0 And capValue <= 5.6 Then
                         radTol1.Enabled = False
                         radTol2.Enabled = False
                         radTol3.Enabled = True
@@ -430,7 +409,7 @@ Partial Public Class Form1
                         radTol8.Enabled = False
                         radTol9.Enabled = False
                     End If
-                    If tempLocChar > 5.6 And tempLocChar < 10 Then
+                    If capValue > 5.6 And capValue < 10 Then
                         radTol1.Enabled = False
                         radTol2.Enabled = False
                         radTol3.Enabled = False
@@ -441,7 +420,7 @@ Partial Public Class Form1
                         radTol8.Enabled = False
                         radTol9.Enabled = False
                     End If
-                    If tempLocChar >= 10 Then
+                    If capValue >= 10 Then
                         radTol1.Enabled = False
                         radTol2.Enabled = False
                         radTol3.Enabled = False
@@ -482,17 +461,17 @@ Partial Public Class Form1
                         ' These SQ bands overlap on purpose and only add options. 0.25 gets 4/5,
                         ' 6.5 gets 4/5/6/9/10, and 9.5 gets 4/5/7/8/9/10.
                         If selSize.Text = "SQCA" Or selSize.Text = "SQCB" Then
-                            If tempLocChar < 0.3 Then
+                            If capValue < 0.3 Then
                                 radTol4.Visible = True
                                 radTol4.Enabled = True
                             End If
-                            If tempLocChar > 0.2 And tempLocChar < 0.5 Then
+                            If capValue > 0.2 And capValue < 0.5 Then
                                 radTol4.Visible = True
                                 radTol4.Enabled = True
                                 radTol5.Visible = True
                                 radTol5.Enabled = True
                             End If
-                            If tempLocChar > 0.4 And tempLocChar < 6.8 Then
+                            If capValue > 0.4 And capValue < 6.8 Then
                                 radTol4.Visible = True
                                 radTol4.Enabled = True
                                 radTol5.Visible = True
@@ -500,7 +479,7 @@ Partial Public Class Form1
                                 radTol6.Visible = True
                                 radTol6.Enabled = True
                             End If
-                            If tempLocChar > 6.2 And tempLocChar < 10 Then
+                            If capValue > 6.2 And capValue < 10 Then
                                 radTol4.Visible = True
                                 radTol4.Enabled = True
                                 radTol5.Visible = True
@@ -510,7 +489,7 @@ Partial Public Class Form1
                                 RadTol10.Visible = True
                                 RadTol10.Enabled = True
                             End If
-                            If tempLocChar > 9.1 Then
+                            If capValue > 9.1 Then
                                 radTol7.Visible = True
                                 radTol7.Enabled = True
                                 radTol8.Visible = True
@@ -522,13 +501,13 @@ Partial Public Class Form1
                             End If
                         End If
                         If selSize.Text = "SQCS" Or selSize.Text = "SQCF" Then
-                            If tempLocChar < 0.5 Then
+                            If capValue < 0.5 Then
                                 radTol3.Visible = True
                                 radTol3.Enabled = True
                                 radTol4.Visible = True
                                 radTol4.Enabled = True
                             End If
-                            If tempLocChar > 0.4 And tempLocChar < 6.8 Then
+                            If capValue > 0.4 And capValue < 6.8 Then
                                 radTol2.Visible = True
                                 radTol2.Enabled = True
                                 radTol3.Visible = True
@@ -536,7 +515,7 @@ Partial Public Class Form1
                                 radTol4.Visible = True
                                 radTol4.Enabled = True
                             End If
-                            If tempLocChar > 6.2 And tempLocChar < 10 Then
+                            If capValue > 6.2 And capValue < 10 Then
 
                                 radTol3.Visible = True
                                 radTol3.Enabled = True
@@ -545,7 +524,7 @@ Partial Public Class Form1
                                 radTol5.Visible = True
                                 radTol5.Enabled = True
                             End If
-                            If tempLocChar > 9.1 Then
+                            If capValue > 9.1 Then
 
                                 radTol7.Visible = True
                                 radTol7.Enabled = True
@@ -577,7 +556,7 @@ Partial Public Class Form1
 
         ' Any error jumps to the end, so fields already updated stay changed and the ones after
         ' the error are left as they were.
-        On Error GoTo L0
+        On Error GoTo err_handler
         ' The bar holds an integer, so dividing by graph1Power gives the frequency. For example, a
         ' bar value of 2500 with graph1Power 10 gives 250.
         selFREQ.Text = ((Me.FreqBar1.Value.ToString) / graph1Power)
@@ -597,7 +576,7 @@ Partial Public Class Form1
             CurQ.Text = Format(Q3 * (cursPosInt ^ 3) + Q2 * (cursPosInt ^ 2) + Q1 * cursPosInt + Qval, "0.0000")
             TextBox7.Text = Format(L3 * (cursPosInt ^ 3) + L2 * (cursPosInt ^ 2) + L1 * cursPosInt + Lval, "0.0000")
         End If
-L0:
+err_handler:
     End Sub
 
 End Class

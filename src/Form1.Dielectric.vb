@@ -62,28 +62,28 @@ Partial Public Class Form1
             ' The first voltage is chosen when the query returned any.
             If v > 0 Then selVoltage.SelectedIndex = 0
         End If
-        Dim aval As String
-        Dim aAccessor As String
-        Dim aValue As String
+        Dim lgaPrefix As String
+        Dim liccPrefix As String
+        Dim idcPrefix As String
 
 
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LGA" Then
             Select Case selSize.Text
                 Case "0204"
-                    aval = "LG12"
+                    lgaPrefix = "LG12"
                 Case "0306"
-                    aval = "LG22"
+                    lgaPrefix = "LG22"
                 Case "0508"
-                    aval = "LG32"
+                    lgaPrefix = "LG32"
                 Case "0805"
-                    aval = "LGC2"
+                    lgaPrefix = "LGC2"
             End Select
             ' The part number is the family prefix + the first character of voltage + the first of
             ' dielectric + the first three of capacitance. A prefix "LG22" with "5…", "A…", "101…"
             ' gives "LG225A101". An unlisted size leaves the prefix empty. The final number adds
             ' "MAT".
-            FENVINIXPartNumber.Text = aval & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
-            FENVINIXPartNumberFINAL.Text = aval & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
+            FENVINIXPartNumber.Text = lgaPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
+            FENVINIXPartNumberFINAL.Text = lgaPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
             ' Exiting here means LGA parts get no view refresh and no ESR, S-parameter or link
             ' load.
             Exit Sub
@@ -92,14 +92,14 @@ Partial Public Class Form1
             If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - LICC" Then
                 Select Case selSize.Text
                     Case "0306"
-                        aAccessor = "LD16"
+                        liccPrefix = "LD16"
                     Case "0508"
-                        aAccessor = "LD17"
+                        liccPrefix = "LD17"
                     Case "0805"
-                        aAccessor = "LD18"
+                        liccPrefix = "LD18"
                 End Select
-                FENVINIXPartNumber.Text = aAccessor & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
-                FENVINIXPartNumberFINAL.Text = aAccessor & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
+                FENVINIXPartNumber.Text = liccPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
+                FENVINIXPartNumberFINAL.Text = liccPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
                 ' LICC parts likewise stop here.
                 Exit Sub
             Else
@@ -114,17 +114,17 @@ Partial Public Class Form1
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
             Select Case selSize.Text
                 Case "0508"
-                    aValue = "W2L1"
+                    idcPrefix = "W2L1"
                 Case "0612"
-                    aValue = "W3L1"
+                    idcPrefix = "W3L1"
 
             End Select
 
 
-            radTol1.Checked = 1
+            radTol1.Checked = True
 
-            FENVINIXPartNumber.Text = aValue & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
-            FENVINIXPartNumberFINAL.Text = aValue & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
+            FENVINIXPartNumber.Text = idcPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
+            FENVINIXPartNumberFINAL.Text = idcPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
             ' IDC parts stop here too, so only surface-mount and other captions reach the data
             ' loads.
             Exit Sub

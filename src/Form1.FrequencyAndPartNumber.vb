@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' none of the cursors or readouts change.
     ''' </summary>
     Private Sub FreqDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreqDown.Click
-        'This routine (with the FREkup.click and Frequptext.click) simulate user input on the selfreq.text
+        'This routine (with the other Freq buttons' Click handlers) simulate user input on the selfreq.text
         On Error GoTo err_handler
         FreqBar1.Value -= 1
         ' The integer trackbar position is divided by graph1Power to get the displayed frequency.
@@ -28,22 +28,22 @@ Partial Public Class Form1
 
         ' CDbl(selFREQ.Text) raises an error on non-numeric text, which skips the Q and L readouts
         ' below.
-        Dim xcheck As Integer
+        Dim cursPosInt As Integer
         'trap for the presence of ESr data for the selected part number
         TextBox5.Text = GetESR(selFREQ.Text)
         callSP = GetSP(CDbl(selFREQ.Text)) 'Load SP variable with value
         ' CInt rounds to the nearest whole number, with halves going to the even number. The
         ' polynomials are therefore evaluated at an integer, not at the exact cursor position.
-        xcheck = CInt(CursorTool1.XValue)
+        cursPosInt = CInt(CursorTool1.XValue)
 
         ' The form's title text selects the component mode, so renaming the window changes the
         ' behaviour here.
         If Me.Text = "FENVINIX Component Simulator: Inductors" Then
             ' Q3..Qval and L3..Lval are the cubic coefficients for the current part. For example,
-            ' at xcheck 2 with Q3 0, Q2 1, Q1 3 and Qval 5, the result is 4 + 6 + 5, shown as
+            ' at cursPosInt 2 with Q3 0, Q2 1, Q1 3 and Qval 5, the result is 4 + 6 + 5, shown as
             ' "15.0000".
-            CurQ.Text = Format((((Q3 * (xcheck ^ 3)) + (Q2 * (xcheck ^ 2)) + (Q1 * xcheck) + Qval)), "0.0000")
-            TextBox7.Text = Format((((L3 * (xcheck ^ 3)) + (L2 * (xcheck ^ 2)) + (L1 * xcheck) + Lval)), "0.0000")
+            CurQ.Text = Format((((Q3 * (cursPosInt ^ 3)) + (Q2 * (cursPosInt ^ 2)) + (Q1 * cursPosInt) + Qval)), "0.0000")
+            TextBox7.Text = Format((((L3 * (cursPosInt ^ 3)) + (L2 * (cursPosInt ^ 2)) + (L1 * cursPosInt) + Lval)), "0.0000")
 
         End If
 
@@ -54,7 +54,7 @@ err_handler:
     End Sub
 
     Private Sub FreqUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreqUp.Click
-        'This routine (with the FREkup.click and Frequptext.click) simulate user input on the selfreq.text
+        'This routine (with the other Freq buttons' Click handlers) simulate user input on the selfreq.text
         On Error GoTo err_handler
         FreqBar1.Value += 1
         selFREQ.Text = (FreqBar1.Value.ToString / graph1Power)
@@ -65,22 +65,22 @@ err_handler:
         CursorTool3.XValue = (FreqBar1.Value / graph1Power)
         CursorTool4.XValue = (FreqBar1.Value / graph1Power)
 
-        Dim xcheck As Integer
+        Dim cursPosInt As Integer
         'trap for the presence of ESr data for the selected part number
         TextBox5.Text = GetESR(selFREQ.Text)
         callSP = GetSP(CDbl(selFREQ.Text)) 'Load SP variable with value
-        xcheck = CInt(CursorTool1.XValue)
+        cursPosInt = CInt(CursorTool1.XValue)
 
         If Me.Text = "FENVINIX Component Simulator: Inductors" Then
-            CurQ.Text = Format((((Q3 * (xcheck ^ 3)) + (Q2 * (xcheck ^ 2)) + (Q1 * xcheck) + Qval)), "0.0000")
-            TextBox7.Text = Format((((L3 * (xcheck ^ 3)) + (L2 * (xcheck ^ 2)) + (L1 * xcheck) + Lval)), "0.0000")
+            CurQ.Text = Format((((Q3 * (cursPosInt ^ 3)) + (Q2 * (cursPosInt ^ 2)) + (Q1 * cursPosInt) + Qval)), "0.0000")
+            TextBox7.Text = Format((((L3 * (cursPosInt ^ 3)) + (L2 * (cursPosInt ^ 2)) + (L1 * cursPosInt) + Lval)), "0.0000")
         End If
 
 err_handler:
 
     End Sub
     Private Sub FreqUpTen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreqUpTen.Click
-        'This routine (with the FREkup.click and Frequptext.click) simulate user input on the selfreq.text
+        'This routine (with the other Freq buttons' Click handlers) simulate user input on the selfreq.text
         On Error GoTo err_handler
         FreqBar1.Value += 10
         selFREQ.Text = (FreqBar1.Value.ToString / graph1Power)
@@ -91,21 +91,21 @@ err_handler:
         CursorTool3.XValue = (FreqBar1.Value / graph1Power)
         CursorTool4.XValue = (FreqBar1.Value / graph1Power)
 
-        Dim xcheck As Integer
+        Dim cursPosInt As Integer
         'trap for the presence of ESr data for the selected part number
         TextBox5.Text = GetESR(selFREQ.Text)
         callSP = GetSP(CDbl(selFREQ.Text)) 'Load SP variable with value
-        xcheck = CInt(CursorTool1.XValue)
+        cursPosInt = CInt(CursorTool1.XValue)
 
         If Me.Text = "FENVINIX Component Simulator: Inductors" Then
-            CurQ.Text = Format((((Q3 * (xcheck ^ 3)) + (Q2 * (xcheck ^ 2)) + (Q1 * xcheck) + Qval)), "0.0000")
-            TextBox7.Text = Format((((L3 * (xcheck ^ 3)) + (L2 * (xcheck ^ 2)) + (L1 * xcheck) + Lval)), "0.0000")
+            CurQ.Text = Format((((Q3 * (cursPosInt ^ 3)) + (Q2 * (cursPosInt ^ 2)) + (Q1 * cursPosInt) + Qval)), "0.0000")
+            TextBox7.Text = Format((((L3 * (cursPosInt ^ 3)) + (L2 * (cursPosInt ^ 2)) + (L1 * cursPosInt) + Lval)), "0.0000")
         End If
 err_handler:
 
     End Sub
     Private Sub FreqDownten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreqDownten.Click
-        'This routine (with the FREkup.click and Frequptext.click) simulate user input on the selfreq.text
+        'This routine (with the other Freq buttons' Click handlers) simulate user input on the selfreq.text
         On Error GoTo err_handler
         FreqBar1.Value -= 10
         selFREQ.Text = (FreqBar1.Value.ToString / graph1Power)
@@ -116,15 +116,15 @@ err_handler:
         CursorTool3.XValue = (FreqBar1.Value / graph1Power)
         CursorTool4.XValue = (FreqBar1.Value / graph1Power)
 
-        Dim xcheck As Integer
+        Dim cursPosInt As Integer
         'trap for the presence of ESr data for the selected part number
         TextBox5.Text = GetESR(selFREQ.Text)
         callSP = GetSP(CDbl(selFREQ.Text)) 'Load SP variable with value
-        xcheck = CInt(CursorTool1.XValue)
+        cursPosInt = CInt(CursorTool1.XValue)
 
         If Me.Text = "FENVINIX Component Simulator: Inductors" Then
-            CurQ.Text = Format((((Q3 * (xcheck ^ 3)) + (Q2 * (xcheck ^ 2)) + (Q1 * xcheck) + Qval)), "0.0000")
-            TextBox7.Text = Format((((L3 * (xcheck ^ 3)) + (L2 * (xcheck ^ 2)) + (L1 * xcheck) + Lval)), "0.0000")
+            CurQ.Text = Format((((Q3 * (cursPosInt ^ 3)) + (Q2 * (cursPosInt ^ 2)) + (Q1 * cursPosInt) + Qval)), "0.0000")
+            TextBox7.Text = Format((((L3 * (cursPosInt ^ 3)) + (L2 * (cursPosInt ^ 2)) + (L1 * cursPosInt) + Lval)), "0.0000")
         End If
 err_handler:
 
@@ -239,18 +239,18 @@ err_handler:
             'This isolates any changes for the LGA
             'these entries are pecular to the LGA series, they do NOT follow the general rule
 
-            Dim value45 As String
+            Dim partPrefix As String
             ' The LGA prefix comes from a size table plus the terminator code. A size not listed
-            ' here leaves value45 as Nothing, and the part number is then built without a prefix.
+            ' here leaves partPrefix as Nothing, and the part number is then built without a prefix.
             Select Case selSize.Text
                 Case "0204"
-                    value45 = "LG12" & Terminators.Text
+                    partPrefix = "LG12" & Terminators.Text
                 Case "0306"
-                    value45 = "LG22" & Terminators.Text
+                    partPrefix = "LG22" & Terminators.Text
                 Case "0508"
-                    value45 = "LG32" & Terminators.Text
+                    partPrefix = "LG32" & Terminators.Text
                 Case "0805"
-                    value45 = "LGC2" & Terminators.Text
+                    partPrefix = "LGC2" & Terminators.Text
             End Select
 
             radTol1.Checked = True
@@ -265,28 +265,28 @@ err_handler:
             ' Setting this text fires FENVINIXPartNumber_TextChanged, which looks up C1MHz and
             ' SRF. For example, prefix "LG12" plus terminator, voltage "1", temperature "A" and
             ' capacitance "101" gives LG12<term>1A101. The FINAL number adds "MAT".
-            FENVINIXPartNumber.Text = value45 & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
-            FENVINIXPartNumberFINAL.Text = value45 & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
+            FENVINIXPartNumber.Text = partPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
+            FENVINIXPartNumberFINAL.Text = partPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
 
         ElseIf Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - LICC" Then
 
-            Dim value45 As String
+            Dim partPrefix As String
             ' The LICC prefix depends only on size. Sizes 0508 and 0805 share LD17.
             Select Case selSize.Text
                 Case "0306"
-                    value45 = "LD16"
+                    partPrefix = "LD16"
                 Case "0508"
-                    value45 = "LD17"
+                    partPrefix = "LD17"
                 Case "0805"
-                    value45 = "LD17"
+                    partPrefix = "LD17"
             End Select
             radTol1.Checked = True
             radTerm1.Checked = True
 
             VoltBar.Maximum = Mid(selVoltage.Text, 1, InStr(selVoltage.Text, "=") - 1)
             VoltBarMax.Text = Mid(selVoltage.Text, 1, InStr(selVoltage.Text, "=") - 1)
-            FENVINIXPartNumber.Text = value45 & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
-            FENVINIXPartNumberFINAL.Text = value45 & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
+            FENVINIXPartNumber.Text = partPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
+            FENVINIXPartNumberFINAL.Text = partPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
 
         ElseIf Me.Text = "FENVINIX Component Simulator: Surface Mount Series Capacitors" Then
             'CS12
@@ -363,22 +363,21 @@ err_handler:
                 RadTerm5.Visible = True
             End If
         ElseIf Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
-            Dim value43 As String
-            Dim FENVINIXPartnum As String
-            ' Sizes other than 0508 and 0612 leave value43 as Nothing, and the part number starts
+            Dim partPrefix As String
+            ' Sizes other than 0508 and 0612 leave partPrefix as Nothing, and the part number starts
             ' directly with the voltage character.
             Select Case selSize.Text
                 Case "0508"
-                    value43 = "W2L1"
+                    partPrefix = "W2L1"
                 Case "0612"
-                    value43 = "W3L1"
+                    partPrefix = "W3L1"
             End Select
 
             radTol1.Checked = True
             radTerm1.Checked = True
 
-            FENVINIXPartNumber.Text = value43 & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & FENVINIXPartnum
-            FENVINIXPartNumberFINAL.Text = value43 & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
+            FENVINIXPartNumber.Text = partPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3)
+            FENVINIXPartNumberFINAL.Text = partPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAT"
         End If
     End Sub
 

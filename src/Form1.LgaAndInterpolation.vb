@@ -48,87 +48,87 @@ Partial Public Class Form1
 
                 ' DBNull.ToString gives an empty string, so this test treats a null field and an
                 ' empty field alike as missing.
-                If CStr(datareader("PC1").ToString & "") > "" Then
-                    PC1.Text = CStr(datareader("PC1").ToString)
+                If datareader("PC1").ToString & "" > "" Then
+                    PC1.Text = datareader("PC1").ToString
                 Else
                     PC1.Text = ""
                 End If
 
-                If CStr(datareader("PR1").ToString & "") > "" Then
-                    PR1.Text = CStr(datareader("PR1").ToString)
+                If datareader("PR1").ToString & "" > "" Then
+                    PR1.Text = datareader("PR1").ToString
                 Else
                     PR1.Text = ""
                 End If
-                If CStr(datareader("PR2").ToString & "") > "" Then
-                    PR2.Text = CStr(datareader("PR2").ToString)
+                If datareader("PR2").ToString & "" > "" Then
+                    PR2.Text = datareader("PR2").ToString
                 Else
                     PR2.Text = ""
                 End If
-                If CStr(datareader("PL1").ToString & "") > "" Then
-                    PL1.Text = CStr(datareader("PL1").ToString)
+                If datareader("PL1").ToString & "" > "" Then
+                    PL1.Text = datareader("PL1").ToString
                 Else
                     PL1.Text = ""
                 End If
-                If CStr(datareader("PL2").ToString & "") > "" Then
-                    PL2.Text = CStr(datareader("PL2").ToString)
+                If datareader("PL2").ToString & "" > "" Then
+                    PL2.Text = datareader("PL2").ToString
                 Else
                     PL2.Text = ""
                 End If
 
                 ' A missing numeric field shows a warning and falls back to 0 instead of stopping
                 ' the load.
-                If CStr(datareader("FreqLow").ToString & "") > "" Then
+                If datareader("FreqLow").ToString & "" > "" Then
                     FreqLow = CDbl(datareader("FreqLow").ToString)
                 Else : MsgBox("No Lower Frequency defined for this part.")
                     FreqLow = 0
                 End If
 
-                If CStr(datareader("FreqHigh").ToString & "") > "" Then
+                If datareader("FreqHigh").ToString & "" > "" Then
                     FreqHigh = CDbl(datareader("FreqHigh").ToString)
                 Else : MsgBox("No Upper Frequency defined for this part.")
                     FreqHigh = 0
                 End If
 
 
-                If CStr(datareader("SRFVal").ToString & "") > "" Then
+                If datareader("SRFVal").ToString & "" > "" Then
                     SRFnum = CDbl(datareader("SRFVal").ToString)
                 Else : MsgBox("No SRF Value defined for this part.")
                     SRFnum = 0
                 End If
 
-                If CStr(datareader("ESLval").ToString & "") > "" Then
+                If datareader("ESLval").ToString & "" > "" Then
                     ESLval = CDbl(datareader("ESLval").ToString)
                 Else : MsgBox("No ESL Value defined for this part size.")
                     ESLval = 0
                 End If
 
 
-                If CStr(datareader("IndVal").ToString & "") > "" Then
+                If datareader("IndVal").ToString & "" > "" Then
                     Ind1val = CDbl(datareader("IndVal").ToString)
                 Else : MsgBox("No Ind value defined for this part.")
                     Ind1val = 0
                 End If
 
-                If CStr(datareader("PPD").ToString & "") > "" Then
+                If datareader("PPD").ToString & "" > "" Then
                     PPDval = CInt(datareader("PPD").ToString)
 
                 Else : MsgBox("No PPD value indicated for this part.")
                     PPDval = 0
                 End If
 
-                If CStr(datareader("Q1val").ToString & "") > "" Then
+                If datareader("Q1val").ToString & "" > "" Then
                     Q1val = CDbl(datareader("Q1val").ToString)
                 Else : MsgBox("No Q1 value indicated for this part.")
                     Q1val = 0
                 End If
 
-                If CStr(datareader("C1val").ToString & "") > "" Then
+                If datareader("C1val").ToString & "" > "" Then
                     C1Val = CDbl(datareader("C1val").ToString)
                 Else : MsgBox("No C1 value indicated for this part.")
                     C1Val = 0
                 End If
 
-                If CStr(datareader("ESRSRFval").ToString & "") > "" Then
+                If datareader("ESRSRFval").ToString & "" > "" Then
                     ESRSRFval = CDbl(datareader("ESRSRFval").ToString)
                 Else : MsgBox("No ESR at SRF value indicated for this part.")
                     ESRSRFval = 0
@@ -136,8 +136,8 @@ Partial Public Class Form1
 
                 ' vSP stays False, as set above, when SParam is empty. Only the exact text "YES"
                 ' enables the S-parameter views.
-                If CStr(datareader("SParam").ToString & "") > "" Then
-                    If CStr(datareader("SParam").ToString) = "YES" Then
+                If datareader("SParam").ToString & "" > "" Then
+                    If datareader("SParam").ToString = "YES" Then
                         vSP = True
                     Else
                         vSP = False
@@ -195,22 +195,22 @@ Partial Public Class Form1
             ' The first Read above already advanced the reader, so this loop starts from that
             ' same first row.
             Do
-                If CStr(datareader("Mhz").ToString & "") > "" Then
+                If datareader("Mhz").ToString & "" > "" Then
 
-                    ESRarray(0, I) = IIf(CStr(datareader("Mhz").ToString & "") > "", datareader("Mhz").ToString, 0)
+                    ESRarray(0, I) = IIf(datareader("Mhz").ToString & "" > "", datareader("Mhz").ToString, 0)
 
 
-                    ESRarray(1, I) = IIf(CStr(datareader("ESRval").ToString & "") > "", datareader("ESRval").ToString, 0)
+                    ESRarray(1, I) = IIf(datareader("ESRval").ToString & "" > "", datareader("ESRval").ToString, 0)
 
                     ' Every row gets the same Ind1val, so interpolating row 2 always returns
                     ' Ind1val.
                     ESRarray(2, I) = Ind1val
 
-                    ESRarray(3, I) = IIf(CStr(datareader("Qval").ToString & "") > "", datareader("Qval").ToString, 0)
+                    ESRarray(3, I) = IIf(datareader("Qval").ToString & "" > "", datareader("Qval").ToString, 0)
 
-                    ESRarray(5, I) = IIf(CStr(datareader("Impval").ToString & "") > "", datareader("Impval").ToString, 0)
+                    ESRarray(5, I) = IIf(datareader("Impval").ToString & "" > "", datareader("Impval").ToString, 0)
 
-                    ESRarray(4, I) = IIf(CStr(datareader("LVal").ToString & "") > "", datareader("LVal").ToString, 0)
+                    ESRarray(4, I) = IIf(datareader("LVal").ToString & "" > "", datareader("LVal").ToString, 0)
 
                     I = I + 1
                 End If
@@ -231,17 +231,17 @@ Partial Public Class Form1
             Loop
             I = 0
             While (spdatareader.Read())
-                If CStr(spdatareader("FreqVal").ToString & "") > "" Then
+                If spdatareader("FreqVal").ToString & "" > "" Then
 
-                    SParray(0, I) = IIf(CStr(spdatareader("FreqVal").ToString & "") > "", spdatareader("FreqVal").ToString, 0)
+                    SParray(0, I) = IIf(spdatareader("FreqVal").ToString & "" > "", spdatareader("FreqVal").ToString, 0)
 
-                    SParray(1, I) = IIf(CStr(spdatareader("S11val").ToString & "") > "", spdatareader("S11val").ToString, 0)
+                    SParray(1, I) = IIf(spdatareader("S11val").ToString & "" > "", spdatareader("S11val").ToString, 0)
 
-                    SParray(2, I) = IIf(CStr(spdatareader("S12val").ToString & "") > "", spdatareader("S12val").ToString, 0)
+                    SParray(2, I) = IIf(spdatareader("S12val").ToString & "" > "", spdatareader("S12val").ToString, 0)
 
-                    SParray(3, I) = IIf(CStr(spdatareader("S21val").ToString & "") > "", spdatareader("S21val").ToString, 0)
+                    SParray(3, I) = IIf(spdatareader("S21val").ToString & "" > "", spdatareader("S21val").ToString, 0)
 
-                    SParray(4, I) = IIf(CStr(spdatareader("S22val").ToString & "") > "", spdatareader("S22val").ToString, 0)
+                    SParray(4, I) = IIf(spdatareader("S22val").ToString & "" > "", spdatareader("S22val").ToString, 0)
 
 
                     I = I + 1
@@ -266,16 +266,16 @@ Partial Public Class Form1
 
 
             hpdatareader.Read()
-            If CStr(hpdatareader("PadVal").ToString & "") > "" Then
-                PadHyperlink = CStr(hpdatareader("PadVal").ToString)
+            If hpdatareader("PadVal").ToString & "" > "" Then
+                PadHyperlink = hpdatareader("PadVal").ToString
             End If
 
-            If CStr(hpdatareader("SpecVal").ToString & "") > "" Then
-                SpecHyperlink = CStr(hpdatareader("SpecVal").ToString)
+            If hpdatareader("SpecVal").ToString & "" > "" Then
+                SpecHyperlink = hpdatareader("SpecVal").ToString
             End If
 
-            If CStr(hpdatareader("S2Pval").ToString & "") > "" Then
-                S2PHyperlink = CStr(hpdatareader("S2Pval").ToString)
+            If hpdatareader("S2Pval").ToString & "" > "" Then
+                S2PHyperlink = hpdatareader("S2Pval").ToString
             End If
             hpdatareader.Close()
             HPdata.Dispose()
@@ -293,19 +293,19 @@ Partial Public Class Form1
         Dim DXHL, DYHEL, DYLEL, ImpVal, DYHImp As Double
         Dim DYLQ
         ' Any runtime error, such as index I-1 becoming -1 when curFreq is below the first table
-        ' frequency, jumps to L4. The function then returns 0, and boxes not yet written keep
-        ' their earlier values.
-        On Error GoTo L4
+        ' frequency, jumps to err_handler. The function then returns 0, and boxes not yet written
+        ' keep their earlier values.
+        On Error GoTo err_handler
         I = 0
 
         Do Until I > 5000
             ' Finds the first table frequency above curFreq, or equal to it past the first point, so
             ' an exact match returns its own value, the last point's too.
-            If ESRarray(0, I) > curFreq Or (I > 0 And ESRarray(0, I) = curFreq) Then GoTo L2
+            If ESRarray(0, I) > curFreq Or (I > 0 And ESRarray(0, I) = curFreq) Then GoTo FoundIndex
             I = I + 1
         Loop
         I = I + 1
-L2:
+FoundIndex:
         DXHL = ESRarray(0, I) - ESRarray(0, I - 1)
         DYHEL = ESRarray(1, I) - ESRarray(1, I - 1)
         DYLEL = ESRarray(2, I) - ESRarray(2, I - 1)
@@ -316,17 +316,17 @@ L2:
         If DXHL <> 0 Then
             ' Example: points (100, 0.2) and (200, 0.4) with curFreq 150 give 0.2*50/100 + 0.2 =
             ' 0.3.
-            GetESR = CDbl(Format((CDbl(DYHEL) * (curFreq - CDbl(ESRarray(0, I - 1))) / CDbl(DXHL) + CDbl(ESRarray(1, I - 1))), "0.0000"))
+            GetESR = CDbl(Format((DYHEL * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(1, I - 1)), "0.0000"))
             CurESR.Text = GetESR
 
             CurQ.Text = Format(DYLQ * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(3, I - 1), "0.0000")
 
-            curInd = CDbl(Format((CDbl(DYLEL) * (curFreq - CDbl(ESRarray(0, I - 1))) / CDbl(DXHL) + CDbl(ESRarray(2, I - 1))), "0.0000"))
+            curInd = CDbl(Format((DYLEL * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(2, I - 1)), "0.0000"))
 
             Dim Omegal, Xcap, newcapval, newZval As Double
 
-            Dim getval As Double
-            getval = CDbl(selFREQ.Text)
+            Dim selFreqVal As Double
+            selFreqVal = CDbl(selFREQ.Text)
 
             newcapval = CDbl(calcCap.Text)
 
@@ -334,14 +334,14 @@ L2:
             ' With frequency in MHz, inductance in nH and capacitance in pF, these factors give
             ' ohms. Example: f 100, L 1, C 100 gives Omegal 0.628, and Xcap becomes 0.628 - 15.92
             ' = -15.29.
-            Omegal = 2 * PI * getval * curInd * 0.001
-            Xcap = Omegal - (1000000 / (2 * PI * getval * newcapval))
+            Omegal = 2 * PI * selFreqVal * curInd * 0.001
+            Xcap = Omegal - (1000000 / (2 * PI * selFreqVal * newcapval))
 
             newZval = CDbl(Format(Math.Sqrt((Xcap ^ 2) + (GetESR ^ 2)), "0.0000"))
 
             ' C/(1 - w^2*L*C) in the same units. Example: f 100, L 1, C 100 gives 100/(1 - 0.0395)
             ' = 104.1 pF.
-            EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * getval) ^ 2) * curInd * 0.000000001 * newcapval))), "0.0000")
+            EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * selFreqVal) ^ 2) * curInd * 0.000000001 * newcapval))), "0.0000")
 
             ' The branch depends on the exact form caption text, so changing a caption changes the
             ' calculation path.
@@ -366,7 +366,7 @@ L2:
 
                 TextBox6.Text = Format(DYHImp * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(4, I - 1), "0.0000")
                 curInd = Format(DYHImp * (curFreq - ESRarray(0, I - 1)) / DXHL + ESRarray(4, I - 1), "0.0000")
-                EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * getval) ^ 2) * curInd * 0.000000001 * newcapval))), "0.0000")
+                EffCapval.Text = Format(newcapval / (1 - ((((2 * 3.1416 * selFreqVal) ^ 2) * curInd * 0.000000001 * newcapval))), "0.0000")
                 EffCapval.Text = Format(EffCapval.Text / 1000, "0.0000")
                 Label14.Text = "nF"
             End If
@@ -384,7 +384,7 @@ L2:
 
         Exit Function
 
-L4:
+err_handler:
     End Function
 
     ''' <summary>
@@ -393,69 +393,69 @@ L4:
     ''' </summary>
     Private Function GetSP(curFreq As Double) As Double
         Dim I As Integer
-        Dim DXHL, DY11, DY12, DY21, DY22, DY11B, DY22B As Double
-        ' Any error, including curFreq below the first table frequency, ends the function at L5
-        ' silently.
-        On Error GoTo L5
+        Dim DXHL, DY11, DY12, DY21, DY22, DY12B, DY21B As Double
+        ' Any error, including curFreq below the first table frequency, ends the function at
+        ' err_handler silently.
+        On Error GoTo err_handler
         I = 0
 
         Do Until I > 499
-            If SParray(0, I) > curFreq Or (I > 0 And SParray(0, I) = curFreq) Then GoTo L2
+            If SParray(0, I) > curFreq Or (I > 0 And SParray(0, I) = curFreq) Then GoTo FoundIndex
             I = I + 1
         Loop
         I = I + 1
-L2:
+FoundIndex:
 
 
         DXHL = SParray(0, I) - SParray(0, I - 1)
         DY11 = SParray(1, I) - SParray(1, I - 1)
         DY12 = SParray(2, I) - SParray(2, I - 1)
-        DY11B = SParray(2, I) - SParray(2, I - 1)
+        DY12B = SParray(2, I) - SParray(2, I - 1)
         DY21 = SParray(3, I) - SParray(3, I - 1)
-        DY22B = SParray(3, I) - SParray(3, I - 1)
+        DY21B = SParray(3, I) - SParray(3, I - 1)
         DY22 = SParray(4, I) - SParray(4, I - 1)
 
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Series Capacitors - IDC" Then
-            Dim Do2 As Integer
-            Do2 = 0
-            Do Until Do2 > 5000
-                If ESRarray(0, Do2) > curFreq Or (Do2 > 0 And ESRarray(0, Do2) = curFreq) Then GoTo L4
+            Dim J As Integer
+            J = 0
+            Do Until J > 5000
+                If ESRarray(0, J) > curFreq Or (J > 0 And ESRarray(0, J) = curFreq) Then GoTo FoundEsrIndex
 
-                Do2 = Do2 + 1
+                J = J + 1
             Loop
-            Do2 = Do2 + 1
-L4:
+            J = J + 1
+FoundEsrIndex:
 
             Dim DYHImp As Double
-            DYHImp = ESRarray(4, Do2) - ESRarray(4, Do2 - 1)
+            DYHImp = ESRarray(4, J) - ESRarray(4, J - 1)
 
-            TextBox6.Text = Format((CDbl(DYHImp) * (curFreq - CDbl(ESRarray(0, Do2 - 1))) / CDbl(ESRarray(0, Do2) - ESRarray(0, Do2 - 1)) + CDbl(ESRarray(4, Do2 - 1))), "0.0000")
+            TextBox6.Text = Format((DYHImp * (curFreq - ESRarray(0, J - 1)) / (ESRarray(0, J) - ESRarray(0, J - 1)) + ESRarray(4, J - 1)), "0.0000")
 
         End If
 
         If DXHL <> 0 Then
-            CurS11.Text = Format((CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1))), "0.0000")
-            CurS12.Text = Format((CDbl(DY12) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(2, I - 1))), "0.0000")
+            CurS11.Text = Format((DY11 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(1, I - 1)), "0.0000")
+            CurS12.Text = Format((DY12 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(2, I - 1)), "0.0000")
             If Me.Text <> "FENVINIX Component Simulator: 3dB Couplers" Then
                 ' The interpolated linear magnitude is rounded to seven decimals and parsed back
                 ' before 20*log10. Example: 0.5 gives -6.02 dB. A value that rounds to 0 gives
                 ' negative infinity.
-                txtCpl.Text = Format(20 * Math.Log(Format((CDbl(DY22B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1))), "0.0000000"), 10), "0.00")
-                txtIL.Text = Format(20 * Math.Log(Format((CDbl(DY11B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(2, I - 1))), "0.0000000"), 10), "0.00")
+                txtCpl.Text = Format(20 * Math.Log(Format((DY21B * (curFreq - SParray(0, I - 1)) / DXHL + SParray(3, I - 1)), "0.0000000"), 10), "0.00")
+                txtIL.Text = Format(20 * Math.Log(Format((DY12B * (curFreq - SParray(0, I - 1)) / DXHL + SParray(2, I - 1)), "0.0000000"), 10), "0.00")
                 ' A 0 dB result is displayed as dashes.
                 If txtIL.Text = "0.00" Then txtIL.Text = "---"
-                txtRL.Text = Format(20 * Math.Log(Format((CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1))), "0.0000000"), 10), "0.00")
-                txtIs.Text = Format(20 * Math.Log(Format((CDbl(DY22) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(4, I - 1))), "0.0000000"), 10), "0.00")
+                txtRL.Text = Format(20 * Math.Log(Format((DY11 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(1, I - 1)), "0.0000000"), 10), "0.00")
+                txtIs.Text = Format(20 * Math.Log(Format((DY22 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(4, I - 1)), "0.0000000"), 10), "0.00")
                 ' Directivity is isolation minus coupling, both in dB.
                 txtDir.Text = Format(CDbl(txtIs.Text) - CDbl(txtCpl.Text), "0.00")
             Else
                 ' The 3dB coupler form maps the table columns to different boxes than the other
                 ' forms.
-                txtIs.Text = Format(20 * Math.Log(Format((CDbl(DY22B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1))), "0.0000000"), 10), "0.00")
-                txtRL.Text = Format(20 * Math.Log(Format((CDbl(DY11B) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(2, I - 1))), "0.0000000"), 10), "0.00")
+                txtIs.Text = Format(20 * Math.Log(Format((DY21B * (curFreq - SParray(0, I - 1)) / DXHL + SParray(3, I - 1)), "0.0000000"), 10), "0.00")
+                txtRL.Text = Format(20 * Math.Log(Format((DY12B * (curFreq - SParray(0, I - 1)) / DXHL + SParray(2, I - 1)), "0.0000000"), 10), "0.00")
                 If txtRL.Text = "0.00" Then txtRL.Text = "---"
-                txtIL.Text = Format(20 * Math.Log(Format((CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1))), "0.0000000"), 10), "0.00")
-                txtCpl.Text = Format(20 * Math.Log(Format((CDbl(DY22) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(4, I - 1))), "0.0000000"), 10), "0.00")
+                txtIL.Text = Format(20 * Math.Log(Format((DY11 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(1, I - 1)), "0.0000000"), 10), "0.00")
+                txtCpl.Text = Format(20 * Math.Log(Format((DY22 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(4, I - 1)), "0.0000000"), 10), "0.00")
             End If
 
         End If
@@ -476,8 +476,8 @@ L4:
         End If
 
         If Me.Text = "FENVINIX Component Simulator: Low Pass Filter" Then
-            txtCpl.Text = Format(CDbl(DY11) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(1, I - 1)), "0.00")
-            txtIL.Text = Format(CDbl(DY21) * (curFreq - CDbl(SParray(0, I - 1))) / CDbl(DXHL) + CDbl(SParray(3, I - 1)), "0.00")
+            txtCpl.Text = Format(DY11 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(1, I - 1), "0.00")
+            txtIL.Text = Format(DY21 * (curFreq - SParray(0, I - 1)) / DXHL + SParray(3, I - 1), "0.00")
             If DY21 = 0 Then
                 txtIL.Text = "---"
             End If
@@ -485,7 +485,7 @@ L4:
 
         Exit Function
 
-L5:
+err_handler:
     End Function
 
     ''' <summary>
@@ -495,26 +495,26 @@ L5:
     Private Function GetFilterVar(curFreq As Double) As Double
         Dim I, K As Integer
         Dim curPosgain, curPosLoss As Double
-        On Error GoTo L5
+        On Error GoTo err_handler
         I = 0
 
         Do Until I > 499
             ' Finds the first table frequency above 2*curFreq. The loop below does the same for
             ' 3*curFreq.
-            If SParray(0, I) > curFreq * 2 Then GoTo L2
+            If SParray(0, I) > curFreq * 2 Then GoTo Found2f
             I = I + 1
         Loop
         I = I + 1
-L2:
+Found2f:
 
         K = 0
 
         Do Until K > 499
-            If SParray(0, K) > curFreq * 3 Then GoTo L4
+            If SParray(0, K) > curFreq * 3 Then GoTo Found3f
             K = K + 1
         Loop
         K = K + 1
-L4:
+Found3f:
 
 
         ' The midpoint of the two neighbouring linear magnitudes, not an interpolation at the
@@ -534,7 +534,7 @@ L4:
 
         Exit Function
 
-L5:
+err_handler:
         ' Unlike GetESR and GetSP, errors here are shown to the user.
         MsgBox(Err.Description)
     End Function

@@ -6,14 +6,13 @@ Partial Public Class Form1
     ''' </summary>
     Public curTol As Object
 
-    Private Function radTol(ByVal selTerm As String) As Integer
+    Private Function EnableTerminations(ByVal selTerm As String) As Integer
 
         ' String.Concat turns Nothing into "", and any non-empty string compares greater than "".
         ' This block runs only when size, voltage and capacitance all have text.
         If String.Concat(Me.selSize.Text, "") > "" And String.Concat(Me.selVoltage.Text, "") > "" And String.Concat(Me.selCap.Text, "") > "" Then
             Dim ResultSet As OleDb.OleDbDataReader
             Dim cmdResult As OleDb.OleDbCommand
-            Dim dqIndex As Integer
 
             ' OleDb ignores these parameter names and binds values by position, so the five
             ' AddWithValue calls must stay in the order the saved query qry_TermSelect expects its
@@ -29,7 +28,6 @@ Partial Public Class Form1
             ResultSet = cmdResult.ExecuteReader
 
 
-            dqIndex = 0
             cursorFreq = 1
             ' This loop only ever enables termination buttons. A button whose code does not come
             ' back keeps whatever Enabled state it already had.

@@ -201,8 +201,8 @@ Partial Public Class Form1
     ''' opens and closes its own connection in turn.
     ''' </summary>
     Private Sub CheckForUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim strLocalDBRev As Integer
-        Dim strOnlineDBRev As Integer
+        Dim localDBRev As Integer
+        Dim onlineDBRev As Integer
 
         ObjConnection.Close()
         strConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=C:\FENVINIX\Datafiles\IxriVel.mdb" & ";"
@@ -218,7 +218,7 @@ Partial Public Class Form1
         ' Option Strict Off converts the text to Integer; a non-numeric revision throws
         ' InvalidCastException. If the query returns no row, Read returns False and Item throws,
         ' so the reader must yield at least one row.
-        strLocalDBRev = odr.Item("RevLevel").ToString
+        localDBRev = odr.Item("RevLevel").ToString
         ' The reader and connection are closed before ObjConnection is pointed at the second
         ' database, because a connection cannot be reused while it has an open reader.
         Ocmd.Dispose()
@@ -236,14 +236,14 @@ Partial Public Class Form1
         odr2.Read()
         ' Same rule as the local read: one numeric row is required, or the conversion or the Item
         ' access throws.
-        strOnlineDBRev = odr2.Item("RevLevel").ToString
+        onlineDBRev = odr2.Item("RevLevel").ToString
         OnlineCmd.Dispose()
         odr2.Close()
         ' After this, ObjConnection stays closed and points at the online file until a family
         ' command replaces it.
         ObjConnection.Close()
 
-        MsgBox("Online Rev: " & strOnlineDBRev & ", Local Rev: " & strLocalDBRev & ".")
+        MsgBox("Online Rev: " & onlineDBRev & ", Local Rev: " & localDBRev & ".")
     End Sub
 
     ''' <summary>

@@ -41,7 +41,7 @@ Partial Public Class Form1
 
 
         Do While mReader.Read()
-            selSize.Items.Insert(i, CStr(mReader("Sval").ToString))
+            selSize.Items.Insert(i, mReader("Sval").ToString)
             i = i + 1
         Loop
         mReader.Close()
@@ -176,9 +176,9 @@ Partial Public Class Form1
 
     Private Sub radTerm4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radTerm4.CheckedChanged
 
-        ' All four variables are String. Unassigned ones are Nothing, which concatenates as an
+        ' All three variables are String. Unassigned ones are Nothing, which concatenates as an
         ' empty string.
-        Dim strTol, strTerm, strPack, selsiz As String
+        Dim strTol, strTerm, strPrefix As String
         ' Packaging is cleared whenever termination changes, so packaging has to be picked again
         ' afterwards.
         radPack1.Checked = False : radPack2.Checked = False
@@ -186,15 +186,13 @@ Partial Public Class Form1
 
         If Me.Text = "FENVINIX Component Simulator: Low Inductance Capacitors - LICC" Then
 
-            selsiz = selSize.Text
+            Select Case selSize.Text
 
-            Select Case selsiz
-
-                ' Only these three sizes map to a prefix. For any other size strPack stays Nothing
+                ' Only these three sizes map to a prefix. For any other size strPrefix stays Nothing
                 ' and the code starts directly with the voltage letter.
-                Case "0306" : strPack = "LD16"
-                Case "0508" : strPack = "LD17"
-                Case "0612" : strPack = "LD18"
+                Case "0306" : strPrefix = "LD16"
+                Case "0508" : strPrefix = "LD17"
+                Case "0612" : strPrefix = "LD18"
 
             End Select
 
@@ -204,8 +202,8 @@ Partial Public Class Form1
             ' For this series the tolerance letter is K when option 1 is checked and M for
             ' anything else. "AB4" is always appended.
             If radTol1.Checked = True Then
-                FENVINIXPartNumberFINAL.Text = strPack & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "KAB4"
-            Else : FENVINIXPartNumberFINAL.Text = strPack & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAB4"
+                FENVINIXPartNumberFINAL.Text = strPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "KAB4"
+            Else : FENVINIXPartNumberFINAL.Text = strPrefix & Mid(selVoltage.Text, 1, 1) & Mid(selTemp.Text, 1, 1) & Mid(selCap.Text, 1, 3) & "MAB4"
             End If
 
         Else

@@ -43,9 +43,9 @@ Public Class RequestAddress
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ' Clearing the table first means it only ever holds the latest submitted details.
-        Dim cmd3 As OleDbCommand = New OleDbCommand("DELETE tblShipInfo.* FROM tblShipInfo; ", Me.ObjConnection)
-        cmd3.ExecuteScalar()
-        cmd3.Dispose()
+        Dim cmdDelete As OleDbCommand = New OleDbCommand("DELETE tblShipInfo.* FROM tblShipInfo; ", Me.ObjConnection)
+        cmdDelete.ExecuteScalar()
+        cmdDelete.Dispose()
 
         ' OLE DB binds ? placeholders by position, so the parameters must be added in column
         ' order.

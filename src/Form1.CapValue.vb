@@ -1,5 +1,5 @@
-Imports TeeChart
-Imports TeeChart.Styles
+Imports Steema.TeeChart
+Imports Steema.TeeChart.Styles
 Imports System.ComponentModel
 Imports System.Data.OleDb
 

@@ -3,7 +3,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Text size setting -> Options Form"
+#Region "Pane 4 size and chip type"
 
     Private Sub SizeBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SizeBox4.SelectedIndexChanged
         ' Any text other than these three cases leaves the layout unchanged.

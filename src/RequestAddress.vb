@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Imports Outlook
+Imports Outlook = Microsoft.Office.Interop.Outlook
 
 
 ''' <summary>

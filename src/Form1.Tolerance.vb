@@ -8,9 +8,9 @@ Partial Public Class Form1
 
     Private Function EnableTerminations(ByVal selTerm As String) As Integer
 
-        ' String.Concat turns Nothing into "", and any non-empty string compares greater than "".
+        ' & "" turns Nothing into "", and any non-empty string compares greater than "".
         ' This block runs only when size, voltage and capacitance all have text.
-        If String.Concat(Me.selSize.Text, "") > "" And String.Concat(Me.selVoltage.Text, "") > "" And String.Concat(Me.selCap.Text, "") > "" Then
+        If Me.selSize.Text & "" > "" And Me.selVoltage.Text & "" > "" And Me.selCap.Text & "" > "" Then
             Dim ResultSet As OleDb.OleDbDataReader
             Dim cmdResult As OleDb.OleDbCommand
 
